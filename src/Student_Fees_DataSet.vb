@@ -1,0 +1,2 @@
+Partial Class Student_Fees_DataSet
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmSTUDENT_DATA
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Registernotxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents CertificateNotxt As System.Windows.Forms.TextBox
+    Friend WithEvents TMRCodeNotxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents PR3 As System.Windows.Forms.Panel
+    Friend WithEvents Whatsapptxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Phonetxt As System.Windows.Forms.TextBox
+    Friend WithEvents hosteljoindatetxt As System.Windows.Forms.TextBox
+    Friend WithEvents hostelroomtxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents MailIDTxt As System.Windows.Forms.TextBox
+    Friend WithEvents buschk As System.Windows.Forms.CheckBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents busroutetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Busjoindatetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents hostelchk As System.Windows.Forms.CheckBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Othertransporttxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents PR13 As System.Windows.Forms.Panel
+    Friend WithEvents LinkLabel9 As System.Windows.Forms.LinkLabel
+    Friend WithEvents BTNOk As System.Windows.Forms.LinkLabel
+    Friend WithEvents BTNCancel As System.Windows.Forms.LinkLabel
+    Friend WithEvents PR11 As System.Windows.Forms.Panel
+    Friend WithEvents Studytxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Generaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Vocationaltxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents PR10 As System.Windows.Forms.Panel
+    Friend WithEvents Coursedetails1txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Course1txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TImage As System.Windows.Forms.PictureBox
+    Friend WithEvents PR4 As System.Windows.Forms.Panel
+    Friend WithEvents Identity1Markstxt As System.Windows.Forms.TextBox
+End Class

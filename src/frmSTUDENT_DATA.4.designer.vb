@@ -1,0 +1,53 @@
+Partial Class frmSTUDENT_DATA
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Gendertxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents DOBTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Bloodtxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Identity2Markstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Physicalstatustxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents PR9 As System.Windows.Forms.Panel
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents CCertificatechk As System.Windows.Forms.CheckBox
+    Friend WithEvents Marksinfotxt As System.Windows.Forms.TextBox
+    Friend WithEvents Marksheetchk As System.Windows.Forms.CheckBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents BCertificatechk As System.Windows.Forms.CheckBox
+    Friend WithEvents TCChk As System.Windows.Forms.CheckBox
+    Friend WithEvents PR5 As System.Windows.Forms.Panel
+    Friend WithEvents Presentaddresstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Motherdetailstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Mothertxt As System.Windows.Forms.TextBox
+    Friend WithEvents Fathertxt As System.Windows.Forms.TextBox
+    Friend WithEvents Incometxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Citytxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Fatherdetailstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Permanentaddresstxt As System.Windows.Forms.TextBox
+    Friend WithEvents PerAddress As System.Windows.Forms.Label
+    Friend WithEvents PR8 As System.Windows.Forms.Panel
+    Friend WithEvents Releavedatetxt As System.Windows.Forms.TextBox
+    Friend WithEvents TCAppliedtxt As System.Windows.Forms.TextBox
+    Friend WithEvents TCIssuedtxt As System.Windows.Forms.TextBox
+    Friend WithEvents Releaveclasstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Promotetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmSTUDENT_DATA_NEW
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Medicalinspectiontxt As System.Windows.Forms.TextBox
+    Friend WithEvents Firstlanguagetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Scholarshiptxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents PR10 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Coursedetails1txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Course1txt As System.Windows.Forms.TextBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Marksinfotxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents SerialNO As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents LID As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents LClass As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents LSection As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents BTNOk As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel9 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Accademicyeartxt As System.Windows.Forms.Label
+    Friend WithEvents PR1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents StudentTypetxt As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Panel1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents BankIFSCTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents BankBranchtxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents BankTxt As System.Windows.Forms.TextBox
+    Friend WithEvents BankAccNoTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents BankAccHolderTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents PR4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Identity1Markstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents DOBTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Bloodtxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Identity2Markstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmSTUDENT_DATA_NEW
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Physicalstatustxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents PR9 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents ParentsMeettxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Materialissuedchk As System.Windows.Forms.CheckBox
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents CCertificatechk As System.Windows.Forms.CheckBox
+    Friend WithEvents Marksheetchk As System.Windows.Forms.CheckBox
+    Friend WithEvents BCertificatechk As System.Windows.Forms.CheckBox
+    Friend WithEvents TCChk As System.Windows.Forms.CheckBox
+    Friend WithEvents PR6 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Religiontxt As System.Windows.Forms.TextBox
+    Friend WithEvents Castetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Subcastetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents PR5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Presentaddresstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Motherdetailstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Mothertxt As System.Windows.Forms.TextBox
+    Friend WithEvents Fathertxt As System.Windows.Forms.TextBox
+    Friend WithEvents Incometxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Citytxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Fatherdetailstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Permanentaddresstxt As System.Windows.Forms.TextBox
+    Friend WithEvents PerAddress As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents TImage As System.Windows.Forms.PictureBox
+    Friend WithEvents PR3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Whatsapptxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Phonetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents MailIDTxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Othertransporttxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmSTUDENT_Enquiry
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents AdmissionClass As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Tamilnametxt As Global.VelroVex.Tamiltxt
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents hostelroomtxt As System.Windows.Forms.TextBox
+    Friend WithEvents hostelchk As System.Windows.Forms.CheckBox
+    Friend WithEvents Phonetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Castetxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Subcastetxt As System.Windows.Forms.TextBox
+    Friend WithEvents SerialNO As System.Windows.Forms.Label
+    Friend WithEvents BTNCancel As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel9 As System.Windows.Forms.LinkLabel
+    Friend WithEvents BTNOk As System.Windows.Forms.LinkLabel
+    Friend WithEvents Accademicyeartxt As System.Windows.Forms.Label
+    Friend WithEvents Citytxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Othertransporttxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Identity2Markstxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents PR2 As System.Windows.Forms.Panel
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents PR3 As System.Windows.Forms.Panel
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents TImage As System.Windows.Forms.PictureBox
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Whatsapptxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents aadhartxt As System.Windows.Forms.TextBox
+    Friend WithEvents PR4 As System.Windows.Forms.Panel
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents PR6 As System.Windows.Forms.Panel
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents EMIStxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents PR5 As System.Windows.Forms.Panel
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Incometxt As System.Windows.Forms.TextBox
+    Friend WithEvents Fathertxt As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Coursedetails1txt As System.Windows.Forms.TextBox
+End Class
