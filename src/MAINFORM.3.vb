@@ -71,10 +71,6 @@ Partial Public Class MAINFORM
 
     End Sub
 
-    Private Property CollapseMinimizedRibbon As Boolean
-
-    Private Property SK_SKINS As RibbonGalleryBarItem
-
     Public Sub InitSkins()
         SkinManager.EnableFormSkins()
         BonusSkins.Register()

@@ -1,8 +1,6 @@
 Partial Public Class frmSTUDENTDATANEW
     Inherits System.Windows.Forms.Form
 
-    Public oldclass As Integer
-
     Private Sub BTNOk_Click(sender As Object, e As EventArgs) Handles BTNOk.Click
         If Mode = "NEW" Then
             ' The uniqueness check runs only in NEW mode; when editing, the record's own admission

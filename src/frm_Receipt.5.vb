@@ -5,12 +5,12 @@ Partial Public Class frm_receipt
     Public WithEvents PGrid As System.Windows.Forms.DataGridView
     Public WithEvents TVNo As DevExpress.XtraEditors.LabelControl
     Public WithEvents TSType As DevExpress.XtraEditors.LabelControl
-    Private WithEvents LMode, LOpeningbalance As DevExpress.XtraEditors.LabelControl
-    Private WithEvents Phonetxt, Mothertxt, Fathertxt, SectionTXT As DevExpress.XtraEditors.LabelControl
-    Private WithEvents Classtxt, DOBtxt, AdmissionDatetxt, RollNOtxt As DevExpress.XtraEditors.LabelControl
+    Private WithEvents LMode As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Phonetxt As DevExpress.XtraEditors.LabelControl
+    Private WithEvents Classtxt As DevExpress.XtraEditors.LabelControl
     Private WithEvents Admissiontxt As DevExpress.XtraEditors.LabelControl
-    Private WithEvents LLastamount, LLastInvoice, LLastBill As DevExpress.XtraEditors.LabelControl
-    Private WithEvents LAmount, LRefund, LTotalBalance As DevExpress.XtraEditors.LabelControl
+    Private WithEvents LLastamount As DevExpress.XtraEditors.LabelControl
+    Private WithEvents LAmount As DevExpress.XtraEditors.LabelControl
     Public WithEvents TDate As DevExpress.XtraEditors.LabelControl
     Public Function LoadReceive_VNo(sf As Integer) As String
         Try

@@ -1,0 +1,70 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.Shared
+Imports System.ComponentModel
+''' <summary>
+''' Typed wrapper over the Studentdata layout. Its section properties read fixed indexes 0 to 4,
+''' in the order the sections appear in the layout.
+''' </summary>
+Public Class Studentdata
+    Inherits ReportClass
+
+    Public Overrides Property ResourceName() As [String]
+        Get
+            Return "Studentdata.rpt"
+        End Get
+        Set(value As [String])
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As [Boolean]
+        Get
+            Return True
+        End Get
+        Set(value As Boolean)
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As [String]
+        Get
+            Return "VelroVex.Studentdata.rpt"
+        End Get
+        Set(value As [String])
+        End Set
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property ReportHeaderSection1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(0)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property PageHeaderSection1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(1)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property DetailSection1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(2)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property ReportFooterSection1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(3)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property PageFooterSection1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(4)
+        End Get
+    End Property
+End Class
