@@ -72,7 +72,7 @@ Public Class CrystalReport
         ElseIf Lreport = MAINFORM.SC_CLASS_TABLE.Caption Then
             ClassSubject()
         ElseIf Lreport = MAINFORM.SC_STAFF_TABLE.Caption Then
-            payrollREPORT()
+            StaffSubject()
         ElseIf Lreport = MAINFORM.SC_ATTENDANCE_CERTIFICATE.Caption Then
             Attendace_Certificate()
         ElseIf Lreport = MAINFORM.SC_ATHELETIC_CERTIFICATE.Caption Then

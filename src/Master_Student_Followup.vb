@@ -5,6 +5,7 @@ Public Class Master_Student_Followup
     End Sub
     Sub LoadData()
         Try
+            DGV.Rows.Clear()
             Dim DT As New DataTable
             DT = Get_Datatable("select ID,Admissionno,Name,Convert(Nvarchar(20),AdmissionDate,3) as AdmissionDate,(Select Name from Master_Class where id=m.class) as Class ,Convert(Nvarchar(20),Releavedate,103) as Releavedate,Convert(Nvarchar(20),dob,3) as Dob,Father ,Mother,City,Phone from master_student_enquiry m Order By Releavedate")
             For i = 0 To DT.Rows.Count - 1
@@ -281,6 +282,7 @@ Public Class Master_Student_Followup
         If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         If DGV.Columns(e.ColumnIndex).Name = Edit.Name Then
             EditData(DGV.Rows(e.RowIndex).Tag)
+            LoadData()
         End If
     End Sub
 End Class

@@ -29,7 +29,15 @@ Public Class frmAdd_Transfer_Certificate
 
     End Sub
 
+    ''' <summary>
+    ''' Saves the certificate details on the student whose admission number LAdmissionNo shows, in the
+    ''' Master_Student columns the TransferCertificate view prints, and closes with OK.
+    ''' </summary>
     Private Sub BTNOk_Click(sender As Object, e As EventArgs) Handles BTNOk.Click
-
+        If Param_Execute("Update Master_Student Set CertificateNo=@p0,TMRCodeNo=@p1,TCReason=@p2,TCSignedAuthority=@p3,TCPreparedBy=@p4,TCApplydate=@p5,TCDate=@p6,CertificateDate=@p7,Registerno=@p8 Where AdmissionNo=@p9",
+                         TCertificateNo.Text, TTMRNo.Text, TReason.Text, TSignedAuthority.Text, TPreparedby.Text,
+                         DateEdit1.Value.Date, DateEdit2.Value.Date, TCertificateDate.Value.Date, TRegisterNo.Text, LAdmissionNo.Text) Then
+            Me.DialogResult = Windows.Forms.DialogResult.OK
+        End If
     End Sub
 End Class

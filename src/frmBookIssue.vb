@@ -36,7 +36,12 @@ Public Class frmBookIssue
         End If
     End Sub
     Sub Summary()
-
+        ' The slip's total: the number of books on it.
+        Dim Total As Double = 0
+        For i As Integer = 0 To DGV.Rows.Count - 1
+            Total += Val(DGV.Rows(i).Cells(Qty.Name).Value)
+        Next
+        LAmount.Text = Total
     End Sub
     Sub LoadData()
         If ID = 0 Then
@@ -91,7 +96,13 @@ Public Class frmBookIssue
     End Sub
 
     Sub LoadPaid()
-
+        ' The student's books not yet returned, from every slip.
+        PGv.Rows.Clear()
+        If Val(LAccount.Tag) = 0 Then Exit Sub
+        Dim DT As DataTable = General_Class.Param_Datatable("Select I.Date,I.VNo,B.Name,I.Qty From Lib_BookIssue I Left Join Master_Book B On B.ID=I.BookName Where I.Student=@p0 And I.Returnedon Is Null Order By I.Date,I.Id", CInt(Val(LAccount.Tag)))
+        For Each R As DataRow In DT.Rows
+            PGv.Rows.Add(If(IsDBNull(R("Date")), "", Format(R("Date"), "dd/MM/yyyy")), R("VNo"), R("Name"), R("Qty"))
+        Next
     End Sub
 
     Private Sub BTNSave_Click(ByVal sender As Object, ByVal e As System.EventArgs, Optional ByVal PRINT As Boolean = False) Handles BTNSave.Click
@@ -110,9 +121,9 @@ Public Class frmBookIssue
         If ID <> 0 Then
             For i As Integer = 0 To DGV.Rows.Count - 1
                 R1 = General_Class.Cmd_Execute("Update Lib_BookIssue Set Date='" & LDate.Tag & "' ,Billingtime='" & LDate.Tag & "',Student='" & Val(LAccount.Tag) & "',BookName='" & _
-                                     Val(DGV.Rows(i).Cells(BookName.Name).Tag) & "',Qty='" & Val(DGV.Rows(i).Cells(Qty.Name).Value) & "' ,Returndate='" & ReturnDate.Tag & "',Comments='' Where Id='" & LVNo.Tag & "'")
+                                     Val(DGV.Rows(i).Cells(BookName.Name).Tag) & "',Qty='" & Val(DGV.Rows(i).Cells(Qty.Name).Value) & "' ,Returndate='" & ReturnDate.Tag & "',Comments='' Where Id='" & Val(DGV.Rows(i).Tag) & "'")
                 If R1 = True Then
-                    If PRINT = True Then
+                    If PRINT = True And i = DGV.Rows.Count - 1 Then
                         General_Class.Set_PrintInfo("BOOKISSUE", ID, False)
                     End If
                 End If
@@ -124,7 +135,7 @@ Public Class frmBookIssue
                 R1 = General_Class.Cmd_Execute("Insert Into Lib_BookIssue(Date ,Billingtime,VNo,Student,BookName,Qty ,Comments,Returndate)Values('" & LDate.Tag & "' ,'" & LDate.Tag & "','" & LVNo.Text & "','" & _
                                          Val(LAccount.Tag) & "','" & Val(DGV.Rows(i).Cells(BookName.Name).Tag) & "','" & Val(DGV.Rows(i).Cells(Qty.Name).Value) & "', '','" & ReturnDate.Tag & "')")
                 If R1 = True Then
-                    If PRINT = True Then
+                    If PRINT = True And i = DGV.Rows.Count - 1 Then
                         General_Class.Set_PrintInfo("BOOKISSUE", ID, False)
                     End If
 

@@ -43,7 +43,7 @@ Public Class frmCOMPANY
                 ' is set only by TImage_Click; an empty Tag clears the stored image.
                 If TImage.Tag <> "" Then
                     General_Class.WriteImage(TImage.Tag, "Image", "ID=" & IDTxt.Text, "Master_Company", False, 1048576)
-                Else
+                ElseIf TImage.Image Is Nothing Then
                     General_Class.Cmd_Execute("Update Master_Company Set Image=Null Where ID=" & IDTxt.Text)
                 End If
                 MsgBox("PROCESS COMPLETED")
@@ -143,7 +143,7 @@ Public Class frmCOMPANY
         Startdate.Value = Today
         Enddate.Value = Today
     End Sub
-    Private Sub TImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TImage.Click
         Dim od As New OpenFileDialog
         od.Filter = "IMAGEFILES(*.jpg;*.gif;*.bmp;*.png;)|*.jpg;*.gif;*.bmp;*.png;"
         If od.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -162,7 +162,7 @@ Public Class frmCOMPANY
         End If
     End Sub
     Private Sub BTN_RemoveImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTN_RemoveImage.Click
-        TImage.Image = Nothing
+        TImage.Image = Nothing : TImage.Tag = ""
     End Sub
     Private Sub BTNDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNDelete.Click
         ' Val turns an empty or non-numeric ID into 0.

@@ -247,6 +247,7 @@ Partial Public Class frmFEESRECEIPT
                 End If
             Next
             If btrans = True Then
+                General_Class.CMD_UPDATE(" And Student=" & Val(Nametxt.Tag))
                 Return True
 
             Else

@@ -66,6 +66,7 @@ Partial Public Class frmFEESRECEIPT
                     If MsgBox("Confirm To Delete?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         Cmd_Execute("Delete from Feesreceipt_Body where VNo='" & TVNo.Text & "'")
                         Cmd_Execute("Delete from Feesreceipt_Header where VNo='" & TVNo.Text & "'")
+                        General_Class.CMD_UPDATE(" And Student=" & Val(Nametxt.Tag))
                         Clear()
                     End If
                 Else

@@ -218,6 +218,7 @@ Public Class frmOpeningreceipt
                 If Not Boolupdation Then MsgBox("Invalid Rows(" & Rowindex + 1 & ") Date") : Exit Sub
             End If
         Next
+        General_Class.CMD_UPDATE(" And Student=" & Val(BTNStudent.Tag))
         MsgBox("Stored Successfully")
     End Sub
 

@@ -110,7 +110,7 @@ Partial Public Class frmSTUDENT_DATA
 
         Try
             Religiontxt.Text = dttable.Rows(i).Item("Religion")
-            Dim dtOk2 = Not IsDBNull(dttable.Rows(i).Item(12))
+            Dim dtOk2 = Not IsDBNull(dttable.Rows(i).Item("DOB"))
             If dtOk2 Then
                 DOBTxt.Tag = Format(dttable.Rows(i).Item("DOB"), "yyyy-MM-dd")
                 DOBTxt.Text = Format(dttable.Rows(i).Item("DOB"), "dd/MM/yyyy")

@@ -174,7 +174,7 @@ Partial Public Class frmSTUDENT_DATA_NEW
         End Try
         Try
             Religiontxt.Text = Dt.Rows(i).Item("Religion")
-            If IsDBNull(Dt.Rows(i).Item(12)) = False Then
+            If IsDBNull(Dt.Rows(i).Item("DOB")) = False Then
                 DOBTxt.Tag = Format(Dt.Rows(i).Item("DOB"), "yyyy-MM-dd")
                 DOBTxt.Text = Format(Dt.Rows(i).Item("DOB"), "dd/MM/yyyy")
                 Try

@@ -219,7 +219,7 @@ Partial Public Class frmStudentform
             End If
             Dim QRY As String = "Select (Select Name from Master_Company where ID=1) as School,'" & KStr & " Student Report' as ReportTitle,(Select City from Master_Company where ID=1) as Address,RollNo,Name,AdmissionNo,Left(IsNull(Gender,''),1) as Gender,Convert(NVarchar(20),DOB,103) as DOB," & GroupString & " as Groupname,(Select Name  from Master_Section Where M.Section =ID)" & _
                                 " as Section,(Select Name  from Master_Class Where M.Class =ID) as Class ,Phone ,Father " & _
-                                " from Master_Student M Where IsNull(TCAdmitted,0)=0 And  " & Str & "  Order By (Select Name  from Master_Section Where M.Section =ID),Name"
+                                " from Master_Student M Where IsNull(TCAdmitted,0)=0 " & Str & "  Order By (Select Name  from Master_Section Where M.Section =ID),Name"
             Da = New SqlDataAdapter(QRY, Con_Open())
             DT = New DataTable
             Da.Fill(DT)

@@ -43,7 +43,7 @@ Partial Public Class frmStudentform
                                         "Convert(Nvarchar(20),Month(Date)) as Month from Studentattendance_Body S" & _
                                         " Where Convert(NVarchar(20),Year(Date))+'-'+" & _
                                         "Convert(Nvarchar(20),Month(Date))='" & _
-                                         Val(words1(4)) & "-" & Val(words1(3)) & _
+                                         Val(words1(2)) & "-" & Val(words1(1)) & _
                                          "' And (Select (Select Name from Master_Section  Where Ms.Section = ID)  " & _
                                          "from Master_Student MS Where S.Student=ID) In (" & Cls & ")"
 
@@ -64,7 +64,7 @@ Partial Public Class frmStudentform
         "Convert(Nvarchar(20),Month(Date)) as Month from Studentattendance_Body S" & _
          " Where Convert(NVarchar(20),Year(Date))+'-'+" & _
         "Convert(Nvarchar(20),Month(Date))='" & _
-       Val(words1(4)) & "-" & Val(words1(3)) & _
+       Val(words1(2)) & "-" & Val(words1(1)) & _
                 "'  And (Select (Select Name from Master_Section  Where Ms.Section = ID)  " & _
                                          "from Master_Student MS Where S.Student=ID) In (" & Cls & ") And Status=1" & _
         " Group By Convert(NVarchar(20),Year(Date))+'-'+" & _
@@ -87,7 +87,7 @@ Partial Public Class frmStudentform
                                        " from Studentattendance_Body S" & _
                                        " Where Convert(NVarchar(20),Year(Date))+'-'+" & _
                                         "Convert(Nvarchar(20),Month(Date))='" & _
-                                       Val(words1(4)) & "-" & Val(words1(3)) & _
+                                       Val(words1(2)) & "-" & Val(words1(1)) & _
                                        "'  And (Select (Select Name from Master_Section  Where Ms.Section = ID)  " & _
                                          "from Master_Student MS Where S.Student=ID) In (" & Cls & ") And Status=0" & _
                                           " Group By Convert(NVarchar(20),Year(Date))+'-'+" & _
@@ -110,7 +110,7 @@ Partial Public Class frmStudentform
                                         " from Studentattendance_Body S" & _
                                        " Where Convert(NVarchar(20),Year(Date))+'-'+" & _
                                         "Convert(Nvarchar(20),Month(Date))='" & _
-                                       Val(words1(4)) & "-" & Val(words1(3)) & _
+                                       Val(words1(2)) & "-" & Val(words1(1)) & _
                                        "'  And (Select (Select Name from Master_Section  Where Ms.Section = ID)  " & _
                                          "from Master_Student MS Where S.Student=ID) In (" & Cls & ")" & _
                                           " Group By Convert(NVarchar(20),Year(Date))+'-'+" & _

@@ -73,7 +73,10 @@ Partial Public Class frm_receipt
         CASHINHAND()
     End Sub
     Public Sub CASHINHAND()
-
+        LMode.Tag = SingleInteger("SELECT ID  FROM MASTER_ACCOUNT WHERE ACCOUNTTYPE=1 AND ISGROUP=0 ", False)
+        LMode.Text = SingleString("SELECT Name  FROM MASTER_ACCOUNT WHERE ID='" & Val(LMode.Tag) & "'")
+        LMode.Name = "0"
+        If LMode.Text = "CASH IN HAND" Then LMode.ForeColor = Color.Black Else LMode.ForeColor = Color.OrangeRed
     End Sub
     Private Sub BTNNew_Click(sender As Object, e As EventArgs) Handles BTNNew.Click, BTN_Refresh.Click
         Clear()
@@ -208,6 +211,7 @@ Partial Public Class frm_receipt
                     If MsgBox("Confirm To Delete?", vbYesNo) = MsgBoxResult.Yes Then
                         General_Class.Cmd_Execute("Delete from Feesreceipt_Body where VNo='" & Replace(TVNo.Text, "'", "''") & "'")
                         General_Class.Cmd_Execute("Delete from Feesreceipt_Header where VNo='" & Replace(TVNo.Text, "'", "''") & "'")
+                        General_Class.CMD_UPDATE(" And Student=" & Val(Nametxt.Tag))
                         Clear()
                         Me.DialogResult = System.Windows.Forms.DialogResult.Abort
                     End If

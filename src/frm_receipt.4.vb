@@ -324,6 +324,7 @@ Partial Public Class frm_receipt
                 End If
             Next
             If Retstr = True Then
+                General_Class.CMD_UPDATE(" And Student=" & Val(Nametxt.Tag))
                 Return True
             Else
                 MsgBox(TVNo.Text & " failed, please check the error")

@@ -259,7 +259,7 @@ Public Class frmclass
                 ' Section names are checked across all classes, not just the chosen one; a
                 ' duplicate name adds nothing.
                 If General_Class.SingleInteger("Select Count(*) From Master_Section Where Name='" & SqlText(Frm.Nametxt.Text) & "'", False) = 0 Then
-                    General_Class.Cmd_Execute("Insert Into Master_Section(Name,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class )Values('" & SqlText(Frm.Nametxt.Text) & "','" & Val(Frm.Tutortxt.Text) & "','" & SqlText(Frm.RoomNotxt.Text) & "','" & SqlText(Frm.RoomNametxt.Text) & "','" & SqlText(Frm.Floortxt.Text) & "','" & SqlText(Frm.Asserttxt.Text) & "','" & SqlText(Frm.Remarkstxt.Text) & "','" & Frm.Classtxt.Tag & "')")
+                    General_Class.Cmd_Execute("Insert Into Master_Section(Name,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class )Values('" & SqlText(Frm.Nametxt.Text) & "','" & SqlText(Frm.Tutortxt.Text) & "','" & SqlText(Frm.RoomNotxt.Text) & "','" & SqlText(Frm.RoomNametxt.Text) & "','" & SqlText(Frm.Floortxt.Text) & "','" & SqlText(Frm.Asserttxt.Text) & "','" & SqlText(Frm.Remarkstxt.Text) & "','" & Frm.Classtxt.Tag & "')")
                     LoadSUBPRODUCT("")
                 End If
             End If

@@ -59,6 +59,7 @@ Namespace DevExpress.XtraBars
         Public Property LargeImageIndex As Integer
         Public Property RibbonStyle As RibbonItemStyles
         Public Property AccessibleName As String
+        Public Property AccessibleDescription As String
         Public Property Description As String
         Public Property Hint As String
         Public Property Alignment As BarItemLinkAlignment

@@ -1,0 +1,4 @@
+''' <summary>Date picker like DATESEARCH; the day is MCalender.SelectionStart.</summary>
+Public Class frmDate
+    Inherits DATESEARCH
+End Class

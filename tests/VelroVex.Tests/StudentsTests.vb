@@ -1,0 +1,224 @@
+Imports System.Reflection
+Imports VelroVex
+
+''' <summary>Students (J09-J14): each job from its item on the Student page, through the dialogs it opens.</summary>
+Public Class StudentsTests
+    Private Shared Con As String
+    Private Shared VI, VII, SecVI, SecVII, FeeVII, Route, Room As Integer
+    Private ReadOnly Main As MAINFORM = VelroVex.My.MyProject.Forms.MAINFORM
+
+    Public Sub New()
+        If Con Is Nothing Then
+            Con = Session.LogIn("STU09")
+            Db.Exec(Con, "Insert Into Master_Class(Name,ControllerName) Values ('VI','6'),('VII','7')")
+            VI = Id("Select ID From Master_Class Where Name='VI'") : VII = Id("Select ID From Master_Class Where Name='VII'")
+            Db.Exec(Con, "Insert Into Master_Section(Name,Class) Values ('A',@a),('A',@b)", "@a", VI, "@b", VII)
+            SecVI = Id("Select ID From Master_Section Where Class=" & VI) : SecVII = Id("Select ID From Master_Section Where Class=" & VII)
+            Db.Exec(Con, "Insert Into Master_Classfees(Name,Class,Description,Amount,Financialyear,Feestype) Values ('TUITION VI',@a,'TUITION',1000,@y,'School Fees'),('TUITION VII',@b,'TUITION',1500,@y,'School Fees')",
+                    "@a", VI, "@b", VII, "@y", Main.FinancialYear)
+            FeeVII = Id("Select ID From Master_Classfees Where Class=" & VII)
+            Db.Exec(Con, "Insert Into Master_BusRoute(Name) Values ('ROUTE 1')") : Route = Id("Select ID From Master_BusRoute")
+            Db.Exec(Con, "Insert Into Master_Hostelroom(Name,MaxPersons) Values ('R1',1)") : Room = Id("Select ID From Master_Hostelroom")
+        End If
+        Ui.Reset()
+        Main.Show()
+    End Sub
+
+    Private Function Id(sql As String) As Integer
+        Return CInt(Db.Table(Con, sql).Rows(0)(0))
+    End Function
+
+    ''' <summary>Clicks the ribbon item and returns the page MAINFORM opened for it.</summary>
+    Private Function Open(Of T As Form)(item As DevExpress.XtraBars.BarItem) As T
+        item.PerformClick()
+        Ui.Pump(50)
+        Return Main.MdiChildren.OfType(Of T)().Last(Function(f) f.GetType() Is GetType(T))
+    End Function
+
+    ''' <summary>Clicks a label or link (the dialogs' Save and pickers are labels).</summary>
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub CellClick(grid As DataGridView, column As String, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
+    End Sub
+
+    ''' <summary>Answers the next search dialog of that type by typing the text and pressing OK.</summary>
+    Private Shared Sub Pick(typeName As String, typed As String)
+        Ui.OnDialog(typeName, Sub(f)
+                                  Dim s = CType(f, frmSEARCH)
+                                  s.SEARCHTXT.Text = typed
+                                  s.BTNOk.PerformClick()
+                              End Sub)
+    End Sub
+
+    ''' <summary>Set when the last admission dialog refused Save (it stayed open and was then cancelled).</summary>
+    Private Refused As Boolean
+
+    ''' <summary>Fills the admission dialog (class VI, section A, admitted 1 June 2026) and saves it.</summary>
+    Private Sub Admission(adm As String, Optional fill As Action(Of frmSTUDENTDATANEW) = Nothing)
+        Ui.OnDialog("frmSTUDENTDATANEW", Sub(f)
+                                             Dim d = CType(f, frmSTUDENTDATANEW)
+                                             d.Admissiontxt.Text = adm : d.Rollnotxt.Text = "1" : d.ADatetxt.Tag = "2026-06-01"
+                                             If d.Nametxt.Text = "" Then d.Nametxt.Text = "Student " & adm
+                                             d.LClass.Text = "VI" : d.LClass.Tag = VI : d.LSection.Text = "A" : d.LSection.Tag = SecVI
+                                             If fill IsNot Nothing Then fill(d)
+                                             ' Later: its message boxes are answered by the next tick.
+                                             d.BeginInvoke(Sub()
+                                                               Click(d.BTNOk)
+                                                               Refused = d.DialogResult <> DialogResult.OK
+                                                               If Refused Then d.DialogResult = DialogResult.Cancel
+                                                           End Sub)
+                                         End Sub)
+    End Sub
+
+    Private Function Student(adm As String) As DataRow
+        Dim dt = Db.Table(Con, "Select S.*,(Select Count(*) From Master_StudentClassfees F Where F.Student=S.ID) as Fees From Master_Student S Where AdmissionNo=@a", "@a", adm)
+        Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0))
+    End Function
+
+    <Fact>
+    Public Sub NewAdmissionSavesTwoStudentsWithTheirFees()
+        Dim page = Open(Of frmSTUDENT_NEW_ADMISSION)(Main.ST_STUDENT_NEWADMISSION)
+        For Each adm In {"A101", "A102"}
+            Admission(adm, Sub(d) d.Fathertxt.Text = "FATHER " & adm)
+            page.BTNNew.PerformClick()
+        Next
+        For Each adm In {"A101", "A102"}
+            Dim s = Student(adm)
+            Assert.Equal({"STUDENT " & adm, "FATHER " & adm, VI, SecVI, 1, "NEWADMISSION"}, {s("Name"), s("Father"), s("Class"), s("Section"), s("Fees"), s("AdmissionType")})
+            Assert.Equal(#6/1/2026#, s("AdmissionDate"))
+        Next
+        Dim listed = page.DGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("AdmissionNo").Value)).ToList()
+        Assert.True(listed.IndexOf("A102") >= 0 AndAlso listed.IndexOf("A102") < listed.IndexOf("A101"))
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AdmissionRefusesDuplicateNumberAndMissingDate()
+        Dim page = Open(Of frmSTUDENT_NEW_ADMISSION)(Main.ST_STUDENT_NEWADMISSION)
+        Admission("A150") : page.BTNNew.PerformClick()
+        For Each blankDate In {False, True}
+            Admission(If(blankDate, "A151", "A150"), Sub(d) If blankDate Then d.ADatetxt.Tag = "")
+            page.BTNNew.PerformClick()
+            Assert.True(Refused)
+        Next
+        Assert.Equal({"Roll No Already Exist", "Required Admission Date"}, Ui.Messages)
+        Assert.Equal(1, Db.Table(Con, "Select ID From Master_Student Where AdmissionNo In ('A150','A151')").Rows.Count)
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StudentMasterClassChangeMovesTheFees()
+        Dim page = Open(Of frmSTUDENT_MASTER_new)(Main.ST_STUDENT_MASTER)
+        Admission("A201", Sub(d) d.Phonetxt.Text = "98400") : page.BTNNew.PerformClick()
+        page.SEARCHTXT.Text = "A201"
+        Assert.Equal(1, page.DGV.Rows.Count)
+        page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
+        Ui.OnDialog("frmSTUDENT_DATA_NEW", Sub(f)
+                                               Dim d = CType(f, frmSTUDENT_DATA_NEW)
+                                               Assert.Equal("STUDENT A201", d.Nametxt.Text)
+                                               Pick("frmSEARCH", "VII") : Pick("frmSEARCH", "A")
+                                               d.BeginInvoke(Sub()
+                                                                 Click(d.LClass)
+                                                                 Click(d.BTNOk)
+                                                             End Sub)
+                                           End Sub)
+        page.BTNEdit.PerformClick()
+        Dim s = Student("A201")
+        Assert.Equal({VII, SecVII, "98400", 1}, {s("Class"), s("Section"), s("Phone"), s("Fees")})
+        Assert.Equal(FeeVII, Id("Select Classfees From Master_StudentClassfees Where Student=" & CInt(s("ID"))))
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FeeGridDiscountIsSaved()
+        Dim page = Open(Of frmSTUDENT_MASTER_new)(Main.ST_STUDENT_MASTER)
+        Admission("A301") : page.BTNNew.PerformClick()
+        page.SEARCHTXT.Text = "A301"
+        page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
+        Ui.OnDialog("frmSTUDENT_DATA_NEW", Sub(f)
+                                               Dim d = CType(f, frmSTUDENT_DATA_NEW)
+                                               d.DGV.CurrentCell = d.DGV.Rows(0).Cells("Discount")
+                                               d.DGV.CurrentCell.Value = "250"
+                                               GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.DGV, {New DataGridViewCellEventArgs(d.DGV.Columns("Discount").Index, 0)})
+                                               Assert.Equal(750.0, Val(d.DGV.Rows(0).Cells("Balance").Value))
+                                               d.DialogResult = DialogResult.Cancel
+                                           End Sub)
+        page.BTNEdit.PerformClick()
+        Assert.Equal(250D, CDec(Db.Table(Con, "Select Discount From Master_StudentClassfees Where Student=(Select ID From Master_Student Where AdmissionNo='A301')").Rows(0)(0)))
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EnquiryIsRecordedAndAdmitted()
+        Dim page = Open(Of frmSTUDENT_ENQUIRY_ADMISSION)(Main.ST_STUDENT_ENQUIRY)
+        Ui.OnDialog("frmSTUDENT_Enquiry", Sub(f)
+                                              Dim d = CType(f, frmSTUDENT_Enquiry)
+                                              d.Admissiontxt.Text = "E1" : d.Nametxt.Text = "enquiry child" : d.Fathertxt.Text = "RAMAN" : d.ADatetxt.Tag = "2026-05-10"
+                                              Click(d.BTNOk)
+                                          End Sub)
+        page.BTNNewEnquiry.PerformClick()
+        Assert.Equal("ENQUIRY CHILD", Db.Table(Con, "Select Name From Master_Student_Enquiry Where AdmissionNo='E1'").Rows(0)(0))
+        Dim row = page.DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("AdmissionNo").Value) = "E1").Index
+        Dim prefilled As String = ""
+        Admission("A401", Sub(d) prefilled = d.Nametxt.Text & "/" & d.Fathertxt.Text)
+        CellClick(page.DGV, "Admission", row)
+        Assert.Equal("ENQUIRY CHILD/RAMAN", prefilled)
+        Dim s = Student("A401")
+        Assert.Equal({"ENQUIRY CHILD", "RAMAN", 1}, {s("Name"), s("Father"), s("Fees")})
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BusStudentIsAddedAndClosed()
+        Db.Exec(Con, "Insert Into Master_Student(AdmissionNo,Name,Class,Section) Values ('B501','BUS BOY',@c,@s)", "@c", VI, "@s", SecVI)
+        Dim boy = Id("Select ID From Master_Student Where AdmissionNo='B501'")
+        Dim page = Open(Of frmSTUDENT_BUS_ADMISSION)(Main.ST_BUS_STUDENTS)
+        Pick("FRMSEARCHDIALOG", "B501")
+        Dim refused As Boolean
+        Ui.OnDialog("frmAdd_Bus_Student", Sub(f)
+                                              Dim d = CType(f, frmAdd_Bus_Student)
+                                              Click(d.BTNOk)
+                                              refused = d.DialogResult = DialogResult.None
+                                              d.Tbusroute.EditValue = Route : d.tRemarks.Text = "MORNING"
+                                              Click(d.BTNOk)
+                                          End Sub)
+        page.BTNNew.PerformClick()
+        Assert.True(refused)
+        Dim bus = Db.Table(Con, "Select * From Master_BusStudent Where Student=" & boy).Rows(0)
+        Assert.Equal({1, Route, "MORNING", DBNull.Value}, {bus("IDNo"), bus("BusRoute"), bus("Remarks"), bus("Enddate")})
+        Ui.OnDialog("frmAdd_Bus_Student", Sub(f)
+                                              Dim d = CType(f, frmAdd_Bus_Student)
+                                              d.btnclose.Checked = True : d.enddate.EditValue = #3/31/2027#
+                                              Click(d.BTNOk)
+                                          End Sub)
+        page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
+        page.BTNEdit.PerformClick()
+        Assert.Equal(#3/31/2027#, Db.Table(Con, "Select Enddate From Master_BusStudent Where Student=" & boy).Rows(0)(0))
+        page.Close()
+    End Sub
+
+    <Fact>
+    Public Sub HostelAdmitsUpToTheRoomSizeAndRelieves()
+        Db.Exec(Con, "Insert Into Master_Student(AdmissionNo,Name,Class,Section) Values ('H601','HOSTEL ONE',@c,@s),('H602','HOSTEL TWO',@c,@s)", "@c", VI, "@s", SecVI)
+        Dim page = Open(Of frmSTUDENT_HOSTEL_ADMISSION)(Main.ST_HOSTLE_ADMISSION)
+        For Each adm In {"H601", "H602"}
+            Pick("FRMSEARCHDIALOG", adm) : Pick("frmSEARCH", "R1")
+            Ui.OnDialog("frmDatesearch", Sub(f)
+                                             CType(f, frmDatesearch).MCalender.Value = #6/2/2026#
+                                             CType(f, frmDatesearch).BTNOk.PerformClick()
+                                         End Sub)
+            page.BTNNew.PerformClick()
+        Next
+        Assert.Equal({"Room Full"}, Ui.Messages)
+        Dim one = Student("H601")
+        Assert.Equal({1, Room, #6/2/2026#, 0}, {one("Hostel"), one("HostelRoomNo"), one("HostelJoinDate"), Student("H602")("Hostel")})
+        Assert.Equal(1, page.DGV.Rows.Count)
+        page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
+        page.BTNRelieve.PerformClick()
+        Assert.Equal(0, Student("H601")("Hostel"))
+        page.Close()
+    End Sub
+End Class
