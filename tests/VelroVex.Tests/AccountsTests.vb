@@ -17,17 +17,6 @@ Public Class AccountsTests
         For Each f In Main().MdiChildren : f.Close() : Next
     End Sub
 
-    Private Shared Function Main() As MAINFORM
-        Return VelroVex.My.MyProject.Forms.MAINFORM
-    End Function
-
-    ''' <summary>Clicks a ribbon item and returns the window of type T it opened.</summary>
-    Private Shared Function Open(Of T As Form)(item As DevExpress.XtraBars.BarItem) As T
-        item.PerformClick()
-        Ui.Pump(50)
-        Return Main().MdiChildren.OfType(Of T)().Last()
-    End Function
-
     ''' <summary>Raises a control's protected On... event method, as the user's click or key does.</summary>
     Private Shared Sub Raise(target As Control, name As String, args As EventArgs)
         Dim m = target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing)

@@ -19,12 +19,6 @@ Public Class ClassesTests
     End Sub
 
     ''' <summary>Clicks the ribbon item and returns the window Application_Click opened for it.</summary>
-    Private Function Open(Of T As Form)(item As DevExpress.XtraBars.BarItem) As T
-        item.PerformClick()
-        Ui.Pump(50)
-        Return Main.MdiChildren.OfType(Of T)().Last()
-    End Function
-
     ''' <summary>Answers the next frmSEARCH (or FRMSEARCHDIALOG) by typing text and pressing OK.</summary>
     Private Sub Pick(typeName As String, text As String)
         Ui.OnDialog(typeName, Sub(f)

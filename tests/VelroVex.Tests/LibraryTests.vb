@@ -16,16 +16,6 @@ Public Class LibraryTests
         For Each f In Main().MdiChildren : f.Close() : Next
     End Sub
 
-    Private Shared Function Main() As MAINFORM
-        Return VelroVex.My.MyProject.Forms.MAINFORM
-    End Function
-
-    Private Shared Function Open(Of T As Form)(item As DevExpress.XtraBars.BarItem) As T
-        item.PerformClick()
-        Ui.Pump(50)
-        Return Main().MdiChildren.OfType(Of T)().Last()
-    End Function
-
     ''' <summary>Clicks a label as the user does (labels have no PerformClick).</summary>
     Private Shared Sub Click(target As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})

@@ -16,10 +16,6 @@ Public Class PrintTests
         For Each f In Main().MdiChildren : f.Close() : Next
     End Sub
 
-    Private Shared Function Main() As MAINFORM
-        Return VelroVex.My.MyProject.Forms.MAINFORM
-    End Function
-
     ''' <summary>A receipt of two fee lines as frm_receipt saves it; returns the header's ID.</summary>
     Private Function Receipt(vno As String) As Integer
         Db.Exec(Con, "Insert Into Master_Student (AdmissionNo, Name) Values (@a, 'Meena')", "@a", vno)

@@ -6,10 +6,6 @@ Imports VelroVex
 Public Class SettingsTests
     Private Shared ReadOnly Con As String = Session.LogIn("SET2627")
 
-    Private Shared Function Main() As MAINFORM
-        Return VelroVex.My.MyProject.Forms.MAINFORM
-    End Function
-
     Private Shared Function OptionRow(f As Form, key As String) As DataGridViewRow
         Return CType(f, GENERALOPTION).OptionsGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = key)
     End Function

@@ -12,12 +12,15 @@ Public Module Ui
     Public ReadOnly Errors As New List(Of Exception)
     Private ReadOnly Handlers As New Dictionary(Of String, Queue(Of Action(Of Form)))
     Private ReadOnly Busy As New HashSet(Of Form)
+    ''' <summary>When set, a modal form nobody waits for is recorded in Closed and cancelled (reset by Reset).</summary>
+    Public CloseOthers As Boolean
+    Public ReadOnly Closed As New List(Of String)
     Private WithEvents Watch As Timer
 
     ''' <summary>Clears what earlier tests left and starts answering.</summary>
     Public Sub Reset()
         If Watch Is Nothing Then AddHandler Application.ThreadException, Sub(s, e) Errors.Add(e.Exception)
-        Messages.Clear() : Answers.Clear() : Handlers.Clear() : Errors.Clear()
+        Messages.Clear() : Answers.Clear() : Handlers.Clear() : Errors.Clear() : Closed.Clear() : CloseOthers = False
         If Watch IsNot Nothing Then Watch.Dispose()
         Watch = New Timer With {.Interval = 30}
         Watch.Start()
@@ -50,9 +53,24 @@ Public Module Ui
                                                         Busy.Remove(f)
                                                     End Try
                                                 End Sub))
+            ElseIf CloseOthers AndAlso Not Busy.Contains(f) Then
+                Closed.Add(name)
+                f.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub
+
+    ''' <summary>The program's main window (the default instance the start shows).</summary>
+    Public Function Main() As VelroVex.MAINFORM
+        Return VelroVex.My.MyProject.Forms.MAINFORM
+    End Function
+
+    ''' <summary>Clicks a ribbon item as a user does and returns the last window of type T open in the main window.</summary>
+    Public Function Open(Of T As Form)(item As DevExpress.XtraBars.BarItem) As T
+        item.PerformClick()
+        Pump(50)
+        Return Main().MdiChildren.OfType(Of T)().Last()
+    End Function
 
     ''' <summary>Lets the window and its timers run for a while.</summary>
     Public Sub Pump(Optional ms As Integer = 100)
