@@ -61,7 +61,7 @@ Namespace DevExpress.XtraBars.Ribbon
             End Get
             Set(value As Boolean)
                 _visible = value
-                If Tab IsNot Nothing Then Tab.Available = value : Ribbon.ShowPage()
+                If Tab IsNot Nothing Then Tab.Available = value : Tab.Owner?.PerformLayout() : Ribbon.ShowPage()
             End Set
         End Property
     End Class
