@@ -40,7 +40,7 @@ Public Class frmCOMPANY
             End If
             If createDB = True Then
                 ' The logo is written only after the row saved. Tag holds the chosen file path and
-                ' is set only by TImage_Click; an empty Tag clears the stored image.
+                ' is set only by TImage_Click; with no picture left (Remove Image) the stored image is cleared.
                 If TImage.Tag <> "" Then
                     General_Class.WriteImage(TImage.Tag, "Image", "ID=" & IDTxt.Text, "Master_Company", False, 1048576)
                 ElseIf TImage.Image Is Nothing Then
