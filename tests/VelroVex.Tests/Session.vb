@@ -1,5 +1,7 @@
 ''' <summary>Test helper: a school database restored from agsdefaultbunk and the seeded ADMIN logged in on it, as the
-''' program does: its window shown (MAINFORM_LOAD), then the user checked by its Logon dialog (connection set, the checked user handed to LOGINDETAILS).</summary>
+''' program does: its window shown (MAINFORM_LOAD), the user checked by its Logon dialog, the licence check of
+''' LOGIN_MENU_CLICK (no licence, so only while the trial is running), then LOGINDETAILS. SessionTests drives the Logon
+''' dialog and the trial question themselves.</summary>
 Public Module Session
     Public Function LogIn(dbName As String) As String
         Dim con = Db.Restore(dbName)
@@ -7,6 +9,8 @@ Public Module Session
         VelroVex.General_Class.ConClosed()
         Dim main = VelroVex.My.MyProject.Forms.MAINFORM
         If Not main.Visible Then main.Show()
+        Xunit.Assert.False(VelroVex.General_Class.CheckSecurity())
+        Xunit.Assert.True(VelroVex.General_Class.Find_TrialExpired(), "the trial is over")
         main.Login_UserID = 1 : main.Login_UserName = "ADMIN" : main.Login_UserType = "ADMIN"
         main.LOGINDETAILS()
         Ui.Reset()
