@@ -8,18 +8,11 @@ Public Class frmSTUDENT_BUS_ADMISSION
 
     Friend WithEvents BTNNew As New Button With {.Text = "New", .Dock = DockStyle.Left}
     Friend WithEvents BTNEdit As New Button With {.Text = "Open", .Dock = DockStyle.Left}
-    Friend WithEvents DGV As New DataGridView
+    Friend WithEvents DGV As DataGridView = NewListGrid()
 
     Public Sub New()
         Dim top As New Panel With {.Dock = DockStyle.Top, .Height = 30}
         top.Controls.AddRange({BTNEdit, BTNNew})
-        DGV.Dock = DockStyle.Fill
-        DGV.ReadOnly = True
-        DGV.AllowUserToAddRows = False
-        DGV.RowHeadersVisible = False
-        DGV.MultiSelect = False
-        DGV.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         DGV.BackgroundColor = Color.Cornsilk
         Controls.Add(DGV)
         Controls.Add(top)

@@ -8,18 +8,11 @@ Public Class frmSTUDENT_HOSTEL_ADMISSION
 
     Friend WithEvents BTNNew As New Button With {.Text = "Admit", .Dock = DockStyle.Left}
     Friend WithEvents BTNRelieve As New Button With {.Text = "Relieve", .Dock = DockStyle.Left}
-    Friend WithEvents DGV As New DataGridView
+    Friend WithEvents DGV As DataGridView = NewListGrid()
 
     Public Sub New()
         Dim top As New Panel With {.Dock = DockStyle.Top, .Height = 30}
         top.Controls.AddRange({BTNRelieve, BTNNew})
-        DGV.Dock = DockStyle.Fill
-        DGV.ReadOnly = True
-        DGV.AllowUserToAddRows = False
-        DGV.RowHeadersVisible = False
-        DGV.MultiSelect = False
-        DGV.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         DGV.BackgroundColor = Color.Cornsilk
         Controls.Add(DGV)
         Controls.Add(top)

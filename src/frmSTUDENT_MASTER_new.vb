@@ -11,7 +11,7 @@ Public Class frmSTUDENT_MASTER_new
     Friend WithEvents CmbSection As New ComboBox
     Friend WithEvents BTNNew As New Button
     Friend WithEvents BTNEdit As New Button
-    Friend WithEvents DGV As New DataGridView
+    Friend WithEvents DGV As DataGridView = NewListGrid()
     ''' <summary>Newest admissions first (the New Admission list) instead of by class and name.</summary>
     Protected NewestFirst As Boolean = False
 
@@ -24,14 +24,6 @@ Public Class frmSTUDENT_MASTER_new
         BTNNew.Text = "New Admission"
         BTNNew.AutoSize = True
         top.Controls.AddRange({New Label With {.Text = "Find", .AutoSize = True, .Margin = New Padding(3, 8, 3, 0)}, SEARCHTXT, CmbSection, BTNEdit, BTNNew})
-        DGV.Dock = DockStyle.Fill
-        DGV.ReadOnly = True
-        DGV.AllowUserToAddRows = False
-        DGV.AllowUserToDeleteRows = False
-        DGV.RowHeadersVisible = False
-        DGV.MultiSelect = False
-        DGV.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         DGV.BackgroundColor = Color.Cornsilk
         Controls.Add(DGV)
         Controls.Add(top)
