@@ -21,14 +21,4 @@ Partial Class frmclass
         If DGV.CurrentRow.Cells(GEdit.Name).Value = "Edit Section" Then EditSection(Val(DGV.CurrentRow.Tag))
     End Sub
 
-    ''' <summary>
-    ''' Mono's new rows share the row template's style object (the designer sets its font), so the
-    ''' green of a class row would colour every row; each new row gets its own copy.
-    ''' </summary>
-    Private Sub DGV_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles DGV.RowsAdded
-        For i As Integer = e.RowIndex To e.RowIndex + e.RowCount - 1
-            If DGV.Rows(i).DefaultCellStyle Is DGV.RowTemplate.DefaultCellStyle Then DGV.Rows(i).DefaultCellStyle = New DataGridViewCellStyle(DGV.RowTemplate.DefaultCellStyle)
-        Next
-    End Sub
-
 End Class
