@@ -4,10 +4,13 @@
 ''' dialog and the trial question themselves.</summary>
 Public Module Session
     Public Function LogIn(dbName As String) As String
+        Dim main = VelroVex.My.MyProject.Forms.MAINFORM
+        For Each child In main.MdiChildren ' pages an earlier test left open, closed on their own database; log-out refuses while any is open
+            child.Close()
+        Next
         Dim con = Db.Restore(dbName)
         VelroVex.My.MySettings.Default.ConnectionString = con
         VelroVex.General_Class.ConClosed()
-        Dim main = VelroVex.My.MyProject.Forms.MAINFORM
         If Not main.Visible Then main.Show()
         Xunit.Assert.False(VelroVex.General_Class.CheckSecurity())
         Xunit.Assert.True(VelroVex.General_Class.Find_TrialExpired(), "the trial is over")
