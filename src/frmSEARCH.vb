@@ -14,7 +14,7 @@ Public Class frmSEARCH
     Public QuotaID As String = ""
 
     Friend WithEvents SEARCHTXT As New TextBox
-    Friend WithEvents DGV As New DataGridView
+    Friend WithEvents DGV As DataGridView = NewListGrid()
     Friend LName As New Label
     Friend WithEvents BTNOk As New Button
     Friend WithEvents BTNCancel As New Button
@@ -29,14 +29,6 @@ Public Class frmSEARCH
         Dim bottom As New Panel With {.Dock = DockStyle.Bottom, .Height = 34}
         SEARCHTXT.Dock = DockStyle.Top
         SEARCHTXT.Font = New Font("Tahoma", 11.25!)
-        DGV.Dock = DockStyle.Fill
-        DGV.ReadOnly = True
-        DGV.AllowUserToAddRows = False
-        DGV.AllowUserToDeleteRows = False
-        DGV.RowHeadersVisible = False
-        DGV.MultiSelect = False
-        DGV.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-        DGV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
         DGV.BackgroundColor = Color.White
         LName.Dock = DockStyle.Fill
         LName.TextAlign = ContentAlignment.MiddleLeft
