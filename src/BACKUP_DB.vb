@@ -41,17 +41,8 @@ Public Class BACKUP_DB
         BTNBackup.SetBounds(220, y + 6, 75, 26)
         BTNCancel.Text = "Cancel"
         BTNCancel.SetBounds(301, y + 6, 75, 26)
-        BTNCancel.DialogResult = DialogResult.Cancel
         Controls.AddRange({BTNFolder, BTNBackup, BTNCancel})
-        AcceptButton = BTNBackup
-        CancelButton = BTNCancel
-        Text = "BACKUP"
-        ClientSize = New Size(388, y + 42)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "BACKUP", New Size(388, y + 42), BTNBackup, BTNCancel)
     End Sub
 
     Private Sub BACKUP_DB_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -44,17 +44,8 @@ Public Class Connection
         BTNOk.SetBounds(184, y + 6, 75, 26)
         BTNCancel.Text = "Cancel"
         BTNCancel.SetBounds(265, y + 6, 75, 26)
-        BTNCancel.DialogResult = DialogResult.Cancel
         Controls.AddRange({BTNTest, BTNOk, BTNCancel})
-        AcceptButton = BTNOk
-        CancelButton = BTNCancel
-        Text = "Connection"
-        ClientSize = New Size(352, y + 42)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "Connection", New Size(352, y + 42), BTNOk, BTNCancel)
     End Sub
 
     Private Sub Connection_Load(sender As Object, e As EventArgs) Handles MyBase.Load

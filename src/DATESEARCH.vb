@@ -44,19 +44,10 @@ Public Class DATESEARCH
         BTNOk.SetBounds(86, 42, 75, 26)
         BTNCancel.Text = "Cancel"
         BTNCancel.SetBounds(167, 42, 75, 26)
-        BTNCancel.DialogResult = DialogResult.Cancel
         Controls.Add(MCalender)
         Controls.Add(BTNOk)
         Controls.Add(BTNCancel)
-        AcceptButton = BTNOk
-        CancelButton = BTNCancel
-        Text = "Date"
-        ClientSize = New Size(250, 76)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "Date", New Size(250, 76), BTNOk, BTNCancel)
     End Sub
 
     Private Sub BTNOk_Click(sender As Object, e As EventArgs) Handles BTNOk.Click

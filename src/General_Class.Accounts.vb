@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Helpers of the account and store forms (frmMasteraccount, Account_OpeningBalance, Master_Generalaccounts,
-''' Daily_Generate, frmTaxReport, Master_StoreBill). Accounts entries and opening balances are rows of
-''' Accounts_Entry; the ledger the reports read is the view S_B_AccountLedger over them and the fees receipts.
+''' Daily_Generate, frmTaxReport, Master_StoreBill), with the grid and dialog layouts other forms share too.
+''' Accounts entries and opening balances are rows of Accounts_Entry; the ledger the reports read is the view
+''' S_B_AccountLedger over them and the fees receipts.
 ''' </summary>
 Partial Module General_Class
 
@@ -33,6 +34,21 @@ Partial Module General_Class
             .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False, .RowHeadersVisible = False,
             .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill}
     End Function
+
+    ''' <summary>Makes f a fixed dialog of the given client size, centred on its owner, out of the taskbar, with accept
+    ''' (or Nothing) as its Enter button and cancel as its Esc button, which closes it with Cancel.</summary>
+    Friend Sub SetDialogStyle(f As Form, title As String, size As Size, accept As Button, cancel As Button)
+        cancel.DialogResult = DialogResult.Cancel
+        f.AcceptButton = accept
+        f.CancelButton = cancel
+        f.Text = title
+        f.ClientSize = size
+        f.FormBorderStyle = FormBorderStyle.FixedDialog
+        f.StartPosition = FormStartPosition.CenterParent
+        f.MinimizeBox = False
+        f.MaximizeBox = False
+        f.ShowInTaskbar = False
+    End Sub
 
     ''' <summary>Fills a ComboBox with the ID/Name rows of sql (values as @p0, @p1, ...); nothing picked.</summary>
     Friend Sub FillAccountCombo(box As ComboBox, sql As String, ParamArray values() As Object)

@@ -36,17 +36,8 @@ Public Class Logon
         BTNOk.SetBounds(144, y + 6, 75, 26)
         BTNCancel.Text = "Cancel"
         BTNCancel.SetBounds(225, y + 6, 75, 26)
-        BTNCancel.DialogResult = DialogResult.Cancel
         Controls.AddRange({LServer, BTNOk, BTNCancel})
-        AcceptButton = BTNOk
-        CancelButton = BTNCancel
-        Text = "Login"
-        ClientSize = New Size(312, y + 42)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "Login", New Size(312, y + 42), BTNOk, BTNCancel)
     End Sub
 
     ''' <summary>Lists the databases of the connection's server (system databases left out), the current one chosen.</summary>

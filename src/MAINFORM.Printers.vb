@@ -40,17 +40,8 @@ Partial Public Class MAINFORM
             BTNOk.DialogResult = DialogResult.OK
             BTNCancel.Text = "Cancel"
             BTNCancel.SetBounds(285, 160, 75, 26)
-            BTNCancel.DialogResult = DialogResult.Cancel
             Controls.AddRange(New Control() {BTNOk, BTNCancel})
-            AcceptButton = BTNOk
-            CancelButton = BTNCancel
-            Text = "Printers"
-            ClientSize = New Size(368, 194)
-            FormBorderStyle = FormBorderStyle.FixedDialog
-            StartPosition = FormStartPosition.CenterParent
-            MaximizeBox = False
-            MinimizeBox = False
-            ShowInTaskbar = False
+            SetDialogStyle(Me, "Printers", New Size(368, 194), BTNOk, BTNCancel)
         End Sub
     End Class
 End Class

@@ -19,20 +19,11 @@ Public Class PASSWORDFORM
         BTNCancel.Text = "Cancel"
         BTNCancel.SetBounds(175, 40, 75, 26)
         BTNOk.DialogResult = DialogResult.OK
-        BTNCancel.DialogResult = DialogResult.Cancel
         Controls.Add(caption)
         Controls.Add(TextBox1)
         Controls.Add(BTNOk)
         Controls.Add(BTNCancel)
-        AcceptButton = BTNOk
-        CancelButton = BTNCancel
-        Text = "Password"
-        ClientSize = New Size(260, 74)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "Password", New Size(260, 74), BTNOk, BTNCancel)
     End Sub
 
     Private Sub PASSWORDFORM_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged

@@ -16,17 +16,8 @@ Public Class PRODUCTGROUP
         BTNOk.SetBounds(112, 42, 75, 26)
         BTNCancel.Text = "Cancel"
         BTNCancel.SetBounds(193, 42, 75, 26)
-        BTNCancel.DialogResult = DialogResult.Cancel
         Controls.AddRange(New Control() {GroupCombo, BTNOk, BTNCancel})
-        AcceptButton = BTNOk
-        CancelButton = BTNCancel
-        Text = "Group"
-        ClientSize = New Size(276, 76)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "Group", New Size(276, 76), BTNOk, BTNCancel)
     End Sub
 
     Private Sub PRODUCTGROUP_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -45,19 +45,10 @@ Public Class frmADDSECTION
         BTNOk.SetBounds(178, y + 4, 75, 26)
         BTNCancel.Text = "Cancel"
         BTNCancel.SetBounds(259, y + 4, 75, 26)
-        BTNCancel.DialogResult = DialogResult.Cancel
         Controls.Add(BTNDelete)
         Controls.Add(BTNOk)
         Controls.Add(BTNCancel)
-        AcceptButton = BTNOk
-        CancelButton = BTNCancel
-        Text = "Section"
-        ClientSize = New Size(344, y + 40)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "Section", New Size(344, y + 40), BTNOk, BTNCancel)
     End Sub
 
     Private Sub BTNOk_Click(sender As Object, e As EventArgs) Handles BTNOk.Click

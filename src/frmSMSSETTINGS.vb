@@ -34,16 +34,8 @@ Public Class frmSMSSETTINGS
         BTNSave.SetBounds(424, y, 75, 26)
         BTNClose.Text = "Close"
         BTNClose.SetBounds(505, y, 75, 26)
-        BTNClose.DialogResult = DialogResult.Cancel
         Controls.AddRange({BTNSave, BTNClose})
-        CancelButton = BTNClose
-        Text = "SMS Settings"
-        ClientSize = New Size(588, y + 34)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "SMS Settings", New Size(588, y + 34), Nothing, BTNClose)
     End Sub
 
     ''' <summary>Shows the saved settings; before the first save, the stand-in gateway on this machine and sample texts.</summary>

@@ -59,18 +59,9 @@ Public Class frmTENDER
         AddRow(grid, "Mode", TMode, Nothing)
         BTNOk.Text = "OK"
         BTNCancel.Text = "Cancel"
-        BTNCancel.DialogResult = DialogResult.Cancel
         AddRow(grid, "", BTNOk, BTNCancel)
         Controls.Add(grid)
-        AcceptButton = BTNOk
-        CancelButton = BTNCancel
-        Text = "Tender"
-        ClientSize = New Size(460, 330)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "Tender", New Size(460, 330), BTNOk, BTNCancel)
     End Sub
 
     Private Shared Sub AddRow(grid As TableLayoutPanel, caption As String, first As Control, second As Control)

@@ -49,16 +49,8 @@ Public Class frmUsers
             Controls.Add(pair.Item1)
             y += 32
         Next
-        BTNClose.DialogResult = DialogResult.Cancel
         Controls.Add(UsersGrid)
-        CancelButton = BTNClose
-        Text = "Users"
-        ClientSize = New Size(520, 266)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterParent
-        MinimizeBox = False
-        MaximizeBox = False
-        ShowInTaskbar = False
+        SetDialogStyle(Me, "Users", New Size(520, 266), Nothing, BTNClose)
     End Sub
 
     Private Sub frmUsers_Load(sender As Object, e As EventArgs) Handles MyBase.Load
