@@ -4,24 +4,8 @@ Imports VelroVex
 ''' <summary>The Account and Store pages (issue 13), through the forms MAINFORM's ribbon items open.
 ''' All tests share one database, so each makes its own accounts and books.</summary>
 Public Class AccountsTests
-    Implements IDisposable
     Private Shared ReadOnly Day As New Date(2026, 6, 15)
-    Private ReadOnly Con As String
-
-    Public Sub New()
-        Con = Session.LogIn("ACC2627")
-        Main().Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Main().MdiChildren : f.Close() : Next
-    End Sub
-
-    ''' <summary>Raises a control's protected On... event method, as the user's click or key does.</summary>
-    Private Shared Sub Raise(target As Control, name As String, args As EventArgs)
-        Dim m = target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing)
-        m.Invoke(target, {args})
-    End Sub
+    Private ReadOnly Con As String = Session.LogIn("ACC2627")
 
     Private Function Id(table As String, name As String) As Integer
         Return CInt(Db.Table(Con, "Select ID From " & table & " Where Name=@n", "@n", name).Rows(0)(0))

@@ -6,15 +6,8 @@ Imports VelroVex
 ''' forms as the ribbon opens them, read back from the database and from the report the viewer shows.</summary>
 Public Class CertificatesTests
     Private Const DbName As String = "CRT2627"
-    Private Shared ReadOnly Main As MAINFORM = VelroVex.My.MyProject.Forms.MAINFORM
-    Private Shared ReadOnly Con As String = Start()
+    Private Shared ReadOnly Con As String = Session.LogIn(DbName)
     Private Shared Seeded As Boolean
-
-    ''' <summary>The main window shown (its Load ends any session), then ADMIN logged in on this class's database.</summary>
-    Private Shared Function Start() As String
-        If Not Main.Visible Then Main.Show()
-        Return Session.LogIn(DbName)
-    End Function
 
     ''' <summary>The window a ribbon item opens, made as MAINFORM.Application_Click makes it.</summary>
     Private Shared Function Open(Of T As {Form, New})(item As String) As T
@@ -34,11 +27,6 @@ Public Class CertificatesTests
         Dim p = owner.GetType().GetProperty(name, all)
         Return If(p IsNot Nothing, p.GetValue(owner), owner.GetType().GetField(name, all).GetValue(owner))
     End Function
-
-    ''' <summary>Raises a control's event as a user's action does (labels and grids have no PerformClick).</summary>
-    Private Shared Sub Raise(target As Object, method As String, args As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
-    End Sub
 
     ''' <summary>The rows of the report the viewer shows (the stand-in keeps the data given to SetDataSource).</summary>
     Private Shared Function Rows(viewer As CrystalDecisions.Windows.Forms.CrystalReportViewer) As List(Of DataRow)
@@ -110,7 +98,7 @@ Public Class CertificatesTests
 
     <Fact>
     Public Sub AttendanceIsSavedForTwoStudentsAndTheAbsenteeCounted()
-        Start()
+        Session.LogIn(DbName)
         Dim sec = Section("3A", "3")
         Student("AT1", "Arul", sec)
         Student("AT2", "Bala", sec)
@@ -143,7 +131,7 @@ Public Class CertificatesTests
     <InlineData("ST_ADMISSION_LEDGER", "", "Admissionregistery")>
     <InlineData("ST_STUDENT_LEDGER", "n|s:CE1", "CRTStudentledger")>
     Public Sub EachCertificateItemShowsTheStudentsData(item As String, answers As String, report As String)
-        Start()
+        Session.LogIn(DbName)
         If Db.Table(Con, "Select ID From Master_Student Where AdmissionNo='CE1'").Rows.Count = 0 Then
             Student("CE1", "Selvi", Section("5B", "5"), "Gender='Female', Workday=200, Presentday=180, Attendance=90")
             Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Description, Startdate, Amount, Balance) Values ((Select ID From Master_Student Where AdmissionNo='CE1'), 'TUITION', '2026-06-01', 1500, 1500)")
@@ -162,7 +150,7 @@ Public Class CertificatesTests
 
     <Fact>
     Public Sub TcRegisterGivesTheNextSerialAndRemovesIt()
-        Start()
+        Session.LogIn(DbName)
         Dim sec = Section("9C", "9")
         Student("TC1", "Ilango", sec)
         Student("TC2", "Jaya", sec)
@@ -188,7 +176,7 @@ Public Class CertificatesTests
     Public Sub TcSerialsRunPerPrefixWhenThePrefixOptionIsOn()
         Db.Exec(Con, "Update General_Settings Set Value1='1' Where Description='TC_SERIAL_USE_PREFIX'")
         Try
-            Start()
+            Session.LogIn(DbName)
             Student("TP1", "Kani", Section("7D", "7"))
             Student("TP2", "Lata", Section("12TC", "TC"))
             Dim f = Open(Of frmTC)("SC_TRANSFER_CERTIFICATE")
@@ -201,13 +189,13 @@ Public Class CertificatesTests
             f.Close()
         Finally
             Db.Exec(Con, "Update General_Settings Set Value1='0' Where Description='TC_SERIAL_USE_PREFIX'")
-            Start()
+            Session.LogIn(DbName)
         End Try
     End Sub
 
     <Fact>
     Public Sub TcDetailsAreSavedAndPrintedOnTheCertificate()
-        Start()
+        Session.LogIn(DbName)
         Student("TD1", "Kumar", Section("10E", "10"))
         Using d As New frmAdd_Transfer_Certificate
             d.Show()
@@ -275,7 +263,7 @@ Public Class CertificatesTests
     <InlineData("ClassMarkListToolStripMenuItem", "c:TERM1|c:8B", "StudentClassMark", "88")>
     <InlineData("StudentMarkListToolStripMenuItem", "s:AN1", "CRTStudentmarklist", "MATHS")>
     Public Sub EachGroupOfTheAnalysisMenuShowsItsReport(item As String, answers As String, report As String, text As String)
-        Start()
+        Session.LogIn(DbName)
         SeedAnalysis()
         Dim f = Open(Of frmStudentform)("ST_STUDENT_ANALYSIS")
         Answer(answers)
@@ -287,7 +275,7 @@ Public Class CertificatesTests
 
     <Fact>
     Public Sub CustomSchoolSettingIsPrintedOnTheCustomTc()
-        Start()
+        Session.LogIn(DbName)
         SeedAnalysis()
         Dim f = Open(Of frmStudentform)("ST_STUDENT_ANALYSIS")
         Answer("i:VIDYA SCHOOL|i:2 Lake Road|i:MADURAI")
@@ -302,7 +290,7 @@ Public Class CertificatesTests
 
     <Fact>
     Public Sub CancelledSearchesEndQuietly()
-        Start()
+        Session.LogIn(DbName)
         Dim cancel As Action(Of Form) = Sub(d) d.DialogResult = DialogResult.Cancel
         Dim data = Open(Of CrystalReport)("ST_STUDENT_DATA")
         Ui.OnDialog("FRMSEARCHDIALOG", cancel)

@@ -4,28 +4,7 @@ Imports VelroVex
 ''' <summary>Classes, sections and the timetable (J17-J20), each through the form its School-page ribbon item opens.
 ''' All tests share one database, so each makes its own classes, sections and teachers.</summary>
 Public Class ClassesTests
-    Implements IDisposable
-    Private ReadOnly Con As String
-    Private ReadOnly Main As MAINFORM
-
-    Public Sub New()
-        Con = Session.LogIn("CLS0008")
-        Main = VelroVex.My.MyProject.Forms.MAINFORM
-        Main.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Main.MdiChildren : f.Close() : Next
-    End Sub
-
-    ''' <summary>Clicks the ribbon item and returns the window Application_Click opened for it.</summary>
-    ''' <summary>Answers the next frmSEARCH (or FRMSEARCHDIALOG) by typing text and pressing OK.</summary>
-    Private Sub Pick(typeName As String, text As String)
-        Ui.OnDialog(typeName, Sub(f)
-                                  CType(f, frmSEARCH).SEARCHTXT.Text = text
-                                  CType(f, frmSEARCH).BTNOk.PerformClick()
-                              End Sub)
-    End Sub
+    Private ReadOnly Con As String = Session.LogIn("CLS0008")
 
     ''' <summary>Raises the grid's CellClick and CellMouseClick for the cell, as a mouse click on it does.</summary>
     Private Sub CellClick(grid As DataGridView, column As String, row As Integer)

@@ -4,7 +4,8 @@ Imports System.IO
 ''' <summary>Test helper: a fresh school database restored from agsdefaultbunk through the SQL Server stand-in,
 ''' the way frmCOMPANY.NEWCOMPANY restores it.</summary>
 Public Module Db
-    Public ReadOnly Server As String = "127.0.0.1" & If(Environment.GetEnvironmentVariable("SQLSTANDIN_PORT"), "").Insert(0, If(Environment.GetEnvironmentVariable("SQLSTANDIN_PORT") Is Nothing, "", ","))
+    Private ReadOnly Port As String = Environment.GetEnvironmentVariable("SQLSTANDIN_PORT")
+    Public ReadOnly Server As String = "127.0.0.1" & If(Port Is Nothing, "", "," & Port)
     Private ReadOnly Made As New Dictionary(Of String, String)
 
     Public Function Master() As String

@@ -5,30 +5,6 @@ Imports VelroVex
 ''' collection reports), each from the ribbon item that opens it, on one logged-in school database.</summary>
 Public Class FeesTests
     Private Shared ReadOnly Con As String = Session.LogIn("FEE2627")
-    Private Shared ReadOnly Main As MAINFORM = VelroVex.My.MyProject.Forms.MAINFORM
-
-    ''' <summary>Clicks a ribbon item as a user does and returns the window it opened.</summary>
-    Private Shared Function Open(Of T As Form)(item As DevExpress.XtraBars.BarItem) As T
-        Main.Show()
-        item.PerformClick()
-        Ui.Pump(50)
-        Return Main.MdiChildren.OfType(Of T)().Last()
-    End Function
-
-    ''' <summary>Raises a control's protected event method (a click on a label, a grid cell click or end of an edit).</summary>
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        Dim m = c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing)
-        m.Invoke(c, {e})
-    End Sub
-
-    ''' <summary>Handles the next modal form of that type from its own message loop, so that the dialogs it opens are answered too.</summary>
-    Private Shared Sub OnDialog(typeName As String, act As Action(Of Form))
-        Ui.OnDialog(typeName, Sub(f) f.BeginInvoke(New MethodInvoker(Sub() act(f))))
-    End Sub
-
-    Private Shared Sub Click(c As Control)
-        Raise(c, "OnClick", EventArgs.Empty)
-    End Sub
 
     ''' <summary>A control the form keeps private (its WithEvents field).</summary>
     Private Shared Function Ctl(f As Form, name As String) As Control

@@ -4,26 +4,8 @@ Imports VelroVex
 ''' <summary>The Library page (issue 12): book catalogue, issue slips and returns, through the forms its ribbon items open.
 ''' All tests share one database, so each makes its own students and books.</summary>
 Public Class LibraryTests
-    Implements IDisposable
-    Private ReadOnly Con As String
+    Private ReadOnly Con As String = Session.LogIn("LIB2627")
 
-    Public Sub New()
-        Con = Session.LogIn("LIB2627")
-        Main().Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Main().MdiChildren : f.Close() : Next
-    End Sub
-
-    ''' <summary>Clicks a label as the user does (labels have no PerformClick).</summary>
-    Private Shared Sub Click(target As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub Click(owner As Form, name As String)
-        Click(owner.Controls.Find(name, True).Single())
-    End Sub
 
     Private Function Student(admNo As String, name As String) As Integer
         Db.Exec(Con, "Insert Into Master_Student (AdmissionNo, Name, Phone) Values (@a, @n, '9000000009')", "@a", admNo, "@n", name)
@@ -54,7 +36,7 @@ Public Class LibraryTests
 
     ''' <summary>Works the issue slip when it opens, from its message loop so that the dialogs it opens are answered too.</summary>
     Private Shared Sub OnSlip(work As Action(Of frmBookIssue))
-        Ui.OnDialog("frmBookIssue", Sub(f) f.BeginInvoke(Sub() work(CType(f, frmBookIssue))))
+        Ui.OnDialog("frmBookIssue", Sub(f) work(CType(f, frmBookIssue)))
     End Sub
 
     Private Sub Issue(vno As String, studentId As Integer, bookId As Integer, day As Date)

@@ -4,17 +4,7 @@ Imports VelroVex
 ''' <summary>Voucher printing (issues 10 and 14): the layouts set in "Graphics_Print", "Text_Print" and "Voucher Settings",
 ''' Set_PrintInfo laying out a saved receipt or issue slip in MAINFORM's print preview, and the status bar's printers.</summary>
 Public Class PrintTests
-    Implements IDisposable
-    Private ReadOnly Con As String
-
-    Public Sub New()
-        Con = Session.LogIn("PRN2627")
-        Main().Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Main().MdiChildren : f.Close() : Next
-    End Sub
+    Private ReadOnly Con As String = Session.LogIn("PRN2627")
 
     ''' <summary>A receipt of two fee lines as frm_receipt saves it; returns the header's ID.</summary>
     Private Function Receipt(vno As String) As Integer
@@ -120,7 +110,7 @@ Public Class PrintTests
                                                                  s.AddBooks(CInt(b(0)))
                                                              Next
                                                              Dim print = s.Controls.Find("BTNPrint", True).Single()
-                                                             GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(print, {EventArgs.Empty})
+                                                             Click(print)
                                                          End Sub))
         Main().LI_BOOKISSUE.PerformClick()
         Ui.Pump(50)

@@ -4,7 +4,7 @@
 ''' dialog and the trial question themselves.</summary>
 Public Module Session
     Public Function LogIn(dbName As String) As String
-        Dim main = VelroVex.My.MyProject.Forms.MAINFORM
+        Dim main = Ui.Main()
         For Each child In main.MdiChildren ' pages an earlier test left open, closed on their own database; log-out refuses while any is open
             child.Close()
         Next

@@ -103,7 +103,7 @@ Public Class SessionTests
                                  End Sub)
             Ui.OnDialog("LICENSE", Sub(f)
                                        Dim lic = CType(f, LICENSE)
-                                       GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lic.BTN_send_license_via_internet, {EventArgs.Empty})
+                                       Click(lic.BTN_send_license_via_internet)
                                        Dim stopAt = Date.Now.AddSeconds(30)
                                        Do While lic.BW1.IsBusy AndAlso Date.Now < stopAt
                                            Ui.Pump(50)

@@ -5,7 +5,6 @@ Imports VelroVex
 Public Class StudentsTests
     Private Shared Con As String
     Private Shared VI, VII, SecVI, SecVII, FeeVII, Route, Room As Integer
-    Private ReadOnly Main As MAINFORM = VelroVex.My.MyProject.Forms.MAINFORM
 
     Public Sub New()
         If Con Is Nothing Then
@@ -21,7 +20,6 @@ Public Class StudentsTests
             Db.Exec(Con, "Insert Into Master_Hostelroom(Name,MaxPersons) Values ('R1',1)") : Room = Id("Select ID From Master_Hostelroom")
         End If
         Ui.Reset()
-        Main.Show()
     End Sub
 
     Private Function Id(sql As String) As Integer
@@ -35,22 +33,8 @@ Public Class StudentsTests
         Return Main.MdiChildren.OfType(Of T)().Last(Function(f) f.GetType() Is GetType(T))
     End Function
 
-    ''' <summary>Clicks a label or link (the dialogs' Save and pickers are labels).</summary>
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub CellClick(grid As DataGridView, column As String, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
-    End Sub
-
-    ''' <summary>Answers the next search dialog of that type by typing the text and pressing OK.</summary>
-    Private Shared Sub Pick(typeName As String, typed As String)
-        Ui.OnDialog(typeName, Sub(f)
-                                  Dim s = CType(f, frmSEARCH)
-                                  s.SEARCHTXT.Text = typed
-                                  s.BTNOk.PerformClick()
-                              End Sub)
+        Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(grid.Columns(column).Index, row))
     End Sub
 
     ''' <summary>Set when the last admission dialog refused Save (it stayed open and was then cancelled).</summary>
@@ -142,7 +126,7 @@ Public Class StudentsTests
                                                Dim d = CType(f, frmSTUDENT_DATA_NEW)
                                                d.DGV.CurrentCell = d.DGV.Rows(0).Cells("Discount")
                                                d.DGV.CurrentCell.Value = "250"
-                                               GetType(DataGridView).GetMethod("OnCellEndEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d.DGV, {New DataGridViewCellEventArgs(d.DGV.Columns("Discount").Index, 0)})
+                                               Raise(d.DGV, "OnCellEndEdit", New DataGridViewCellEventArgs(d.DGV.Columns("Discount").Index, 0))
                                                Assert.Equal(750.0, Val(d.DGV.Rows(0).Cells("Balance").Value))
                                                d.DialogResult = DialogResult.Cancel
                                            End Sub)

@@ -72,6 +72,29 @@ Public Module Ui
         Return Main().MdiChildren.OfType(Of T)().Last()
     End Function
 
+    ''' <summary>Raises a control's protected event method (OnClick, OnCellClick, ...), as the user's click or key does.</summary>
+    Public Sub Raise(target As Object, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    ''' <summary>Clicks a control as the user does (labels have no PerformClick).</summary>
+    Public Sub Click(c As Control)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Clicks the form's control of that name (one the form keeps private).</summary>
+    Public Sub Click(owner As Form, name As String)
+        Click(owner.Controls.Find(name, True).Single())
+    End Sub
+
+    ''' <summary>Answers the next search dialog of that type (frmSEARCH or one made from it) by typing text and pressing OK.</summary>
+    Public Sub Pick(typeName As String, text As String)
+        OnDialog(typeName, Sub(f)
+                               CType(f, VelroVex.frmSEARCH).SEARCHTXT.Text = text
+                               CType(f, VelroVex.frmSEARCH).BTNOk.PerformClick()
+                           End Sub)
+    End Sub
+
     ''' <summary>Lets the window and its timers run for a while.</summary>
     Public Sub Pump(Optional ms As Integer = 100)
         Dim stopAt = Date.Now.AddMilliseconds(ms)
