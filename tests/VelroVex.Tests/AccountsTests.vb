@@ -4,8 +4,8 @@ Imports VelroVex
 ''' <summary>The Account and Store pages (issue 13), through the forms MAINFORM's ribbon items open.
 ''' All tests share one database, so each makes its own accounts and books.</summary>
 Public Class AccountsTests
-    Private Shared ReadOnly Day As New Date(2026, 6, 15)
     Private ReadOnly Con As String = Session.LogIn("ACC2627")
+    Private ReadOnly Day As Date = Session.YearStart().AddMonths(2).AddDays(14)
 
     Private Function Id(table As String, name As String) As Integer
         Return CInt(Db.Table(Con, "Select ID From " & table & " Where Name=@n", "@n", name).Rows(0)(0))
@@ -16,9 +16,9 @@ Public Class AccountsTests
     End Sub
 
     ''' <summary>The fees receipt row frm_receipt's SaveHeader writes for a cash receipt.</summary>
-    Private Sub FeesReceipt(vno As String, amount As Decimal, Optional day As Date = #7/1/2026#)
+    Private Sub FeesReceipt(vno As String, amount As Decimal, Optional day As Date = Nothing)
         Db.Exec(Con, "Insert Into Feesreceipt_Header (VNo,Date,Time,Student,Amount,Username,Type,Mode,BankAccount,Cheque,UPI,Card,CashAccount,CashReceipt) Values (@v,@d,'10:00 AM',0,@a,1,'CASH','CASH',NULL,0,0,0,0,@a)",
-                "@v", vno, "@d", day, "@a", amount)
+                "@v", vno, "@d", If(day = Nothing, Session.YearStart().AddMonths(3), day), "@a", amount)
     End Sub
 
     <Fact>
@@ -98,7 +98,7 @@ Public Class AccountsTests
         Finally
             o.Close()
         End Try
-        Dim ledger = Db.Table(Con, MAINFORM.ReportDefinition("AC_ACCOUNTLEDGER")(0), "@FromDate", New Date(2026, 4, 1), "@ToDate", New Date(2027, 3, 31), "@ID", account("ID"))
+        Dim ledger = Db.Table(Con, MAINFORM.ReportDefinition("AC_ACCOUNTLEDGER")(0), "@FromDate", Session.YearStart(), "@ToDate", Session.YearStart().AddYears(1).AddDays(-1), "@ID", account("ID"))
         Assert.Equal("Opening Balance", CStr(ledger.Rows(0)("Particulars")))
         Assert.Equal(7500D, CDec(ledger.Rows(0)("Credit")))
         Assert.Equal(-7500D, CDec(ledger.Rows(0)("Balance")))
@@ -147,8 +147,8 @@ Public Class AccountsTests
             Ui.OnDialog("frmUser_incExp_dialog", Sub(d)
                                                      Dim u = CType(d, frmUser_incExp_dialog)
                                                      u.Reporttype.Text = "Income_Detail"
-                                                     u.Tfromdate.Value = New Date(2026, 4, 1)
-                                                     u.Ttodate.Value = New Date(2027, 3, 31)
+                                                     u.Tfromdate.Value = Session.YearStart()
+                                                     u.Ttodate.Value = Session.YearStart().AddYears(1).AddDays(-1)
                                                      u.DialogResult = DialogResult.OK
                                                  End Sub)
             r.TITLELabel_Click()
@@ -164,7 +164,7 @@ Public Class AccountsTests
     Public Sub EntriesOutsideTheYearAndTwoSidedOpeningBalancesAreRefused()
         Dim f = Open(Of Master_Generalaccounts)(Main().AC_ACCOUNTSENTRY)
         Try
-            f.TDate.Value = New Date(2027, 4, 2)
+            f.TDate.Value = Session.YearStart().AddYears(1).AddDays(1)
             Pick(f.TAccount, Id("Master_Account", "CASH IN HAND"))
             Pick(f.TParty, Id("Master_Account", "FEES INCOME"))
             f.TAmount.Text = "90"
@@ -183,7 +183,7 @@ Public Class AccountsTests
         Finally
             o.Close()
         End Try
-        Assert.Equal(0, Db.Table(Con, "Select * From Accounts_Entry Where Date>'2027-04-01' Or (Type='OPENING' And AccountID=@c)", "@c", Id("Master_Account", "CASH IN HAND")).Rows.Count)
+        Assert.Equal(0, Db.Table(Con, "Select * From Accounts_Entry Where Date>@e Or (Type='OPENING' And AccountID=@c)", "@e", Session.YearStart().AddYears(1), "@c", Id("Master_Account", "CASH IN HAND")).Rows.Count)
     End Sub
 
     <Fact>

@@ -86,8 +86,8 @@ Public Class CertificatesTests
 
     Private Shared Sub Student(admissionNo As String, name As String, sectionId As Integer, Optional more As String = "")
         Db.Exec(Con, "Insert Into Master_Student (AdmissionNo, Name, RollNo, Gender, Section, Class, Father, CurrentACYear, AcademicYear, DOB, AdmissionDate) " &
-                "Values (@a, @n, @a, 'Male', @s, (Select Class From Master_Section Where ID=@s), 'Father of ' + @n, @y, @y, '2014-06-15', '2026-06-01')",
-                "@a", admissionNo, "@n", name, "@s", sectionId, "@y", Main.FinancialYear)
+                "Values (@a, @n, @a, 'Male', @s, (Select Class From Master_Section Where ID=@s), 'Father of ' + @n, @y, @y, '2014-06-15', @j)",
+                "@j", Session.YearStart().AddMonths(2), "@a", admissionNo, "@n", name, "@s", sectionId, "@y", Main.FinancialYear)
         If more <> "" Then Db.Exec(Con, "Update Master_Student Set " & more & " Where AdmissionNo=@a", "@a", admissionNo)
     End Sub
 
@@ -134,7 +134,7 @@ Public Class CertificatesTests
         Session.LogIn(DbName)
         If Db.Table(Con, "Select ID From Master_Student Where AdmissionNo='CE1'").Rows.Count = 0 Then
             Student("CE1", "Selvi", Section("5B", "5"), "Gender='Female', Workday=200, Presentday=180, Attendance=90")
-            Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Description, Startdate, Amount, Balance) Values ((Select ID From Master_Student Where AdmissionNo='CE1'), 'TUITION', '2026-06-01', 1500, 1500)")
+            Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Description, Startdate, Amount, Balance) Values ((Select ID From Master_Student Where AdmissionNo='CE1'), 'TUITION', @d, 1500, 1500)", "@d", Session.YearStart().AddMonths(2))
         End If
         Dim f = Open(Of CrystalReport)(item)
         Answer(answers)
@@ -205,9 +205,9 @@ Public Class CertificatesTests
             d.TReason.Text = "Parents transferred"
             d.TSignedAuthority.SelectedItem = "Principal"
             d.TPreparedby.Text = "CLERK"
-            d.DateEdit1.EditValue = New Date(2026, 4, 1)
-            d.DateEdit2.EditValue = New Date(2026, 4, 10)
-            d.TCertificateDate.EditValue = New Date(2026, 4, 12)
+            d.DateEdit1.EditValue = Session.YearStart()
+            d.DateEdit2.EditValue = Session.YearStart().AddDays(9)
+            d.TCertificateDate.EditValue = Session.YearStart().AddDays(11)
             d.TRegisterNo.Text = "41"
             Raise(d.BTNOk, "OnClick", EventArgs.Empty)
             Assert.Equal(DialogResult.OK, d.DialogResult)
@@ -217,9 +217,9 @@ Public Class CertificatesTests
         f.ByStudentToolStripMenuItem.PerformClick()
         Assert.IsType(Of CRTTransfercerticate)(f.CrystalReportViewer1.ReportSource)
         Dim tc = Rows(f.CrystalReportViewer1).Single()
-        Assert.Equal({"Kumar", "CN-77", "TMR-5", "Parents transferred", "Principal", "CLERK", "41", "01/04/2026", "10/04/2026"},
+        Assert.Equal({"Kumar", "CN-77", "TMR-5", "Parents transferred", "Principal", "CLERK", "41", Session.YearStart().ToString("dd/MM/yyyy"), Session.YearStart().AddDays(9).ToString("dd/MM/yyyy")},
                      {"Name", "CertificateNo", "TMRCodeNo", "Reason", "SignedAuthority", "PreparedBy", "Registerno", "TCApplyDate", "TCDate"}.Select(Function(c) Convert.ToString(tc(c))))
-        Assert.Equal("12/04/2026", Convert.ToString(Db.Table(Con, "Select CertificateDate From TransferCertificate Where AdmissionNo='TD1'").Rows(0)(0)))
+        Assert.Equal(Session.YearStart().AddDays(11).ToString("dd/MM/yyyy"), Convert.ToString(Db.Table(Con, "Select CertificateDate From TransferCertificate Where AdmissionNo='TD1'").Rows(0)(0)))
         f.Close()
     End Sub
 
@@ -233,7 +233,7 @@ Public Class CertificatesTests
         Student("AN2", "Malar", sec, "Gender='Female', Caste='MBC', Hostel=1")
         Student("AN3", "Tamil", sec, "TCAdmitted=1, TCSerialNo='5', SerialNo='5', TCAdmittedYear='2020', ReleaveClass='8'")
         Db.Exec(Con, "Insert Into Master_Student_Enquiry (AdmissionNo, Name, Class) Values ('EQ1', 'Nila', (Select ID From Master_Class Where Name='8'))")
-        Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Description, Startdate, Amount, Discount, ReasonofDiscount) Values ((Select ID From Master_Student Where AdmissionNo='AN1'), 'TUITION', '2026-06-01', 1500, 100, 'SIBLING')")
+        Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Description, Startdate, Amount, Discount, ReasonofDiscount) Values ((Select ID From Master_Student Where AdmissionNo='AN1'), 'TUITION', @d, 1500, 100, 'SIBLING')", "@d", Session.YearStart().AddMonths(2))
         Db.Exec(Con, "Insert Into Feesreceipt_Header (VNo, Date, Student) Values ('R1', @d, (Select ID From Master_Student Where AdmissionNo='AN1'))", "@d", today)
         Db.Exec(Con, "Insert Into Studentattendance_Body (Student, Status, Date) Select ID, Case When AdmissionNo='AN1' Then 1 Else 0 End, @d From Master_Student Where AdmissionNo In ('AN1','AN2')", "@d", today)
         Db.Exec(Con, "Insert Into Master_Exam (Name) Values ('TERM1')")

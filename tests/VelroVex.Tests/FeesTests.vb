@@ -274,11 +274,11 @@ Public Class FeesTests
         Click(opening.BTNSave)
         Assert.Equal(" Error In DateFormat ||", row.ErrorText)
         Assert.Equal(0, Db.Table(Con, "Select ID From Openingreceipt_Body Where Student=@s", "@s", student).Rows.Count)
-        row.Cells("VDate").Value = "15/06/2026"
+        row.Cells("VDate").Value = Session.YearStart().AddMonths(2).ToString("dd/MM/yyyy")
         Click(opening.BTNSave)
         opening.Close()
         Assert.Contains("Stored Successfully", Ui.Messages)
-        Assert.Equal(New Date(2026, 6, 15), CDate(Db.Table(Con, "Select Date From Openingreceipt_Body Where Student=@s", "@s", student).Rows(0)(0)))
+        Assert.Equal(Session.YearStart().AddMonths(2), CDate(Db.Table(Con, "Select Date From Openingreceipt_Body Where Student=@s", "@s", student).Rows(0)(0)))
         Assert.Equal(700D, CDec(Fee(student)("Balance")))
     End Sub
 

@@ -12,9 +12,9 @@ Public Class PrintTests
         Dim sid = CInt(Db.Table(Con, "Select ID From Master_Student Where AdmissionNo=@a", "@a", vno).Rows(0)(0))
         Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Description, Feestype, FeesTerm, Amount) Values (@s, 'Tuition Fee', 'TUITION', 'TERM1', 1000), (@s, '', 'BUS', 'TERM1', 250)", "@s", sid)
         Dim fees = Db.Table(Con, "Select ID From Master_StudentClassfees Where Student=@s Order By ID", "@s", sid)
-        Db.Exec(Con, "Insert Into Feesreceipt_Header (VNo, Date, Student, Amount, Username, Type, Mode) Values (@v, '2026-06-15', @s, 1250, 1, 'FEES RECEIPT', 'CASH')", "@v", vno, "@s", sid)
+        Db.Exec(Con, "Insert Into Feesreceipt_Header (VNo, Date, Student, Amount, Username, Type, Mode) Values (@v, @d, @s, 1250, 1, 'FEES RECEIPT', 'CASH')", "@d", Session.YearStart(), "@v", vno, "@s", sid)
         For Each r As DataRow In fees.Rows
-            Db.Exec(Con, "Insert Into Feesreceipt_Body (VNo, Date, Studentfees, Amount, Student) Values (@v, '2026-06-15', @f, (Select Amount From Master_StudentClassfees Where ID=@f), @s)", "@v", vno, "@f", r(0), "@s", sid)
+            Db.Exec(Con, "Insert Into Feesreceipt_Body (VNo, Date, Studentfees, Amount, Student) Values (@v, @d, @f, (Select Amount From Master_StudentClassfees Where ID=@f), @s)", "@d", Session.YearStart(), "@v", vno, "@f", r(0), "@s", sid)
         Next
         Return CInt(Db.Table(Con, "Select ID From Feesreceipt_Header Where VNo=@v", "@v", vno).Rows(0)(0))
     End Function
@@ -105,7 +105,7 @@ Public Class PrintTests
         Ui.OnDialog("frmBookIssue", Sub(f) f.BeginInvoke(Sub()
                                                              Dim s = CType(f, frmBookIssue)
                                                              s.SetStudent(sid)
-                                                             s.SetDate(s.ReturnDate, New Date(2026, 6, 22))
+                                                             s.SetDate(s.ReturnDate, Session.YearStart().AddDays(7))
                                                              For Each b As DataRow In books.Rows
                                                                  s.AddBooks(CInt(b(0)))
                                                              Next
@@ -121,7 +121,7 @@ Public Class PrintTests
         Dim text = String.Join("|", doc.Text())
         Assert.Contains("Slip No: BI-1", text)
         Assert.Contains("Nila (P9)", text)
-        Assert.Contains("Return by: 22/06/2026", text)
+        Assert.Contains("Return by: " & Session.YearStart().AddDays(7).ToString("dd/MM/yyyy"), text)
         Assert.Contains("Kurunthokai / Various", text)
         Assert.Contains("Naladiyar", text)
     End Sub

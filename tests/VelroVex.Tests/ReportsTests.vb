@@ -31,7 +31,7 @@ Public Class ReportsTests
         Session.LogIn("REP2627")
         Db.Exec(Con, "Insert Into Master_Student (AdmissionNo, Name) Values ('R1', 'Ramya')")
         Dim s = Id("Select ID From Master_Student Where AdmissionNo='R1'")
-        Db.Exec(Con, "Insert Into Feesreceipt_Header (VNo, Date, Student, Amount, Mode) Values ('R-1', '2026-06-10', @s, 700, 'CASH'), ('R-2', '2026-07-01', @s, 300, 'CASH'), ('R-0', '2025-06-10', @s, 999, 'CASH')", "@s", s)
+        Db.Exec(Con, "Insert Into Feesreceipt_Header (VNo, Date, Student, Amount, Mode) Values ('R-1', @d, @s, 700, 'CASH'), ('R-2', @d, @s, 300, 'CASH'), ('R-0', @p, @s, 999, 'CASH')", "@s", s, "@d", Session.YearStart(), "@p", Session.YearStart().AddDays(-1))
         Dim rep = Open(VelroVex.My.MyProject.Forms.MAINFORM.FE_FEESRECEIPT_SUMMARY)
         Assert.Equal({"R-1", "R-2"}, rep.ReportTable.AsEnumerable().Select(Function(r) r("VNo").ToString()).ToArray())
         Assert.Equal(1000D, rep.Totals("Amount"))
@@ -44,8 +44,8 @@ Public Class ReportsTests
         Db.Exec(Con, "Insert Into Master_Book (Name) Values ('ATLAS'), ('GRAMMAR')")
         Dim s = Id("Select ID From Master_Student Where AdmissionNo='L1'")
         Db.Exec(Con, "Insert Into Lib_BookIssue (VNo, Date, Student, BookName, Qty, Returnedon) Values " &
-                "('BI-1', '2026-06-01', @s, (Select ID From Master_Book Where Name='ATLAS'), 1, Null), " &
-                "('BI-1', '2026-06-01', @s, (Select ID From Master_Book Where Name='GRAMMAR'), 1, '2026-06-05')", "@s", s)
+                "('BI-1', @d, @s, (Select ID From Master_Book Where Name='ATLAS'), 1, Null), " &
+                "('BI-1', @d, @s, (Select ID From Master_Book Where Name='GRAMMAR'), 1, @d)", "@s", s, "@d", Session.YearStart())
         Dim rep = Open(VelroVex.My.MyProject.Forms.MAINFORM.LI_NOT_RETURN_BOOKS)
         Assert.Equal({"ATLAS"}, rep.ReportTable.AsEnumerable().Select(Function(r) r("Book").ToString()).ToArray())
     End Sub
@@ -56,7 +56,7 @@ Public Class ReportsTests
         Dim cash = Id("Select ID From Master_Account Where Name='CASH IN HAND'")
         Db.Exec(Con, "Insert Into Master_Account (Name, Parent, Root, Accounttype, IsGroup) Values ('POSTAGE', 'INDIRECT EXPENSES', 'EXPENSE', 12, 0)")
         Dim postage = Id("Select ID From Master_Account Where Name='POSTAGE'")
-        Db.Exec(Con, "Insert Into Accounts_Entry (VNo, Date, AccountID, Debit, Credit, Type) Values ('AE-9', '2026-06-02', @p, 120, 0, 'PAYMENT'), ('AE-9', '2026-06-02', @c, 0, 120, 'PAYMENT')", "@p", postage, "@c", cash)
+        Db.Exec(Con, "Insert Into Accounts_Entry (VNo, Date, AccountID, Debit, Credit, Type) Values ('AE-9', @d, @p, 120, 0, 'PAYMENT'), ('AE-9', @d, @c, 0, 120, 'PAYMENT')", "@d", Session.YearStart(), "@p", postage, "@c", cash)
         Dim rep = Open(VelroVex.My.MyProject.Forms.MAINFORM.AC_TRIAL_BALANCE)
         Assert.Equal(rep.Totals("Debit"), rep.Totals("Credit"))
         Dim row = rep.ReportTable.AsEnumerable().Single(Function(r) r("Account").ToString() = "POSTAGE")
@@ -66,7 +66,7 @@ Public Class ReportsTests
     <Fact>
     Public Sub SalesBillSummaryShowsTheBillsOfThePeriod()
         Session.LogIn("REP2627")
-        Db.Exec(Con, "Insert Into Sales_Header (VNo, Date, Account, Amount) Values ('SI-1', '2026-08-01', (Select ID From Master_Account Where Name='CASH IN HAND'), 336)")
+        Db.Exec(Con, "Insert Into Sales_Header (VNo, Date, Account, Amount) Values ('SI-1', @d, (Select ID From Master_Account Where Name='CASH IN HAND'), 336)", "@d", Session.YearStart())
         Dim rep = Open(VelroVex.My.MyProject.Forms.MAINFORM.SI_SALES_BILL_SUMMARY)
         Assert.Equal(1, rep.ReportTable.Rows.Count)
         Assert.Equal(336D, rep.Totals("Amount"))

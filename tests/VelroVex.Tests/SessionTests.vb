@@ -59,8 +59,9 @@ Public Class SessionTests
         Assert.Equal("ADMIN", Main.Username.Caption)
         Assert.Equal(1, CInt(Main.Username.Tag))
         Assert.Equal("ADMIN", Main.Usertype.Caption)
-        Assert.Equal("2026-2027", Main.FinancialYear)
-        Assert.Equal("2026-2027", CStr(Main.Usertype.Tag))
+        Dim year = Session.YearStart().Year & "-" & (Session.YearStart().Year + 1)
+        Assert.Equal(year, Main.FinancialYear)
+        Assert.Equal(year, CStr(Main.Usertype.Tag))
         Assert.Equal("SAMPLE HIGHER SECONDARY SCHOOL", Main.CompanyName.Caption)
         Assert.Equal(DbName, Main.Databasename.Caption, ignoreCase:=True)
         Assert.True(Main.RBN_SCHOOL.Visible)
@@ -69,8 +70,8 @@ Public Class SessionTests
 
     <Fact>
     Public Sub WrongPasswordIsRefused()
+        Session.School(DbName)
         Ui.Reset()
-        VelroVex.My.MySettings.Default.ConnectionString = Db.Restore(DbName)
         Main.LOGOUTDETAILS()
         Ui.OnDialog("Logon", Sub(f)
                                  Dim l = CType(f, Logon)
@@ -89,12 +90,11 @@ Public Class SessionTests
     <Fact>
     Public Sub TrialOverEndsInTheLicenceServersRefusal()
         Const Old As String = "SESOLD"
-        Dim con = Db.Restore(Old)
-        Db.Exec(con, "Update Master_Company Set Startdate='2020-04-01' Where ID=1")
+        Dim con = Session.School(Old)
+        Db.Exec(con, "Update Master_Company Set Startdate=@d Where ID=1", "@d", Session.YearStart().AddYears(-6))
         Try
             Dim refusal As String = ""
             Ui.Reset()
-            VelroVex.My.MySettings.Default.ConnectionString = con
             Main.LOGOUTDETAILS()
             Ui.OnDialog("Logon", Sub(f)
                                      Dim l = CType(f, Logon)
@@ -118,7 +118,7 @@ Public Class SessionTests
             Assert.Equal("Not logged in", Main.Username.Caption)
             Assert.False(Main.RBN_SCHOOL.Visible)
         Finally
-            Db.Exec(con, "Update Master_Company Set Startdate='2026-04-01' Where ID=1")
+            Db.Exec(con, "Update Master_Company Set Startdate=@d Where ID=1", "@d", Session.YearStart())
         End Try
     End Sub
 
@@ -168,7 +168,6 @@ Public Class SessionTests
         Ui.OnDialog("frmCOMPANY", Sub(f)
                                       Dim c = CType(f, frmCOMPANY)
                                       c.NameTxt.Text = "Hill View School" : c.ShortNameTxt.Text = "HVS" : c.CityTxt.Text = "Ooty"
-                                      c.Startdate.Value = New Date(2026, 4, 1) : c.Enddate.Value = New Date(2027, 3, 31)
                                       c.BTN_COMPANY.PerformClick()
                                       c.Close()
                                   End Sub)
@@ -178,7 +177,7 @@ Public Class SessionTests
                                     End Sub)
         Ui.OnDialog("DialogForm", Sub(f) f.DialogResult = DialogResult.OK)
         Main.Menu_NewCompany.PerformClick()
-        Dim con = "Data Source=" & Db.Server & ";Initial Catalog=HVS2627;Integrated Security=True"
+        Dim con = "Data Source=" & Db.Server & ";Initial Catalog=HVS" & Session.YearStart().ToString("yy") & Session.YearStart().AddYears(1).ToString("yy") & ";Integrated Security=True"
         Assert.Equal("Hill View School", Db.Table(con, "Select Name From Master_Company Where ID=1").Rows(0)(0))
 
         Ui.OnDialog("frmCOMPANY", Sub(f)

@@ -139,9 +139,9 @@ Public Class SettingsTests
             Dim student = Db.Table(Con, "Select ID From Master_Student Where AdmissionNo='S9'").Rows(0)(0)
             Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Amount, Balance) Values (@s, 1500, 1500)", "@s", student)
             Dim fees = Db.Table(Con, "Select ID From Master_StudentClassfees Where Student=@s", "@s", student).Rows(0)(0)
-            Db.Exec(Con, "Insert Into Feesreceipt_Header (VNo, Date, Student, Amount) Values ('SMS-1', '2026-06-15', @s, 500)", "@s", student)
+            Db.Exec(Con, "Insert Into Feesreceipt_Header (VNo, Date, Student, Amount) Values ('SMS-1', @d, @s, 500)", "@s", student, "@d", Session.YearStart())
             Db.Exec(Con, "Insert Into Feesreceipt_Body (VNo, Studentfees, Amount, Student) Values ('SMS-1', @f, 500, @s)", "@f", fees, "@s", student)
-            Db.Exec(Con, "Insert Into Studentattendance_Body (Student, Status, Date) Values (@s, 0, '2026-06-16')", "@s", student)
+            Db.Exec(Con, "Insert Into Studentattendance_Body (Student, Status, Date) Values (@s, 0, @d)", "@s", student, "@d", Session.YearStart())
             Dim absence = Db.Table(Con, "Select ID From Studentattendance_Body Where Student=@s", "@s", student).Rows(0)(0)
             ' As the receipt screens (after saving a new receipt, then an edit) and the attendance screen call it.
             Assert.True(General_Class.Send_sms("Feesreceipt_1", "insert", "SMS-1"))
@@ -149,7 +149,7 @@ Public Class SettingsTests
             Assert.True(General_Class.Send_sms("ATTENDANCE", "INSERT", absence))
             Dim lines = File.ReadAllLines(log).Select(Function(l) l.Substring(l.IndexOf(vbTab) + 1)).ToArray()
             Assert.Equal({"to=9000000009" & vbTab & "from=VVSCH" & vbTab & "text=Received 500.00 for Meena (S9), receipt SMS-1, balance 1000.00",
-                          "to=9000000009" & vbTab & "from=VVSCH" & vbTab & "text=Meena is absent on 16/06/2026"}, lines)
+                          "to=9000000009" & vbTab & "from=VVSCH" & vbTab & "text=Meena is absent on " & Session.YearStart().ToString("dd/MM/yyyy")}, lines)
         End Using
     End Sub
 

@@ -40,11 +40,11 @@ Public Class StudentsTests
     ''' <summary>Set when the last admission dialog refused Save (it stayed open and was then cancelled).</summary>
     Private Refused As Boolean
 
-    ''' <summary>Fills the admission dialog (class VI, section A, admitted 1 June 2026) and saves it.</summary>
+    ''' <summary>Fills the admission dialog (class VI, section A, admitted at the year's start) and saves it.</summary>
     Private Sub Admission(adm As String, Optional fill As Action(Of frmSTUDENTDATANEW) = Nothing)
         Ui.OnDialog("frmSTUDENTDATANEW", Sub(f)
                                              Dim d = CType(f, frmSTUDENTDATANEW)
-                                             d.Admissiontxt.Text = adm : d.Rollnotxt.Text = "1" : d.ADatetxt.Tag = "2026-06-01"
+                                             d.Admissiontxt.Text = adm : d.Rollnotxt.Text = "1" : d.ADatetxt.Tag = Session.YearStart().ToString("yyyy-MM-dd")
                                              If d.Nametxt.Text = "" Then d.Nametxt.Text = "Student " & adm
                                              d.LClass.Text = "VI" : d.LClass.Tag = VI : d.LSection.Text = "A" : d.LSection.Tag = SecVI
                                              If fill IsNot Nothing Then fill(d)
@@ -72,7 +72,7 @@ Public Class StudentsTests
         For Each adm In {"A101", "A102"}
             Dim s = Student(adm)
             Assert.Equal({"STUDENT " & adm, "FATHER " & adm, VI, SecVI, 1, "NEWADMISSION"}, {s("Name"), s("Father"), s("Class"), s("Section"), s("Fees"), s("AdmissionType")})
-            Assert.Equal(#6/1/2026#, s("AdmissionDate"))
+            Assert.Equal(Session.YearStart(), s("AdmissionDate"))
         Next
         Dim listed = page.DGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("AdmissionNo").Value)).ToList()
         Assert.True(listed.IndexOf("A102") >= 0 AndAlso listed.IndexOf("A102") < listed.IndexOf("A101"))
@@ -140,7 +140,7 @@ Public Class StudentsTests
         Dim page = Open(Of frmSTUDENT_ENQUIRY_ADMISSION)(Main.ST_STUDENT_ENQUIRY)
         Ui.OnDialog("frmSTUDENT_Enquiry", Sub(f)
                                               Dim d = CType(f, frmSTUDENT_Enquiry)
-                                              d.Admissiontxt.Text = "E1" : d.Nametxt.Text = "enquiry child" : d.Fathertxt.Text = "RAMAN" : d.ADatetxt.Tag = "2026-05-10"
+                                              d.Admissiontxt.Text = "E1" : d.Nametxt.Text = "enquiry child" : d.Fathertxt.Text = "RAMAN" : d.ADatetxt.Tag = Session.YearStart().ToString("yyyy-MM-dd")
                                               Click(d.BTNOk)
                                           End Sub)
         page.BTNNewEnquiry.PerformClick()
@@ -175,12 +175,12 @@ Public Class StudentsTests
         Assert.Equal({1, Route, "MORNING", DBNull.Value}, {bus("IDNo"), bus("BusRoute"), bus("Remarks"), bus("Enddate")})
         Ui.OnDialog("frmAdd_Bus_Student", Sub(f)
                                               Dim d = CType(f, frmAdd_Bus_Student)
-                                              d.btnclose.Checked = True : d.enddate.EditValue = #3/31/2027#
+                                              d.btnclose.Checked = True : d.enddate.EditValue = Session.YearStart().AddYears(1).AddDays(-1)
                                               Click(d.BTNOk)
                                           End Sub)
         page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
         page.BTNEdit.PerformClick()
-        Assert.Equal(#3/31/2027#, Db.Table(Con, "Select Enddate From Master_BusStudent Where Student=" & boy).Rows(0)(0))
+        Assert.Equal(Session.YearStart().AddYears(1).AddDays(-1), Db.Table(Con, "Select Enddate From Master_BusStudent Where Student=" & boy).Rows(0)(0))
         page.Close()
     End Sub
 
@@ -191,14 +191,14 @@ Public Class StudentsTests
         For Each adm In {"H601", "H602"}
             Pick("FRMSEARCHDIALOG", adm) : Pick("frmSEARCH", "R1")
             Ui.OnDialog("frmDatesearch", Sub(f)
-                                             CType(f, frmDatesearch).MCalender.Value = #6/2/2026#
+                                             CType(f, frmDatesearch).MCalender.Value = Session.YearStart()
                                              CType(f, frmDatesearch).BTNOk.PerformClick()
                                          End Sub)
             page.BTNNew.PerformClick()
         Next
         Assert.Equal({"Room Full"}, Ui.Messages)
         Dim one = Student("H601")
-        Assert.Equal({1, Room, #6/2/2026#, 0}, {one("Hostel"), one("HostelRoomNo"), one("HostelJoinDate"), Student("H602")("Hostel")})
+        Assert.Equal({1, Room, Session.YearStart(), 0}, {one("Hostel"), one("HostelRoomNo"), one("HostelJoinDate"), Student("H602")("Hostel")})
         Assert.Equal(1, page.DGV.Rows.Count)
         page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
         page.BTNRelieve.PerformClick()
