@@ -129,7 +129,7 @@ Partial Module General_Class
                 For i As Integer = 0 To StudentFields.GetUpperBound(0)
                     Dim ctl As Control = FieldControl(frm, StudentFields(i, 1))
                     Dim col As String = StudentFields(i, 0)
-                    If ctl Is Nothing OrElse col = "AdmissionNo" OrElse Not Enquiry.Table.Columns.Contains(col) OrElse IsDBNull(Enquiry(col)) Then Continue For
+                    If ctl Is Nothing OrElse col = "AdmissionNo" OrElse col = "Releavedate" OrElse Not Enquiry.Table.Columns.Contains(col) OrElse IsDBNull(Enquiry(col)) Then Continue For
                     Select Case StudentFields(i, 2)
                         Case "C" : CType(ctl, CheckBox).CheckState = CType(CInt(Val(Enquiry(col))), CheckState)
                         Case "D"
@@ -140,7 +140,7 @@ Partial Module General_Class
                         Case Else : ctl.Text = Convert.ToString(Enquiry(col))
                     End Select
                 Next
-                ' The enquiry date is not the admission date: the admission is today.
+                ' The enquiry date is not the admission date: the admission is today. Its follow-up date (Releavedate) is no relieving date.
                 frm.ADatetxt.Tag = Format(Today, "yyyy-MM-dd") : frm.ADatetxt.Text = Format(Today, "dd/MM/yyyy")
                 If Not IsDBNull(Enquiry("Images")) Then frm.TImage.Image = Get_Image(Enquiry("Images"))
             End If

@@ -142,7 +142,7 @@ Public Class frmOpeningreceipt
 
         For Rowindex = 0 To PGRID.Rows.Count - 2
 
-            If (PGRID.Rows.Count - 2) <> 0 Then
+            If (PGRID.Rows.Count - 2) <> 0 AndAlso Rowindex <= PGRID.Rows.Count - 2 Then
                 If PGRID.Rows(Rowindex).Cells("Vdate").Value = "" Then PGRID.Rows.RemoveAt(Rowindex) : Rowindex = Rowindex - 1
             Else
                 Exit For

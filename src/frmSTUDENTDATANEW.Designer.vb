@@ -934,7 +934,6 @@ Partial Class frmSTUDENTDATANEW
         Me.Gendertxt.ForeColor = System.Drawing.Color.DarkGreen
         Me.Gendertxt.Location = New System.Drawing.Point(62, 20)
         Me.Gendertxt.Name = "Gendertxt"
-        Me.Gendertxt.ReadOnly = True
         Me.Gendertxt.Size = New System.Drawing.Size(250, 23)
         Me.Gendertxt.TabIndex = 0
         '

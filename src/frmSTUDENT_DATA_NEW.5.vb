@@ -52,6 +52,7 @@ Partial Public Class frmSTUDENT_DATA_NEW
             ' edit is measured against the loaded discount.
             DGV.CurrentRow.Cells("Balance").Value = Val(DGV.CurrentRow.Cells(Amount.Name).Value) + Val(DGV.CurrentRow.Cells("OpeningBalance").Value) - (Val(DGV.CurrentRow.Cells("Discount").Value) - Val(DGV.CurrentRow.Cells("Discount").Tag))
             Cmd_Execute("Update Master_StudentClassfees Set Discount='" & Val(DGV.Rows(I).Cells("Discount").Value) & "',OpeningBalance='" & Val(DGV.Rows(I).Cells("OpeningBalance").Value) & "',ReasonofDiscount='" & Replace(Convert.ToString(DGV.Rows(I).Cells("ReasonofDiscount").Value), "'", "''") & "' Where ID='" & Val(DGV.Rows(I).Tag) & "'")
+            CMD_UPDATE(" and Student=" & Val(LID.Text))
         End If
     End Sub
 
@@ -72,7 +73,7 @@ Partial Public Class frmSTUDENT_DATA_NEW
             ' Offers only the listed fee types, and only those for the student's own class.
             FRM.Query = "Select ID,Name from Master_Classfees  where Feestype in ('Extracurricular Fees','Individual Feesa','Uniform Fees','Book Fees') and class=(select class from master_student where id='" & Replace(LID.Text, "'", "''") & "')"
             If FRM.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                If Cmd_Execute("INSERT INTO MASTER_STUDENTCLASSFEES(Student,Class ,Classfees,GroupName ,Startdate ,LastDate ,Description ,AcademicYear,Feestype,FeesTerm )SELECT '" & Val(LID.Text) & "' as Student,Class ,ID as Classfees,GroupName ,Startdate ,LastDate ,Description ,'" & Replace(Convert.ToString(MAINFORM.FinancialYear), "'", "''") & "' as AcademicYear,Feestype,FeesTerm  FROM MASTER_CLASSFEES WHERE ID=" & Val(FRM.QuotaID)) Then
+                If Cmd_Execute("INSERT INTO MASTER_STUDENTCLASSFEES(Student,Class ,Classfees,GroupName ,Startdate ,LastDate ,Description ,AcademicYear,Feestype,FeesTerm,Amount )SELECT '" & Val(LID.Text) & "' as Student,Class ,ID as Classfees,GroupName ,Startdate ,LastDate ,Description ,'" & Replace(Convert.ToString(MAINFORM.FinancialYear), "'", "''") & "' as AcademicYear,Feestype,FeesTerm,Amount  FROM MASTER_CLASSFEES WHERE ID=" & Val(FRM.QuotaID)) Then
                     ' Recalculation is limited to this student's records, and runs only after the
                     ' insert succeeds.
                     CMD_CLASSFEES_UPDATE(" and Student=" & Val(LID.Text))

@@ -261,6 +261,9 @@ Public Class FeesTests
     Public Sub OpeningReceiptWithABadDateIsRefused()
         Session.LogIn("FEE2627")
         Dim student = StudentWithFee("J27", "Term J27", 1000)
+        Db.Exec(Con, "Insert Into Master_Classfees (Name, Class, Description, Amount, Financialyear, Feestype, FeesTerm) Values ('J27 II', @c, 'Term II', 800, @y, 'School Fees', 'Term II'), ('J27 Bus', @c, 'Bus Term 1', 300, @y, 'Bus Fees', 'Bus Term 1')",
+                "@c", Id("Select Class From Master_Student Where ID=@s", "@s", student), "@y", Main.FinancialYear)
+        General_Class.CMD_CLASSFEES_INSERT(student)
         Dim opening = Open(Of frmOpeningreceipt)(Main.FE_OPENING_RECEIPT)
         OnDialog("frmSEARCH", Sub(f)
                                      Dim s = CType(f, frmSEARCH)
@@ -271,15 +274,20 @@ Public Class FeesTests
         Dim row = opening.PGRID.Rows(0)
         row.Cells("Receipt").Value = 300
         row.Cells("VDate").Value = "31/02/2026"
+        opening.PGRID.Rows(2).Cells("Receipt").Value = 100 ' Term II (row 1) is left undated
+        opening.PGRID.Rows(2).Cells("VDate").Value = Format(Today, "dd/MM/yyyy")
         Click(opening.BTNSave)
         Assert.Equal(" Error In DateFormat ||", row.ErrorText)
         Assert.Equal(0, Db.Table(Con, "Select ID From Openingreceipt_Body Where Student=@s", "@s", student).Rows.Count)
         row.Cells("VDate").Value = Session.YearStart().AddMonths(2).ToString("dd/MM/yyyy")
         Click(opening.BTNSave)
+        Dim rows = opening.PGRID.Rows.Count
         opening.Close()
         Assert.Contains("Stored Successfully", Ui.Messages)
-        Assert.Equal(Session.YearStart().AddMonths(2), CDate(Db.Table(Con, "Select Date From Openingreceipt_Body Where Student=@s", "@s", student).Rows(0)(0)))
-        Assert.Equal(700D, CDec(Fee(student)("Balance")))
+        Assert.Equal(3, rows) ' the two dated rows and the total row
+        Assert.Equal(Session.YearStart().AddMonths(2), CDate(Db.Table(Con, "Select Date From Openingreceipt_Body Where Student=@s And Amount=300", "@s", student).Rows(0)(0)))
+        Assert.Equal(400D, CDec(Db.Table(Con, "Select Sum(Amount) From Openingreceipt_Body Where Student=@s", "@s", student).Rows(0)(0)))
+        Assert.Equal(1700D, CDec(Db.Table(Con, "Select Sum(Balance) From Master_StudentClassfees Where Student=@s", "@s", student).Rows(0)(0)))
     End Sub
 
     <Fact>

@@ -37,6 +37,14 @@ Public Class StudentsTests
         Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(grid.Columns(column).Index, row))
     End Sub
 
+    ''' <summary>Types text into the box key by key, as the keyboard does (a read-only box refuses it).</summary>
+    Private Shared Sub TypeKeys(box As Control, text As String)
+        box.Focus()
+        For Each c In text
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
     ''' <summary>Set when the last admission dialog refused Save (it stayed open and was then cancelled).</summary>
     Private Refused As Boolean
 
@@ -66,12 +74,15 @@ Public Class StudentsTests
     Public Sub NewAdmissionSavesTwoStudentsWithTheirFees()
         Dim page = Open(Of frmSTUDENT_NEW_ADMISSION)(Main.ST_STUDENT_NEWADMISSION)
         For Each adm In {"A101", "A102"}
-            Admission(adm, Sub(d) d.Fathertxt.Text = "FATHER " & adm)
+            Admission(adm, Sub(d)
+                               d.Fathertxt.Text = "FATHER " & adm
+                               If adm = "A101" Then TypeKeys(d.Gendertxt, "female")
+                           End Sub)
             page.BTNNew.PerformClick()
         Next
         For Each adm In {"A101", "A102"}
             Dim s = Student(adm)
-            Assert.Equal({"STUDENT " & adm, "FATHER " & adm, VI, SecVI, 1, "NEWADMISSION"}, {s("Name"), s("Father"), s("Class"), s("Section"), s("Fees"), s("AdmissionType")})
+            Assert.Equal({"STUDENT " & adm, "FATHER " & adm, If(adm = "A101", "FEMALE", ""), VI, SecVI, 1, "NEWADMISSION"}, {s("Name"), s("Father"), s("Gender"), s("Class"), s("Section"), s("Fees"), s("AdmissionType")})
             Assert.Equal(Session.YearStart(), s("AdmissionDate"))
         Next
         Dim listed = page.DGV.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("AdmissionNo").Value)).ToList()
@@ -117,41 +128,53 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
-    Public Sub FeeGridDiscountIsSaved()
+    Public Sub FeeGridIndividualFeeAndDiscountAreSaved()
+        Db.Exec(Con, "Insert Into Master_Classfees(Name,Class,Description,Amount,Feestype) Values ('UNIFORM',@c,'UNIFORM',500,'Uniform Fees')", "@c", VI)
         Dim page = Open(Of frmSTUDENT_MASTER_new)(Main.ST_STUDENT_MASTER)
         Admission("A301") : page.BTNNew.PerformClick()
         page.SEARCHTXT.Text = "A301"
         page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
         Ui.OnDialog("frmSTUDENT_DATA_NEW", Sub(f)
                                                Dim d = CType(f, frmSTUDENT_DATA_NEW)
-                                               d.DGV.CurrentCell = d.DGV.Rows(0).Cells("Discount")
+                                               Pick("frmSEARCH", "UNIFORM")
+                                               d.AddIndividualFeesToolStripMenuItem.PerformClick()
+                                               Dim i = d.DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Description").Value) = "TUITION").Index
+                                               d.DGV.CurrentCell = d.DGV.Rows(i).Cells("Discount")
                                                d.DGV.CurrentCell.Value = "250"
-                                               Raise(d.DGV, "OnCellEndEdit", New DataGridViewCellEventArgs(d.DGV.Columns("Discount").Index, 0))
-                                               Assert.Equal(750.0, Val(d.DGV.Rows(0).Cells("Balance").Value))
+                                               Raise(d.DGV, "OnCellEndEdit", New DataGridViewCellEventArgs(d.DGV.Columns("Discount").Index, i))
+                                               Assert.Equal(750.0, Val(d.DGV.Rows(i).Cells("Balance").Value))
                                                d.DialogResult = DialogResult.Cancel
                                            End Sub)
         page.BTNEdit.PerformClick()
-        Assert.Equal(250D, CDec(Db.Table(Con, "Select Discount From Master_StudentClassfees Where Student=(Select ID From Master_Student Where AdmissionNo='A301')").Rows(0)(0)))
+        Dim fees = Db.Table(Con, "Select Amount, IsNull(Discount,0), Balance From Master_StudentClassfees Where Student=(Select ID From Master_Student Where AdmissionNo='A301') Order By Description")
+        Assert.Equal({1000D, 250D, 750D, 500D, 0D, 500D}, fees.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray.Select(Function(v) CDec(v))).ToArray())
         page.Close()
     End Sub
 
     <Fact>
-    Public Sub EnquiryIsRecordedAndAdmitted()
+    Public Sub EnquiryIsRecordedEditedAndAdmitted()
         Dim page = Open(Of frmSTUDENT_ENQUIRY_ADMISSION)(Main.ST_STUDENT_ENQUIRY)
         Ui.OnDialog("frmSTUDENT_Enquiry", Sub(f)
                                               Dim d = CType(f, frmSTUDENT_Enquiry)
                                               d.Admissiontxt.Text = "E1" : d.Nametxt.Text = "enquiry child" : d.Fathertxt.Text = "RAMAN" : d.ADatetxt.Tag = Session.YearStart().ToString("yyyy-MM-dd")
+                                              d.LClass.Tag = VI : d.LSection.Tag = SecVI : d.Releavedatetxt.Tag = Format(Today.AddDays(7), "yyyy-MM-dd") ' the follow-up date
                                               Click(d.BTNOk)
                                           End Sub)
         page.BTNNewEnquiry.PerformClick()
         Assert.Equal("ENQUIRY CHILD", Db.Table(Con, "Select Name From Master_Student_Enquiry Where AdmissionNo='E1'").Rows(0)(0))
         Dim row = page.DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("AdmissionNo").Value) = "E1").Index
+        Ui.OnDialog("frmSTUDENT_Enquiry", Sub(f)
+                                              CType(f, frmSTUDENT_Enquiry).Phonetxt.Text = "98401"
+                                              Click(CType(f, frmSTUDENT_Enquiry).BTNOk)
+                                          End Sub)
+        CellClick(page.DGV, "Edit", row)
+        Assert.Equal({VI, SecVI, "98401"}, Db.Table(Con, "Select Class, Section, Phone From Master_Student_Enquiry Where AdmissionNo='E1'").Rows(0).ItemArray)
         Dim prefilled As String = ""
         Admission("A401", Sub(d) prefilled = d.Nametxt.Text & "/" & d.Fathertxt.Text)
         CellClick(page.DGV, "Admission", row)
         Assert.Equal("ENQUIRY CHILD/RAMAN", prefilled)
         Dim s = Student("A401")
-        Assert.Equal({"ENQUIRY CHILD", "RAMAN", 1}, {s("Name"), s("Father"), s("Fees")})
+        Assert.Equal({"ENQUIRY CHILD", "RAMAN", 1, DBNull.Value}, {s("Name"), s("Father"), s("Fees"), s("Releavedate")})
         page.Close()
     End Sub
 
