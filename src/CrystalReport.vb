@@ -413,8 +413,6 @@ Public Class CrystalReport
             Catch ex As Exception
 
             End Try
-
-            Da.Fill(ds, "BONOFIDE")
             s.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = s
         Catch ex As Exception
@@ -737,7 +735,6 @@ Public Class CrystalReport
             Catch ex As Exception
 
             End Try
-            Da.Fill(ds, "AdmissionLedger")
             s2.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = s2
         Catch ex As Exception
@@ -916,8 +913,6 @@ Public Class CrystalReport
             Catch ex As Exception
 
             End Try
-
-            Da.Fill(ds, "BONOFIDE")
             s.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = s
         Catch ex As Exception
@@ -930,10 +925,9 @@ Public Class CrystalReport
             ConOpen()
             textname1 = Studentsearch(False, "All Fees Student")
             Dim Financialyear As String = MAINFORM.FinancialYear
-            Dim SqlString = "SELECT [AdmissionNo],[Headmaster],[Class],'GOOD' AS [Gender],[Section],[Schoolname],[Address1],[Address2],[Name] ,[RollNo],[AcademicYear],[Father],[Mother]  ,[Permanentaddress] ,[Presentaddress]  ,REPLACE(REPLACE([Descriptions],'#accademic#',@Year),'#personality#',@Personality) AS Descriptions,emis  FROM CONDUCTCERTIFICATE Where (AdmissionNo=@AdmissionNo)"
+            Dim SqlString = "SELECT [AdmissionNo],[Headmaster],[Class],'GOOD' AS [Gender],[Section],[Schoolname],[Address1],[Address2],[Name] ,[RollNo],[AcademicYear],[Father],[Mother]  ,[Permanentaddress] ,[Presentaddress]  ,REPLACE(REPLACE([Descriptions],'#accademic#',@Year),'#personality#',(Select IsNull(Conduct,'') From Master_Student Where AdmissionNo=@AdmissionNo)) AS Descriptions,emis  FROM CONDUCTCERTIFICATE Where (AdmissionNo=@AdmissionNo)"
             Da = New SqlClient.SqlDataAdapter(SqlString, Con_Open)
             AddParameter("@Year", Financialyear)
-            AddParameter("@Personality", textname2)
             AddParameter("@AdmissionNo", textname1)
             DT = New DataTable
             Da.Fill(DT)
@@ -944,8 +938,6 @@ Public Class CrystalReport
             Catch ex As Exception
 
             End Try
-
-            Da.Fill(ds, "BONOFIDE")
             s.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = s
         Catch ex As Exception

@@ -278,8 +278,6 @@ Partial Public Class frmStudentform
             Catch ex As Exception
 
             End Try
-
-            Da.Fill(ds, "VIEW_Student_Master")
             Studentlist.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = Studentlist
 

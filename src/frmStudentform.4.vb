@@ -374,8 +374,6 @@ Partial Public Class frmStudentform
                 Da.Fill(ds, "BONOFIDE")
             Catch ex As Exception
             End Try
-
-            Da.Fill(ds, "BONOFIDE")
             objrpt.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = objrpt
         Catch ex As Exception

@@ -264,7 +264,7 @@ Partial Public Class frmStudentform
                         " Select (Select Name from Master_Company Where ID=1) as School," & _
                         "(Select Address1 +', '+Address2+' '+City  from Master_Company Where ID=1) as Address," & _
                         "Student ,Class ,Exam ,Subject,'T/G' as Type ," & _
-                        "(Select Name from Marklist_Gradeslab Where Sum(Mark) Between Min And Max ) as Mark from (Select  (Select Name +' ('+AdmissionNo+')' From Master_Student Where ID=E.Student ) as Student," & _
+                        "(Select Name from Marklist_Gradeslab Where Type=Max(SCode) And Sum(Mark) Between Min And Max ) as Mark from (Select  (Select Name +' ('+AdmissionNo+')' From Master_Student Where ID=E.Student ) as Student," & _
                         "'Class:" & Type1 & "' as Class," & _
                         " (Select Name  from Master_Exam Where ID=E.Exam ) as Exam ," & _
                        "(Select Name from Master_Examsubject Where ID=E.Subject ) as Subject,(Select Subjectcode from Master_Examsubject Where ID=E.Subject ) as SCode ," & _
@@ -325,7 +325,7 @@ Partial Public Class frmStudentform
                         " Select (Select Name from Master_Company Where ID=1) as School," & _
                         "(Select Address1 +', '+Address2+' '+City  from Master_Company Where ID=1) as Address," & _
                         "Student ,Class ,Exam ,Subject,'T/G' as Type ," & _
-                        "(Select Name from Marklist_Gradeslab Where Sum(Mark) Between Min And Max ) as Mark from (Select  (Select Name +' ('+AdmissionNo+')' From Master_Student Where ID=E.Student ) as Student," & _
+                        "(Select Name from Marklist_Gradeslab Where Type=Max(SCode) And Sum(Mark) Between Min And Max ) as Mark from (Select  (Select Name +' ('+AdmissionNo+')' From Master_Student Where ID=E.Student ) as Student," & _
                         "'Class:" & Type1 & "' as Class," & _
                         " (Select Name  from Master_Exam Where ID=E.Exam ) as Exam ," & _
                        "(Select Name from Master_Examsubject Where ID=E.Subject ) as Subject,(Select Subjectcode from Master_Examsubject Where ID=E.Subject ) as SCode ," & _

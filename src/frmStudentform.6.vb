@@ -68,7 +68,6 @@ Partial Public Class frmStudentform
                 Da.Fill(ds, "BONOFIDE")
             Catch ex As Exception
             End Try
-            Da.Fill(ds, "BONOFIDE")
             rptDoc.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = rptDoc
         Catch ex As Exception
@@ -125,7 +124,6 @@ Partial Public Class frmStudentform
                 Da.Fill(ds, "BONOFIDE")
             Catch ex As Exception
             End Try
-            Da.Fill(ds, "BONOFIDE")
             rptDoc.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = rptDoc
         Catch ex As Exception
@@ -175,7 +173,6 @@ Partial Public Class frmStudentform
                 Da.Fill(ds, "BONOFIDE")
             Catch ex As Exception
             End Try
-            Da.Fill(ds, "BONOFIDE")
             rptDoc.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = rptDoc
         Catch ex As Exception
@@ -239,7 +236,6 @@ Partial Public Class frmStudentform
                 Da.Fill(ds, "AdmissionLedger")
             Catch ex As Exception
             End Try
-            Da.Fill(ds, "AdmissionLedger")
             rptDoc.SetDataSource(ds)
             CrystalReportViewer1.ReportSource = rptDoc
 

@@ -133,7 +133,7 @@ Public Class CertificatesTests
     Public Sub EachCertificateItemShowsTheStudentsData(item As String, answers As String, report As String)
         Session.LogIn(DbName)
         If Db.Table(Con, "Select ID From Master_Student Where AdmissionNo='CE1'").Rows.Count = 0 Then
-            Student("CE1", "Selvi", Section("5B", "5"), "Gender='Female', Workday=200, Presentday=180, Attendance=90")
+            Student("CE1", "Selvi", Section("5B", "5"), "Gender='Female', Workday=200, Presentday=180, Attendance=90, Conduct='Good'")
             Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Description, Startdate, Amount, Balance) Values ((Select ID From Master_Student Where AdmissionNo='CE1'), 'TUITION', @d, 1500, 1500)", "@d", Session.YearStart().AddMonths(2))
         End If
         Dim f = Open(Of CrystalReport)(item)
@@ -143,6 +143,8 @@ Public Class CertificatesTests
         Dim shown = Rows(f.CrystalReportViewer1)
         Assert.NotEmpty(shown)
         Assert.Contains(shown, Function(r) Holds(r, "Selvi") OrElse Holds(r, "CE1"))
+        Assert.Equal(shown.Count, shown.Select(Function(r) String.Join("|", r.ItemArray)).Distinct().Count())
+        If item = "SC_CONDUCT_CERTIFICATE" Then Assert.EndsWith("were Good.", CStr(shown(0)("Descriptions")))
         If item = "SC_ATTENDANCE_CERTIFICATE" Then Assert.Equal("90", CDec(shown(0)("Gender")).ToString("0"))
         If item = "SC_ATHELETIC_CERTIFICATE" Then Assert.Equal("Relay", shown(0)("Selvan"))
         f.Close()
@@ -239,6 +241,7 @@ Public Class CertificatesTests
         Db.Exec(Con, "Insert Into Master_Exam (Name) Values ('TERM1')")
         Db.Exec(Con, "Insert Into Master_ExamSubject (Name, Subjectcode, Class) Values ('MATHS', 'M', (Select ID From Master_Class Where Name='8'))")
         Db.Exec(Con, "Insert Into Exams_MarkList (Student, Exam, Subject, Mark) Values ((Select ID From Master_Student Where AdmissionNo='AN1'), (Select ID From Master_Exam Where Name='TERM1'), (Select ID From Master_ExamSubject Where Name='MATHS'), 88)")
+        Db.Exec(Con, "Insert Into Marklist_Gradeslab (Name, Type, Min, Max) Values ('MG1', 'M', 80, 100), ('MG2', 'M', 0, 79.99)")
     End Sub
 
     <Theory>
@@ -262,6 +265,12 @@ Public Class CertificatesTests
     <InlineData("ToolStripMenuItem2", "s:AN3", "CRTTransfercerticate12", "Tamil")>
     <InlineData("ClassMarkListToolStripMenuItem", "c:TERM1|c:8B", "StudentClassMark", "88")>
     <InlineData("StudentMarkListToolStripMenuItem", "s:AN1", "CRTStudentmarklist", "MATHS")>
+    <InlineData("Classmarklistwithgrade", "c:TERM1|c:8B", "StudentClassMarkWithGrade", "MG1")>
+    <InlineData("BTNGradeList", "c:TERM1|c:8B", "StudentClassGrade", "MG1")>
+    <InlineData("ConductCertificateToolStripMenuItem", "s:AN1", "Conductcertificate", "Kavin")>
+    <InlineData("AtheleticCertificateToolStripMenuItem", "s:AN1|i:Relay", "Atheleticcertificate", "Relay")>
+    <InlineData("AdmissionLedgerToolStripMenuItem", "", "Admissionregistery", "Kavin")>
+    <InlineData("AttendanceCertificateToolStripMenuItem", "n|s:AN1", "Attendancertificate", "Kavin")>
     Public Sub EachGroupOfTheAnalysisMenuShowsItsReport(item As String, answers As String, report As String, text As String)
         Session.LogIn(DbName)
         SeedAnalysis()
@@ -269,7 +278,9 @@ Public Class CertificatesTests
         Answer(answers)
         CType(Member(f, item), ToolStripMenuItem).PerformClick()
         Assert.Equal(report, f.CrystalReportViewer1.ReportSource?.GetType().Name)
-        Assert.Contains(Rows(f.CrystalReportViewer1), Function(r) Holds(r, text))
+        Dim shown = Rows(f.CrystalReportViewer1)
+        Assert.Contains(shown, Function(r) Holds(r, text))
+        Assert.Equal(shown.Count, shown.Select(Function(r) String.Join("|", r.ItemArray)).Distinct().Count())
         f.Close()
     End Sub
 
