@@ -170,7 +170,7 @@ Public Class frmclass
                 Frm.Remarkstxt.Text = Dt.Rows(0).Item("Remarks")
                 Frm.Controllertxt.Text = Dt.Rows(0).Item("ControllerName")
                 If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    General_Class.Cmd_Execute("Update Master_Class Set Name='" & SqlText(Frm.Nametxt.Text) & "',ControllerName='" & SqlText(Frm.Controllertxt.Text) & "',Remarks='" & SqlText(Frm.Remarkstxt.Text) & "' Where ID='" & ID & "'")
+                    General_Class.Cmd_Execute("Update Master_Class Set Name='" & SqlText(Frm.Nametxt.Text) & "',Classname='" & SqlText(Frm.Nametxt.Text) & "',ControllerName='" & SqlText(Frm.Controllertxt.Text) & "',Remarks='" & SqlText(Frm.Remarkstxt.Text) & "' Where ID='" & ID & "'")
                     edit = True
                     LoadSUBPRODUCT("")
                 End If
@@ -208,7 +208,7 @@ Public Class frmclass
                 Frm.BTNDelete.Visible = True
                 Frm.id = ID
                 If Frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    General_Class.Cmd_Execute("Update Master_Section Set Name='" & SqlText(Frm.Nametxt.Text) & "',Tutorname='" & SqlText(Frm.Tutortxt.Text) & "',RoomNo='" & SqlText(Frm.RoomNotxt.Text) & "' ,RoomName='" & SqlText(Frm.RoomNametxt.Text) & "' ,Assert='" & SqlText(Frm.Asserttxt.Text) & "' ,FloorName='" & SqlText(Frm.Floortxt.Text) & "',Remarks='" & SqlText(Frm.Remarkstxt.Text) & "' Where ID='" & ID & "'")
+                    General_Class.Cmd_Execute("Update Master_Section Set Name='" & SqlText(Frm.Nametxt.Text) & "',Sectionname='" & SqlText(Frm.Nametxt.Text) & "',Tutorname='" & SqlText(Frm.Tutortxt.Text) & "',RoomNo='" & SqlText(Frm.RoomNotxt.Text) & "' ,RoomName='" & SqlText(Frm.RoomNametxt.Text) & "' ,Assert='" & SqlText(Frm.Asserttxt.Text) & "' ,FloorName='" & SqlText(Frm.Floortxt.Text) & "',Remarks='" & SqlText(Frm.Remarkstxt.Text) & "' Where ID='" & ID & "'")
                     edit = True
                     LoadSUBPRODUCT("")
                 End If
@@ -229,7 +229,7 @@ Public Class frmclass
                 ' A class is added only if no class has the same name; otherwise the dialog closes
                 ' with no change.
                 If General_Class.SingleInteger("Select Count(*) From Master_Class Where Name='" & SqlText(Frm.Nametxt.Text) & "'", False) = 0 Then
-                    General_Class.Cmd_Execute("Insert Into Master_Class(Name,ControllerName,Remarks )Values('" & SqlText(Frm.Nametxt.Text) & "','" & SqlText(Frm.Controllertxt.Text) & "','" & SqlText(Frm.Remarkstxt.Text) & "')")
+                    General_Class.Cmd_Execute("Insert Into Master_Class(Name,Classname,ControllerName,Remarks )Values('" & SqlText(Frm.Nametxt.Text) & "','" & SqlText(Frm.Nametxt.Text) & "','" & SqlText(Frm.Controllertxt.Text) & "','" & SqlText(Frm.Remarkstxt.Text) & "')")
 
                     LoadSUBPRODUCT("")
                 End If
@@ -259,7 +259,7 @@ Public Class frmclass
                 ' Section names are checked across all classes, not just the chosen one; a
                 ' duplicate name adds nothing.
                 If General_Class.SingleInteger("Select Count(*) From Master_Section Where Name='" & SqlText(Frm.Nametxt.Text) & "'", False) = 0 Then
-                    General_Class.Cmd_Execute("Insert Into Master_Section(Name,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class )Values('" & SqlText(Frm.Nametxt.Text) & "','" & SqlText(Frm.Tutortxt.Text) & "','" & SqlText(Frm.RoomNotxt.Text) & "','" & SqlText(Frm.RoomNametxt.Text) & "','" & SqlText(Frm.Floortxt.Text) & "','" & SqlText(Frm.Asserttxt.Text) & "','" & SqlText(Frm.Remarkstxt.Text) & "','" & Frm.Classtxt.Tag & "')")
+                    General_Class.Cmd_Execute("Insert Into Master_Section(Name,Sectionname,Tutorname,RoomNo,RoomName,FloorName,Assert,Remarks,Class )Values('" & SqlText(Frm.Nametxt.Text) & "','" & SqlText(Frm.Nametxt.Text) & "','" & SqlText(Frm.Tutortxt.Text) & "','" & SqlText(Frm.RoomNotxt.Text) & "','" & SqlText(Frm.RoomNametxt.Text) & "','" & SqlText(Frm.Floortxt.Text) & "','" & SqlText(Frm.Asserttxt.Text) & "','" & SqlText(Frm.Remarkstxt.Text) & "','" & Frm.Classtxt.Tag & "')")
                     LoadSUBPRODUCT("")
                 End If
             End If

@@ -86,11 +86,11 @@ Public Class ClassesTests
         Next
         Assert.Equal("SEVEN", classShown)
 
-        Dim cls = Db.Table(Con, "Select ID,ControllerName,Remarks From Master_Class Where Name='SEVEN'")
-        Assert.Equal({"7", "Seventh"}, {cls.Rows(0)("ControllerName"), cls.Rows(0)("Remarks")})
-        Dim sec = Db.Table(Con, "Select ID,Class,RoomNo,RoomName,FloorName From Master_Section Where Name Like 'SEVEN-%' Order By Name")
+        Dim cls = Db.Table(Con, "Select ID,ControllerName,Remarks,Classname From Master_Class Where Name='SEVEN'")
+        Assert.Equal({"7", "Seventh", "SEVEN"}, {cls.Rows(0)("ControllerName"), cls.Rows(0)("Remarks"), cls.Rows(0)("Classname")})
+        Dim sec = Db.Table(Con, "Select ID,Class,RoomNo,RoomName,FloorName,Sectionname From Master_Section Where Name Like 'SEVEN-%' Order By Name")
         Assert.Equal(2, sec.Rows.Count)
-        Assert.Equal({cls.Rows(0)("ID"), "12", "Lab", "First"}, {sec.Rows(0)("Class"), sec.Rows(0)("RoomNo"), sec.Rows(0)("RoomName"), sec.Rows(0)("FloorName")})
+        Assert.Equal({cls.Rows(0)("ID"), "12", "Lab", "First", "SEVEN-A"}, {sec.Rows(0)("Class"), sec.Rows(0)("RoomNo"), sec.Rows(0)("RoomName"), sec.Rows(0)("FloorName"), sec.Rows(0)("Sectionname")})
         Dim shown = Rows(form.DGV)
         Dim header = shown.FindIndex(Function(r) r.StartsWith("SEVEN|7|"))
         Assert.True(header >= 0)
@@ -154,7 +154,7 @@ Public Class ClassesTests
                                      End Sub)
         CellClick(form.DGV, "GEdit", row)
         Assert.Equal({"TEN-A", "TEN"}, filled)
-        Assert.Equal({"21", "MRS RANI"}, Db.Table(Con, "Select RoomNo,Tutorname From Master_Section Where ID=@i", "@i", ids(1)).Rows(0).ItemArray)
+        Assert.Equal({"21", "MRS RANI", "TEN-A"}, Db.Table(Con, "Select RoomNo,Tutorname,Sectionname From Master_Section Where ID=@i", "@i", ids(1)).Rows(0).ItemArray)
 
         form.DGV.CurrentCell = form.DGV.Rows(row).Cells("SClass")
         Ui.OnDialog("frmAddClass", Sub(f)
@@ -164,7 +164,7 @@ Public Class ClassesTests
                                    End Sub)
         form.BTN_Editclass.PerformClick()
         Assert.Equal({"TEN"}, filled)
-        Assert.Equal("10", Db.Table(Con, "Select ControllerName From Master_Class Where ID=@i", "@i", ids(0)).Rows(0)(0))
+        Assert.Equal({"10", "TEN"}, Db.Table(Con, "Select ControllerName,Classname From Master_Class Where ID=@i", "@i", ids(0)).Rows(0).ItemArray)
 
         Db.Exec(Con, "Insert Into Master_Student(AdmissionNo,Name,Class,Section) Values('X1','ANU',@c,@s)", "@c", ids(0), "@s", ids(1))
         row = Rows(form.DGV).FindIndex(Function(r) r.StartsWith("TEN-A|"))
