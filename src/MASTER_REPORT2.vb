@@ -88,7 +88,7 @@ Public Class MASTER_REPORT2
 
     Private Sub MASTER_REPORT2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If Convert.ToString(Reportbutton.Caption) <> "" Then Text = Reportbutton.Caption
-        ' Default period: the company's financial year (1 April - 31 March when it has none), or today for a day report.
+        ' Default period: the company's financial year (1 April - 31 March when it has none), or today for a day or as-on report.
         Dim FStart As Date = New Date(If(Today.Month >= 4, Today.Year, Today.Year - 1), 4, 1), FEnd As Date = FStart.AddYears(1).AddDays(-1)
         Try
             Dim Dt As DataTable = Get_Datatable("Select Startdate,Enddate From Master_Company Where ID=1")
@@ -96,7 +96,7 @@ Public Class MASTER_REPORT2
         Catch ex As Exception
         End Try
         FromDate.Value = If(PeriodKind = "DATE", Today, FStart)
-        ToDate.Value = If(PeriodKind = "DATE", Today, FEnd)
+        ToDate.Value = If(PeriodKind = "DATE" Or PeriodKind = "ASON", Today, FEnd)
         FromDate.Visible = (PeriodKind = "PERIOD" Or PeriodKind = "DATE") : LFrom.Visible = FromDate.Visible
         ToDate.Visible = (PeriodKind = "PERIOD" Or PeriodKind = "ASON") : LTo.Visible = ToDate.Visible
         If PeriodKind = "ASON" Then LTo.Text = "As on"

@@ -45,9 +45,10 @@ Public Class ReportsTests
         Dim s = Id("Select ID From Master_Student Where AdmissionNo='L1'")
         Db.Exec(Con, "Insert Into Lib_BookIssue (VNo, Date, Student, BookName, Qty, Returnedon) Values " &
                 "('BI-1', @d, @s, (Select ID From Master_Book Where Name='ATLAS'), 1, Null), " &
-                "('BI-1', @d, @s, (Select ID From Master_Book Where Name='GRAMMAR'), 1, @d)", "@s", s, "@d", Session.YearStart())
+                "('BI-1', @d, @s, (Select ID From Master_Book Where Name='GRAMMAR'), 1, @r)", "@s", s, "@d", Date.Today.AddDays(-5), "@r", Date.Today.AddDays(-1))
         Dim rep = Open(VelroVex.My.MyProject.Forms.MAINFORM.LI_NOT_RETURN_BOOKS)
-        Assert.Equal({"ATLAS"}, rep.ReportTable.AsEnumerable().Select(Function(r) r("Book").ToString()).ToArray())
+        ' As on today: the book out 5 days shows 5 days.
+        Assert.Equal({"ATLAS:5"}, rep.ReportTable.AsEnumerable().Select(Function(r) r("Book") & ":" & r("Days")).ToArray())
     End Sub
 
     <Fact>
