@@ -4,7 +4,7 @@ Imports VelroVex
 ''' <summary>Students (J09-J14): each job from its item on the Student page, through the dialogs it opens.</summary>
 Public Class StudentsTests
     Private Shared Con As String
-    Private Shared VI, VII, SecVI, SecVII, FeeVII, Route, Room As Integer
+    Private Shared VI, VII, SecVI, SecVII, FeeVII, Route As Integer
 
     Public Sub New()
         If Con Is Nothing Then
@@ -17,7 +17,6 @@ Public Class StudentsTests
                     "@a", VI, "@b", VII, "@y", Main.FinancialYear)
             FeeVII = Id("Select ID From Master_Classfees Where Class=" & VII)
             Db.Exec(Con, "Insert Into Master_BusRoute(Name) Values ('ROUTE 1')") : Route = Id("Select ID From Master_BusRoute")
-            Db.Exec(Con, "Insert Into Master_Hostelroom(Name,MaxPersons) Values ('R1',1)") : Room = Id("Select ID From Master_Hostelroom")
         End If
         Ui.Reset()
     End Sub
@@ -211,6 +210,18 @@ Public Class StudentsTests
     Public Sub HostelAdmitsUpToTheRoomSizeAndRelieves()
         Db.Exec(Con, "Insert Into Master_Student(AdmissionNo,Name,Class,Section) Values ('H601','HOSTEL ONE',@c,@s),('H602','HOSTEL TWO',@c,@s)", "@c", VI, "@s", SecVI)
         Dim page = Open(Of frmSTUDENT_HOSTEL_ADMISSION)(Main.ST_HOSTLE_ADMISSION)
+        ' New Room, then Edit Room: each asks Name, Max Persons, Assets and Room Size in turn.
+        For Each typed In {"R0", "3", "Cot", "10x12", "R1", "1", "Cot, Table", "10x12"}
+            Ui.OnDialog("Form", Sub(f)
+                                    f.Controls.OfType(Of TextBox)().First().Text = typed
+                                    f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                End Sub)
+        Next
+        page.BTNNewRoom.PerformClick()
+        Pick("frmSEARCH", "R0")
+        page.BTNEditRoom.PerformClick()
+        Dim room = Db.Table(Con, "Select ID,Name,MaxPersons,Assert,RoomSize From Master_Hostelroom").Rows.Cast(Of DataRow).Single()
+        Assert.Equal(New Object() {"R1", 1, "Cot, Table", "10x12"}, room.ItemArray.Skip(1).ToArray())
         For Each adm In {"H601", "H602"}
             Pick("FRMSEARCHDIALOG", adm) : Pick("frmSEARCH", "R1")
             Ui.OnDialog("frmDatesearch", Sub(f)
@@ -221,7 +232,7 @@ Public Class StudentsTests
         Next
         Assert.Equal({"Room Full"}, Ui.Messages)
         Dim one = Student("H601")
-        Assert.Equal({1, Room, Session.YearStart(), 0}, {one("Hostel"), one("HostelRoomNo"), one("HostelJoinDate"), Student("H602")("Hostel")})
+        Assert.Equal({1, room("ID"), Session.YearStart(), 0}, {one("Hostel"), one("HostelRoomNo"), one("HostelJoinDate"), Student("H602")("Hostel")})
         Assert.Equal(1, page.DGV.Rows.Count)
         page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
         page.BTNRelieve.PerformClick()
