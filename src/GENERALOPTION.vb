@@ -24,6 +24,7 @@ Public Class GENERALOPTION
     End Sub
 
     Private Sub InitializeComponent()
+        ClientSize = New Size(700, 430)
         OptionsGrid.SetBounds(8, 8, 684, 380)
         OptionsGrid.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
         OptionsGrid.AllowUserToAddRows = False
@@ -45,7 +46,6 @@ Public Class GENERALOPTION
         Controls.AddRange({OptionsGrid, BTNSave, BTNCancel})
         CancelButton = BTNCancel
         Text = "General Option"
-        ClientSize = New Size(700, 430)
         StartPosition = FormStartPosition.CenterParent
         MinimizeBox = False
         ShowInTaskbar = False

@@ -18,6 +18,7 @@ Public Class USERRIGHTS
     End Sub
 
     Private Sub InitializeComponent()
+        ClientSize = New Size(416, 460)
         Controls.Add(New Label With {.Text = "User type", .AutoSize = True, .Location = New Point(8, 11)})
         UsertypeCmb.SetBounds(80, 8, 180, 22)
         UsertypeCmb.DropDownStyle = ComboBoxStyle.DropDownList
@@ -34,7 +35,6 @@ Public Class USERRIGHTS
         Controls.AddRange({UsertypeCmb, RightsList, BTNSave, BTNClose})
         CancelButton = BTNClose
         Text = "User Settings"
-        ClientSize = New Size(416, 460)
         StartPosition = FormStartPosition.CenterParent
         MinimizeBox = False
         ShowInTaskbar = False
