@@ -77,7 +77,7 @@ Namespace DevExpress.XtraEditors
         Friend Sub FocusColors(c As Control, p As RepositoryItem, entering As Boolean)
             Dim a = If(entering, p.AppearanceFocused, p.Appearance)
             If Not a.BackColor.IsEmpty Then c.BackColor = a.BackColor Else If Not entering Then c.ResetBackColor()
-            If Not a.ForeColor.IsEmpty Then c.ForeColor = a.ForeColor Else If Not entering Then c.ResetForeColor()
+            If Not a.ForeColor.IsEmpty Then c.ForeColor = a.ForeColor Else If Not entering Then c.ForeColor = Color.Empty
         End Sub
         Friend Function IsEmptyValue(value As Object) As Boolean
             Return value Is Nothing OrElse TypeOf value Is DBNull
