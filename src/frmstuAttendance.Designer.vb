@@ -187,12 +187,15 @@ Partial Class frmstuAttendance
         '
         'Status
         '
+        Me.Status.CellTemplate = New VelroVex.MyCheckBoxCell()
+        Me.Status.FalseValue = 0
         Me.Status.FillWeight = 10.0!
         Me.Status.HeaderText = "Status"
         Me.Status.Name = "Status"
         Me.Status.ReadOnly = True
         Me.Status.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.Status.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.Status.TrueValue = 1
         '
         'RollNo
         '

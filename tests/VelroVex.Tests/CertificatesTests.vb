@@ -113,6 +113,7 @@ Public Class CertificatesTests
         f.PGRID.CurrentCell = f.PGRID.Rows(0).Cells("Status")
         Raise(f.PGRID, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
         Assert.Equal({"1", "1", "2"}, {f.LPresents.Text, f.LAbsents.Text, f.LTotal.Text})
+        Assert.Equal(New Object() {True, False}, {f.PGRID.Rows(0).Cells("Status").FormattedValue, f.PGRID.Rows(1).Cells("Status").FormattedValue})
         Ui.Answers.Enqueue(DialogResult.No)
         Raise(f.BTNSave, "OnClick", EventArgs.Empty)
         Assert.Equal({"Confirm to send sms?", "Stored Successfully"}, Ui.Messages)
