@@ -1,5 +1,6 @@
 ' Stand-in for DevExpress shared pieces (DevExpress.Utils: appearances, enums, ImageCollection; LookAndFeel, Skins,
-' UserSkins, DataAccess.Sql, XtraTab enums), written from the calls in src/ on plain WinForms. Skin calls do nothing.
+' UserSkins, DataAccess.Sql, XtraTab enums), written from the calls in src/ on plain WinForms. A skin is its name and
+' a plain back colour given to the open forms.
 Imports System.Collections.ObjectModel
 
 Namespace DevExpress.Utils
@@ -202,9 +203,23 @@ Namespace DevExpress.Utils.Drawing
 End Namespace
 
 Namespace DevExpress.LookAndFeel
+    ''' <summary>The skin in use: its name, shown as that skin's back colour on the open forms (DevExpress's own skin
+    ''' drawing is not rebuilt). A name not in Skins is kept and changes no colour.</summary>
     Public Class UserLookAndFeel
         Public Shared ReadOnly Property [Default] As New UserLookAndFeel
+        ''' <summary>The skins the skin gallery offers, each with its back colour.</summary>
+        Friend Shared ReadOnly Skins As New Dictionary(Of String, Color) From {
+            {"DevExpress Style", SystemColors.Control}, {"Springtime", Color.FromArgb(222, 238, 206)}, {"Summer 2008", Color.FromArgb(255, 240, 196)},
+            {"Valentine", Color.FromArgb(250, 222, 230)}, {"Lilian", Color.FromArgb(228, 224, 244)}, {"Coffee", Color.FromArgb(234, 222, 202)},
+            {"Office 2007 Blue", Color.FromArgb(208, 224, 244)}}
+        Public ReadOnly Property SkinName As String = "DevExpress Style"
         Public Sub SetSkinStyle(skinName As String)
+            _SkinName = skinName
+            Dim back As Color
+            If Not Skins.TryGetValue(skinName, back) Then Return
+            For Each f As Form In Application.OpenForms
+                f.BackColor = back
+            Next
         End Sub
     End Class
 End Namespace

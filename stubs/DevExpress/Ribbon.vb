@@ -311,6 +311,8 @@ Namespace DevExpress.XtraBars.Ribbon
                 End If
                 If TypeOf item Is BarSubItem Then
                     AddHandler b.Click, Sub() MenuFor(DirectCast(item, BarSubItem)).Show(b, 0, b.Height)
+                ElseIf TypeOf item Is RibbonGalleryBarItem Then
+                    AddHandler b.Click, Sub() GalleryMenu(DirectCast(item, RibbonGalleryBarItem).Gallery).Show(b, 0, b.Height)
                 Else
                     AddHandler b.Click, Sub() Clicked(item)
                 End If
@@ -324,6 +326,14 @@ Namespace DevExpress.XtraBars.Ribbon
         Private Function MenuFor(item As BarSubItem) As ContextMenuStrip
             Dim menu As New ContextMenuStrip
             AddMenuEntries(menu.Items, item.SubLinks())
+            Return menu
+        End Function
+
+        Private Function GalleryMenu(gallery As GalleryControlGallery) As ContextMenuStrip
+            Dim menu As New ContextMenuStrip
+            For Each i In gallery.Groups.SelectMany(Function(g) g.Items)
+                AddHandler menu.Items.Add(i.Caption).Click, Sub() gallery.ItemClicked?.Invoke(i)
+            Next
             Return menu
         End Function
     End Class
@@ -489,8 +499,10 @@ Namespace DevExpress.XtraBars.Ribbon.Gallery
     Public Class GalleryAppearances
         Public ReadOnly Property ItemCaptionAppearance As New StateAppearances
     End Class
-    ''' <summary>Gallery settings (skin gallery, popup gallery editor): inert.</summary>
+    ''' <summary>A gallery (skin gallery, popup gallery editor): its groups of items, shown by the ribbon as a menu of the
+    ''' items' captions; ItemClicked gets the item picked. The other settings are inert.</summary>
     Public Class GalleryControlGallery
+        Friend Property ItemClicked As Action(Of GalleryItem)
         Public ReadOnly Property Appearance As New GalleryAppearances
         Public ReadOnly Property Groups As New DxList(Of GalleryItemGroup)
         Public Property AllowFilter As Boolean

@@ -147,7 +147,14 @@ End Namespace
 
 Namespace DevExpress.XtraBars.Helpers
     Public NotInheritable Class SkinHelper
+        ''' <summary>Fills the gallery with the skins' names; picking one sets that skin.</summary>
         Public Shared Sub InitSkinGallery(gallery As RibbonGalleryBarItem, Optional useDefaultCustomSkins As Boolean = False)
+            Dim group As New GalleryItemGroup
+            For Each name In LookAndFeel.UserLookAndFeel.Skins.Keys
+                group.Items.Add(New GalleryItem With {.Caption = name})
+            Next
+            gallery.Gallery.Groups.Add(group)
+            gallery.Gallery.ItemClicked = Sub(item) LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(item.Caption)
         End Sub
     End Class
 End Namespace
