@@ -38,12 +38,38 @@ Partial Module General_Class
             Else
                 MAINFORM.PreviewTABOBject.Document = Doc
                 MAINFORM.PreviewTABOBject.Text = Doc.DocumentName
+                JoinPreviewPrint(MAINFORM.PreviewTABOBject)
                 MAINFORM.PreviewTABOBject.ShowDialog()
             End If
         Catch ex As Exception
             Error_Update(ex.Message)
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
+    End Sub
+
+    ''' <summary>The page's margins to draw in. On a printer's page Mono places text in points whatever the page unit
+    ''' (in any other unit the text lands off its lines or is clipped away), so a printed page is drawn in points and its
+    ''' margins (in hundredths of an inch) are given in points; a preview (Doc Nothing: a page bitmap) keeps its unit.</summary>
+    Public Function PageArea(e As PrintPageEventArgs, Doc As PrintDocument) As RectangleF
+        If Doc Is Nothing OrElse (Doc.PrintController IsNot Nothing AndAlso Doc.PrintController.IsPreview) Then Return e.MarginBounds
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Return New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+    End Function
+
+    ''' <summary>Prints the document on its printer: after a preview Mono leaves the preview's controller on the
+    ''' document, so Print alone would only preview it again.</summary>
+    Public Sub PrintNow(Doc As PrintDocument)
+        Doc.PrintController = New StandardPrintController
+        Doc.Print()
+    End Sub
+
+    ''' <summary>Joins the preview's Print button (Mono's toolbar leaves it empty) to PrintNow, once a dialog.</summary>
+    Public Sub JoinPreviewPrint(Dlg As PrintPreviewDialog)
+        If Dlg.Tag IsNot Nothing Then Exit Sub
+        Dlg.Tag = "PRINT"
+        For Each Bar As ToolBar In Dlg.Controls.OfType(Of ToolBar)()
+            AddHandler Bar.ButtonClick, Sub(s, e) If Bar.Buttons.IndexOf(e.Button) = 0 Then PrintNow(Dlg.Document)
+        Next
     End Sub
 
     Private Function ReceiptLines(Doc As VoucherDocument, VNo As String) As Boolean
@@ -219,7 +245,7 @@ Public Class VoucherDocument
     Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
         MyBase.OnPrintPage(e)
         Dim G As Graphics = e.Graphics
-        Dim Area As RectangleF = e.MarginBounds
+        Dim Area As RectangleF = PageArea(e, Me)
         Dim Y As Single = Area.Top
         If Printmode = "TEXT" Then
             Using F As New Font(FontFamily.GenericMonospace, Fontsize)

@@ -239,6 +239,7 @@ Public Class MASTER_REPORT2
             If PrinterSettings.InstalledPrinters.Count > 0 Then
                 Using Dlg As New PrintPreviewDialog
                     Dlg.Document = PrintDoc
+                    JoinPreviewPrint(Dlg)
                     Dlg.Width = 900 : Dlg.Height = 650
                     Dlg.ShowDialog(Me)
                 End Using
@@ -262,7 +263,7 @@ Public Class MASTER_REPORT2
         Try
             Using Dlg As New PrintDialog
                 Dlg.Document = PrintDoc
-                If Dlg.ShowDialog(Me) = DialogResult.OK Then PrintDoc.Print()
+                If Dlg.ShowDialog(Me) = DialogResult.OK Then PrintNow(PrintDoc)
             End Using
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -281,7 +282,7 @@ Public Class MASTER_REPORT2
             Using G As Graphics = Graphics.FromImage(Page)
                 G.Clear(Color.White)
                 Dim e As New PrintPageEventArgs(G, New Rectangle(50, 50, W - 100, H - 100), New Rectangle(0, 0, W, H), Nothing)
-                DrawPage(e)
+                DrawPage(e, Nothing)
                 More = e.HasMorePages
             End Using
             List.Add(Page)
@@ -297,12 +298,12 @@ Public Class MASTER_REPORT2
     End Sub
 
     Private Sub PrintDoc_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDoc.PrintPage
-        DrawPage(e)
+        DrawPage(e, PrintDoc)
     End Sub
 
     ''' <summary>Draws the school name, the report title and period, then the grid rows page by page.</summary>
-    Private Sub DrawPage(e As PrintPageEventArgs)
-        Dim Area As Rectangle = e.MarginBounds
+    Private Sub DrawPage(e As PrintPageEventArgs, Doc As PrintDocument)
+        Dim Area As RectangleF = PageArea(e, Doc)
         Dim y As Single = Area.Top
         Using TitleFont As New Font("Tahoma", 12, FontStyle.Bold), BodyFont As New Font("Tahoma", 8), HeadFont As New Font("Tahoma", 8, FontStyle.Bold)
             If PrintRow = 0 Then

@@ -65,6 +65,28 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub AReceiptPrintsToThePrinterAsAPdf()
+        Receipt("R-3")
+        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF") ' where cups-pdf puts the pages
+        Dim before = If(Directory.Exists(folder), Directory.GetFiles(folder, "*.pdf"), {})
+        General_Class.Set_PrintInfo("FEES RECEIPT", "R-3", True) ' its Flag True path: printed without the preview
+        Dim printed As String = Nothing
+        Dim stopAt = Date.Now.AddSeconds(60)
+        Do While printed Is Nothing AndAlso Date.Now < stopAt
+            Ui.Pump(200)
+            If Directory.Exists(folder) Then printed = Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault()
+        Loop
+        Assert.NotNull(printed)
+        Ui.Pump(500) ' cups-pdf may still be writing it
+        Using p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & printed & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text = p.StandardOutput.ReadToEnd()
+            Assert.Contains("R-3", text)
+            Assert.Contains("Meena", text)
+            Assert.Contains("1250.00", text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheGraphicLayoutAndAReprintByReceiptID()
         Dim id = Receipt("R-2")
         Dim gui = VelroVex.My.MyProject.Forms.GUI_Voucher
