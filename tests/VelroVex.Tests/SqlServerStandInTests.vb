@@ -1,9 +1,9 @@
 Imports System.Data.SqlClient
 
 ''' <summary>The SQL Server stand-in, reached through System.Data.SqlClient as the program reaches it, on a database
-''' restored from agsdefaultbunk; the queries are the program's own, taken verbatim from src/.</summary>
+''' restored from agsdefaultbunk as the tests' schools are; the queries are the program's own, taken verbatim from src/.</summary>
 Public Class SqlServerStandInTests
-    Private Shared ReadOnly Con As String = Db.Restore("STANDIN2526")
+    Private Shared ReadOnly Con As String = Session.School("STANDIN2526")
 
     Shared Sub New()
         Db.Exec(Con, "Insert Into Master_Class (Name) Values (N'10')")
