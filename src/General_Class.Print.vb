@@ -37,6 +37,7 @@ Partial Module General_Class
                 Doc.Print()
             Else
                 MAINFORM.PreviewTABOBject.Document = Doc
+                MAINFORM.PreviewTABOBject.PrintPreviewControl.InvalidatePreview() ' Mono keeps the pages of the last voucher
                 MAINFORM.PreviewTABOBject.Text = Doc.DocumentName
                 JoinPreviewPrint(MAINFORM.PreviewTABOBject)
                 MAINFORM.PreviewTABOBject.ShowDialog()

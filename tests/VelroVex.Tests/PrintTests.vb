@@ -19,15 +19,21 @@ Public Class PrintTests
         Return CInt(Db.Table(Con, "Select ID From Feesreceipt_Header Where VNo=@v", "@v", vno).Rows(0)(0))
     End Function
 
+    ''' <summary>The voucher a preview dialog shows once it has drawn its pages, or Nothing when its pages were not
+    ''' drawn from its document (a preview left from another voucher). Cancels the dialog as its window's close does.</summary>
+    Private Shared Function Drawn(f As Form) As VoucherDocument
+        Ui.Pump(200)
+        Dim doc = CType(CType(f, PrintPreviewDialog).Document, VoucherDocument)
+        f.DialogResult = DialogResult.Cancel
+        Return If(doc.PrintController IsNot Nothing AndAlso doc.PrintController.IsPreview, doc, Nothing)
+    End Function
+
     ''' <summary>Calls Set_PrintInfo as its callers do and returns the voucher the preview was showing.</summary>
     Private Shared Function Preview(type As String, vno As Object) As VoucherDocument
-        Dim shown As VoucherDocument = Nothing
-        Ui.OnDialog("PrintPreviewDialog", Sub(f)
-                                              shown = CType(CType(f, PrintPreviewDialog).Document, VoucherDocument)
-                                              f.Close()
-                                          End Sub)
+        Dim doc As VoucherDocument = Nothing
+        Ui.OnDialog("PrintPreviewDialog", Sub(f) doc = Drawn(f))
         General_Class.Set_PrintInfo(type, vno, False)
-        Return shown
+        Return doc
     End Function
 
     <Fact>
@@ -119,10 +125,7 @@ Public Class PrintTests
         Dim books = Db.Table(Con, "Select ID From Master_Book Where Name In ('Kurunthokai','Naladiyar') Order By ID")
         Dim shown As New List(Of VoucherDocument)
         For i = 1 To 2
-            Ui.OnDialog("PrintPreviewDialog", Sub(f)
-                                                  shown.Add(CType(CType(f, PrintPreviewDialog).Document, VoucherDocument))
-                                                  f.Close()
-                                              End Sub)
+            Ui.OnDialog("PrintPreviewDialog", Sub(f) shown.Add(Drawn(f)))
         Next
         Ui.OnDialog("frmBookIssue", Sub(f) f.BeginInvoke(Sub()
                                                              Dim s = CType(f, frmBookIssue)
