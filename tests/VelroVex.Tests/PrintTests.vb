@@ -22,10 +22,14 @@ Public Class PrintTests
     ''' <summary>The voucher a preview dialog shows once it has drawn its pages, or Nothing when its pages were not
     ''' drawn from its document (a preview left from another voucher). Cancels the dialog as its window's close does.</summary>
     Private Shared Function Drawn(f As Form) As VoucherDocument
-        Ui.Pump(200)
         Dim doc = CType(CType(f, PrintPreviewDialog).Document, VoucherDocument)
+        Dim drew = Function() doc.PrintController IsNot Nothing AndAlso doc.PrintController.IsPreview
+        Dim stopAt = Date.Now.AddSeconds(5)
+        Do Until drew() OrElse Date.Now > stopAt
+            Ui.Pump(20)
+        Loop
         f.DialogResult = DialogResult.Cancel
-        Return If(doc.PrintController IsNot Nothing AndAlso doc.PrintController.IsPreview, doc, Nothing)
+        Return If(drew(), doc, Nothing)
     End Function
 
     ''' <summary>Calls Set_PrintInfo as its callers do and returns the voucher the preview was showing.</summary>
