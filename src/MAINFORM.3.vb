@@ -123,9 +123,11 @@ Partial Public Class MAINFORM
             For I As Integer = 0 To AL.Length - 1
                 If AL(I).Contains(",") Then
                     Dim VR() As String = AL(I).Split(",")
-                    ' A key already loaded from the database makes Add throw; the Catch then skips
-                    ' every later entry in the file.
-                    GENERAL_OPTIONS_1.Add(VR(0), VR(1))
+                    ' A key already loaded from the database keeps its database value, and the
+                    ' file entry is skipped.
+                    If Not GENERAL_OPTIONS_1.ContainsKey(VR(0)) Then
+                        GENERAL_OPTIONS_1.Add(VR(0), VR(1))
+                    End If
                 End If
             Next
 
@@ -166,12 +168,12 @@ Partial Public Class MAINFORM
             ' Expects at least five comma-separated names for PRINTER1 to PRINTER5. With fewer,
             ' indexing throws, and the settings already assigned keep their new values.
             Dim STRR() As String = streamrw.ReadToEnd.Split(",")
+            streamrw.Close()
             My.Settings.PRINTER1 = STRR(0)
             My.Settings.PRINTER2 = STRR(1)
             My.Settings.PRINTER3 = STRR(2)
             My.Settings.PRINTER4 = STRR(3)
             My.Settings.PRINTER5 = STRR(4)
-            streamrw.Close()
         Catch ex As Exception
 
         End Try
