@@ -533,7 +533,7 @@ Partial Public Class MAINFORM
         TAMIL.Add("shoo", "ஷோ")
         TAMIL.Add("shau", "ஷௌ")
 
-        TAMIL.Add("Sh", " க்ஷ்")
+        TAMIL.Add("Sh", "க்ஷ்")
         TAMIL.Add("Sha", "க்ஷ")
         TAMIL.Add("Shaa", "க்ஷா")
         TAMIL.Add("Shi", "க்ஷி")
@@ -547,7 +547,7 @@ Partial Public Class MAINFORM
         TAMIL.Add("Shoo", "க்ஷோ")
         TAMIL.Add("Shau", "க்ஷௌ")
 
-        TAMIL.Add("x", " க்ஷ்")
+        TAMIL.Add("x", "க்ஷ்")
         TAMIL.Add("xa", "க்ஷ")
         TAMIL.Add("xaa", "க்ஷா")
         TAMIL.Add("xi", "க்ஷி")
