@@ -91,6 +91,7 @@ Public Class REP_CrystalReport
             ' On any failure the connection is closed and the viewer is left without a report
             ' source.
             General_Class.ConClosed()
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Sub StaffSubject()
@@ -134,6 +135,7 @@ Public Class REP_CrystalReport
             CrystalReportViewer1.ReportSource = RP
         Catch ex As Exception
             General_Class.ConClosed()
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Sub DefaultOption()
