@@ -44,7 +44,7 @@ Public Class frmAdd_Bus_Student
                 Lname.Tag = Dt.Rows(0).Item("Student")
                 Lname.Text = Dt.Rows(0).Item("Studentname")
                 Tbusroute.EditValue = Dt.Rows(0).Item("BusRoute")
-                tRemarks.Text = Dt.Rows(0).Item("Remarks")
+                tRemarks.Text = Dt.Rows(0).Item("Remarks").ToString()
                 If Val(Dt.Rows(0).Item("chk")) = 1 Then
                     enddate.EditValue = Dt.Rows(0).Item("enddate")
                     enddate.Visible = True
