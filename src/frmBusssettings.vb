@@ -25,7 +25,7 @@ Public Class frmBusssettings
                 LoadBuss()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -52,7 +52,7 @@ Public Class frmBusssettings
                 DGV.Rows(I).Cells(Delete.Name).Value = "Del"
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -97,7 +97,7 @@ Public Class frmBusssettings
                 LoadData()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -108,10 +108,12 @@ Public Class frmBusssettings
                 Dim ExistName As String = DGV.Rows(e.RowIndex).Cells(Particular.Name).Value
                 Dim ID As String = Val(DGV.Rows(e.RowIndex).Tag)
 ' Blank or all-space input loops back to the prompt. InputBox returns an empty string on Cancel,
-' so Cancel also re-prompts.
+' which ends the edit.
 EditLoop:
                 Dim NewName As String = InputBox("Enter Stop Name", "Stop Name", ExistName)
+                If NewName = "" Then Exit Sub
                 If NewName.Replace(" ", "") = "" Then GoTo EditLoop
+                If General_Class.SingleInteger("Select Count(*) From Master_Busroute Where Name='" & NewName.Replace("'", "''") & "' And ID<>'" & ID & "'", False) <> 0 Then MsgBox("Stop Name Already Exists") : Exit Sub
                 General_Class.Cmd_Execute("Update master_busroute Set Name='" & NewName.Replace("'", "''") & "' Where ID='" & ID & "'")
                 ' Runs after the stop rename because it reads the new name back from
                 ' Master_Busroute. Bus Fees entries for this route are renamed to stop name, a
@@ -126,7 +128,7 @@ EditLoop:
                     Dim ID As String = Val(DGV.Rows(e.RowIndex).Tag)
                     ' The stop is deleted only when all three counts are zero. VB's And does not
                     ' short-circuit, so all three queries always run.
-                    If General_Class.SingleInteger("SELECT COUNT(*) FROM FEESRECEIPT_BODY WHERE CLASSFEES=(SELECT ID FROM MASTER_CLASSFEES WHERE ROUTEID='" & ID & "')", False) = 0 And General_Class.SingleInteger("SELECT COUNT(*) FROM MASTER_CLASSFEES WHERE ROUTEID='" & ID & "'", False) = 0 And General_Class.SingleInteger("SELECT COUNT(*) FROM MASTER_STUDENTCLASSFEES WHERE ROUTEID='" & ID & "'", False) = 0 Then
+                    If General_Class.SingleInteger("SELECT COUNT(*) FROM FEESRECEIPT_BODY WHERE CLASSFEES IN (SELECT ID FROM MASTER_CLASSFEES WHERE ROUTEID='" & ID & "')", False) = 0 And General_Class.SingleInteger("SELECT COUNT(*) FROM MASTER_CLASSFEES WHERE ROUTEID='" & ID & "'", False) = 0 And General_Class.SingleInteger("SELECT COUNT(*) FROM MASTER_STUDENTCLASSFEES WHERE ROUTEID='" & ID & "'", False) = 0 Then
                         General_Class.Cmd_Execute("Delete From master_busroute Where ID='" & ID & "'")
                         LoadData()
                     Else
@@ -146,7 +148,9 @@ EditLoop:
                 Dim ID As String = Val(BDgv.Rows(e.RowIndex).Tag)
 EditLoop:
                 Dim NewName As String = InputBox("Enter Bus Name", "Bus Name", ExistName)
+                If NewName = "" Then Exit Sub
                 If NewName.Replace(" ", "") = "" Then GoTo EditLoop
+                If General_Class.SingleInteger("Select Count(*) From Master_Bus Where Name='" & NewName.Replace("'", "''") & "' And ID<>'" & ID & "'", False) <> 0 Then MsgBox("Bus Name Already Exists") : Exit Sub
 
                 General_Class.Cmd_Execute("Update master_bus Set Name='" & NewName.Replace("'", "''") & "' Where ID='" & ID & "'")
 
