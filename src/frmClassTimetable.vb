@@ -77,7 +77,9 @@ Public Class frmClassTimetable
                 Next
             Next
         Catch ex As Exception
-
+            Me.DGV.ReadOnly = True
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         Try
             Dim Dt1 As New DataTable
@@ -137,12 +139,10 @@ Public Class frmClassTimetable
     ''' </summary>
     Private Sub SDGV_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles SDGV.CellMouseClick
         Try
-            If SDGV.Columns(e.ColumnIndex).Name = Teacher.Name Then
+            If SDGV.Columns(e.ColumnIndex).Name = Teacher.Name AndAlso Val(SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag) <> 0 Then
                 Dim F As New SEARCHDIALOG
                 F.Tag = "STAFF"
                 If F.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Value = F.SEARCHTXT.Text
-                    SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Tag = F.SEARCHTXT.Tag
                     Dim Did As Integer = Val(SDGV.Rows(e.RowIndex).Tag)
                     Dim X As Boolean = False
                     If Did <> 0 Then '--Update
@@ -152,9 +152,15 @@ Public Class frmClassTimetable
                         X = Cmd_Execute("Insert Into TimeTable_Classstaff(Class,Section,Subject,Teacher)Values('" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) _
                                         & "' , '" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' , '" & SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag & "' , '" & Val(F.SEARCHTXT.Tag) & "')")
                     End If
-                    ' Re-reads the record ID so that a later pick on the same row updates the
-                    ' record instead of inserting another one.
-                    SDGV.Rows(e.RowIndex).Tag = SingleInteger("Select ID from TimeTable_Classstaff Where Class='" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) & "' And Section='" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' And Subject='" & SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag & "' And Teacher='" & Val(F.SEARCHTXT.Tag) & "'", False)
+                    If X Then
+                        SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Value = F.SEARCHTXT.Text
+                        SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Tag = F.SEARCHTXT.Tag
+                        ' Re-reads the record ID so that a later pick on the same row updates the
+                        ' record instead of inserting another one.
+                        SDGV.Rows(e.RowIndex).Tag = SingleInteger("Select ID from TimeTable_Classstaff Where Class='" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) & "' And Section='" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' And Subject='" & SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag & "' And Teacher='" & Val(F.SEARCHTXT.Tag) & "'", False)
+                    Else
+                        MsgBox("Teacher Assignment Failed")
+                    End If
                 End If
             End If
         Catch ex As Exception
@@ -185,7 +191,8 @@ Public Class frmClassTimetable
             Dim I As Integer = DGV.CurrentRow.Index
             ' The typed text is matched as a prefix. SSID holds the full name, which replaces the
             ' typed text once the save succeeds.
-            Dim SID As Integer = SingleInteger("Select ID from Grouptable where type='Subject' And GroupName Like '" & Replace(DGV.CurrentCell.Value & "", "'", "''") & "%'", False)
+            Dim SID As Integer = 0
+            If Trim(DGV.CurrentCell.Value & "") <> "" Then SID = SingleInteger("Select ID from Grouptable where type='Subject' And GroupName Like '" & Replace(DGV.CurrentCell.Value & "", "'", "''") & "%'", False)
             Dim SSID As String = SingleString("Select GroupName from Grouptable where type='Subject' And ID='" & SID & "'")
             Dim TID As Integer = SingleInteger("Select Teacher from TimeTable_Classstaff where Subject= '" & SID & "' And  Class='" & Val(DGV.Rows(I).Cells(DClass.Name).Value) & "' And  Section='" & Val(DGV.Rows(I).Cells(DSection.Name).Value) & "'", False)
             Dim CD As String = DGV.Columns(e.ColumnIndex).Name
@@ -196,7 +203,7 @@ Public Class frmClassTimetable
             Dim Res As Boolean = False
             ' Header rows and any row without a period number give Pd 0 and are never saved.
             If Pd <> 0 Then
-                If 0 <> SinTID Then
+                If 0 <> SinTID AndAlso TID <> 0 Then
                     Dim SName As String = SingleString("Select (Select Name from Master_Section Where ID=M.Section) from TimeTable_ClassPeriod M where Teacher= '" & TID & "'And Period='" & Pd & "' And StudyDay='" & CD & "' ")
                     Dim TName As String = SingleString("Select Name from Master_Account M where ID= '" & TID & "' ")
                     ' On a clash the old subject is restored and nothing is written.
