@@ -12,7 +12,7 @@ Public Class frmClasssearch
 
             SectionStr = ""
             For i As Integer = 0 To Classeschk.CheckedItems.Count - 1
-                SectionStr = SectionStr & (",'" & Classeschk.CheckedItems(i) & "'")
+                SectionStr = SectionStr & (",'" & CStr(Classeschk.CheckedItems(i)).Replace("'", "''") & "'")
             Next
             If Classeschk.CheckedItems.Count <> 0 Then
                 ' Drops the leading comma, e.g. ",'I','II'" becomes "'I','II'".
@@ -80,7 +80,7 @@ Public Class frmClasssearch
             End If
 
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
