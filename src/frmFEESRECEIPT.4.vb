@@ -32,9 +32,9 @@ Partial Public Class frmFEESRECEIPT
             End If
             Dim Name As String = SingleString("Select Name From Master_Classfees Where ID='" & DR.Rows(I)("Classfees") & "'")
             Dim Description As String = SingleString("Select Description From Master_StudentClassfees Where ID='" & DR.Rows(I)("Studentfees") & "'")
-            Dim Paid As Decimal = SingleInteger("Select Paid From Master_StudentClassfees Where ID='" & DR.Rows(I)("Studentfees") & "'", False)
-            Balance = SingleInteger("Select Balance From Master_StudentClassfees Where ID='" & DR.Rows(I)("Studentfees") & "'", False)
-            Amt = SingleInteger("Select Amount From Master_StudentClassfees Where ID='" & DR.Rows(I)("Studentfees") & "'", False)
+            Dim Paid As Decimal = CDec(Val(SingleString("Select Paid From Master_StudentClassfees Where ID='" & DR.Rows(I)("Studentfees") & "'")))
+            Balance = CDec(Val(SingleString("Select Balance From Master_StudentClassfees Where ID='" & DR.Rows(I)("Studentfees") & "'")))
+            Amt = CDec(Val(SingleString("Select Amount From Master_StudentClassfees Where ID='" & DR.Rows(I)("Studentfees") & "'")))
             PGrid.Rows(I).Tag = DR.Rows(I)("Studentfees")
             PGrid.Rows(I).Cells("Particular").Value = Name
             PGrid.Rows(I).Cells("Particular").Tag = DR.Rows(I)("Classfees")
@@ -53,6 +53,7 @@ Partial Public Class frmFEESRECEIPT
                     LMode.ForeColor = Color.OrangeRed
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
             PGrid.Focus()
             RowSummations(I)
@@ -95,6 +96,7 @@ Partial Public Class frmFEESRECEIPT
                 End If
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -146,13 +148,13 @@ Partial Public Class frmFEESRECEIPT
     End Sub
 
     Private Sub BTNSaveTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSaveTemplate.Click
-        Dim Done As Boolean = False
+        Dim Done As Boolean = True
         Dim GridID As String = "FEESRECEIPT"
         For I = 0 To PGrid.ColumnCount - 1
             If SingleInteger("Select Count(*) From GridAdjustment Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & GridID & "'", False) = 0 Then
-                Done = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & GridID & "','" & PGrid.Columns(I).Name & "','" & PGrid.Columns(I).Width & "','" & (PGrid.Columns(I).HeaderText) & "','" & (PGrid.Columns(I).Visible) & "','" & (PGrid.Columns(I).DisplayIndex) & "')")
+                Done = Cmd_Execute("Insert Into GridAdjustment(GridName,Field,Width,LabelName,Visiblity,Display_at)Values('" & GridID & "','" & PGrid.Columns(I).Name & "','" & PGrid.Columns(I).Width & "','" & (PGrid.Columns(I).HeaderText) & "','" & (PGrid.Columns(I).Visible) & "','" & (PGrid.Columns(I).DisplayIndex) & "')") And Done
             Else
-                Done = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(I).Width & "' Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & GridID & "'")
+                Done = Cmd_Execute("Update GridAdjustment Set Width='" & PGrid.Columns(I).Width & "' Where Field='" & PGrid.Columns(I).Name & "' And GridName='" & GridID & "'") And Done
             End If
         Next
         If Done = True Then
