@@ -104,7 +104,9 @@ Public Class frmFeesAssign
                 Next
             End If
 
-        Catch
+        Catch ex As Exception
+            Me.DGV.Rows.Clear()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -186,7 +188,8 @@ Public Class frmFeesAssign
                 End If
 
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
