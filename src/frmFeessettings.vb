@@ -54,10 +54,11 @@ Public Class frmFeessettings
                 ' gives 0.
                 ID = Val(Me.DGV.Rows(e.RowIndex).Tag)
 ReEdit:
-                ' InputBox returns an empty string on Cancel as well, so the prompt repeats until
-                ' a non-blank name is entered.
+                ' InputBox returns an empty string on Cancel, which ends the edit; a name made only
+                ' of spaces makes the prompt repeat.
                 F = InputBox("Enter Fees", "Fees", FEESNAME)
 
+                If F = "" Then Exit Sub
                 If F.Replace(" ", "") = "" Then GoTo ReEdit
 
                 Dim GroupName, Description, FeesTerm As String
@@ -210,7 +211,7 @@ ReEdit:
                 ' Only the INDIVIDUAL type also gets a class-fee row, with amount 0, both dates
                 ' set to today and the private category whatever the checkbox says.
                 If feestype.Text = "INDIVIDUAL" And euery = True Then
-                    Call General_Class.Cmd_Execute("INSERT INTO MASTER_CLASSFEES (Name,Groupname ,Description ,Startdate ,LastDate ,Amount ,Financialyear ,Feestype ,Feesterm,FeesCategory )Values('" & SqlText(fees.Text) & "','INDIVIDUAL' ,'" & SqlText(fees.Text) & "' ,'" & Format(Now.Date, "yyyy-MM-dd") & "' ,'" & Format(Now.Date, "yyyy-MM-dd") & "' ,0 ,'" & MAINFORM.FinancialYear & "' ,'" & SqlText(fees.Text) & "','INDIVIDUAL','PRIVATESTUDYFEES' )")
+                    Call General_Class.Cmd_Execute("INSERT INTO MASTER_CLASSFEES (Name,Groupname ,Description ,Startdate ,LastDate ,Amount ,Financialyear ,Feestype ,Feesterm,FeesCategory )Values('" & SqlText(fees.Text) & "','INDIVIDUAL' ,'" & SqlText(fees.Text) & "' ,'" & Format(Now.Date, "yyyy-MM-dd") & "' ,'" & Format(Now.Date, "yyyy-MM-dd") & "' ,0 ,'" & MAINFORM.FinancialYear & "' ,'INDIVIDUAL','" & SqlText(fees.Text) & "','PRIVATESTUDYFEES' )")
                     Call General_Class.CMD_CLASSFEES_INSERT(0)
                 End If
 
