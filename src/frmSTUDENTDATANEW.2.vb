@@ -217,7 +217,7 @@ Partial Public Class frmSTUDENTDATANEW
                     ' Fixed list sorted alphabetically; the values are stored exactly as spelled
                     ' here.
                     f.Query = "With T as (select 'VAN' AS Vehicle " & _
-                        "Union All select 'AUTO' Union All select 'CAR' Union All select 'BUS' Union All select 'BIKE' Union All select 'CYLCE' Union All select 'PARENTS' Union All select 'WALK' ) Select 0 as ID,Vehicle From T where Vehicle <>'' Order By Vehicle"
+                        "Union All select 'AUTO' Union All select 'CAR' Union All select 'BUS' Union All select 'BIKE' Union All select 'CYCLE' Union All select 'PARENTS' Union All select 'WALK' ) Select 0 as ID,Vehicle From T where Vehicle <>'' Order By Vehicle"
 
                     If f.ShowDialog = DialogResult.OK Then
                         Othertransporttxt.Text = f.Quota
