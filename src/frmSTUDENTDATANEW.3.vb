@@ -79,19 +79,6 @@ Partial Public Class frmSTUDENTDATANEW
                 Exit Sub
             End If
         End Using
-        ' A "TC" class and an unsaved student (LID 0) skip the fee move, as do re-picks of the
-        ' same class.
-        If Class_Name.ToUpper <> "TC" Then
-            If Val(LID.Text) <> 0 Then
-                If oldclass <> ClassID Then
-                    ' Fees are moved as soon as the class is picked, before a section is chosen.
-                    ' If the section dialog below is cancelled, the moved fees and ClassChanged
-                    ' stay set while LClass keeps its old text.
-                    ChangeClass(oldclass, ClassID, Val(LID.Text))
-                    ClassChanged = True
-                End If
-            End If
-        End If
         Using frm As New frmSEARCH
             frm.Query = "SELECT  ID,Name as Section,RoomNo,RoomName  FROM [Master_Section] Where Name Like '#values#%' and Class='" & ClassID & "'  Order By ID"
             If frm.ShowDialog = DialogResult.OK Then
@@ -104,6 +91,18 @@ Partial Public Class frmSTUDENTDATANEW
                 Exit Sub
             End If
         End Using
+        ' A "TC" class and an unsaved student (LID 0) skip the fee move, as do re-picks of the
+        ' same class.
+        If Class_Name.ToUpper <> "TC" Then
+            If Val(LID.Text) <> 0 Then
+                If oldclass <> ClassID Then
+                    ' Fees are moved only after a section has been chosen for the new class.
+                    ChangeClass(oldclass, ClassID, Val(LID.Text))
+                    ClassChanged = True
+                    oldclass = ClassID
+                End If
+            End If
+        End If
     End Sub
 
     Public Sub ChangeClass(ByVal OldClass As Integer, ByVal newClass As Integer, ByVal StudID As Integer)
@@ -246,9 +245,10 @@ Partial Public Class frmSTUDENTDATANEW
 
     Private Sub SerialNO_Click(sender As Object, e As EventArgs) Handles SerialNO.Click
         Try
-            Dim cap As String = InputBox("Enter Serial No", Val(SerialNO.Text))
+            Dim cap As String = InputBox("Enter Serial No", "", Val(SerialNO.Text))
+            If cap = "" Then Exit Sub
             SerialNO.Text = cap
-            ' Cancelled or non-numeric input gives Val 0, so 0 is stored while the label shows the
+            ' Non-numeric input gives Val 0, so 0 is stored while the label shows the
             ' raw text.
             Dim rs As Boolean = Cmd_Execute("Update  Master_Student Set SerialNo='" & Val(SerialNO.Text) & "' Where ID='" & id & "'")
         Catch ex As Exception
@@ -277,7 +277,7 @@ Partial Public Class frmSTUDENTDATANEW
     Private Sub buschk_CheckStateChanged(sender As Object, e As EventArgs) Handles buschk.CheckStateChanged
         If buschk.CheckState = CheckState.Unchecked Then
             ' The bus can be removed only when no receipt exists for this route's fees this year.
-            ' If a receipt exists, nothing is deleted and no message is shown.
+            ' If a receipt exists, nothing is deleted, a message is shown and the box is ticked again.
             If SingleInteger("Select Count(*) from Feesreceipt_Body Where Studentfees  in (Select Id From Master_StudentClassfees Where RouteID='" & Val(busroutetxt.Tag) & "' And Student='" & Val(LID.Text) & "' And AcademicYear='" & MAINFORM.FinancialYear & "')", False) = 0 Then
 
                 If MsgBox("Confirm To Remove Bus Transport from This Student", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -293,6 +293,9 @@ Partial Public Class frmSTUDENTDATANEW
                     buschk.CheckState = CheckState.Checked
                 End If
 
+            Else
+                MsgBox("Fees Already Paid For This Bus Route")
+                buschk.CheckState = CheckState.Checked
             End If
         End If
     End Sub
