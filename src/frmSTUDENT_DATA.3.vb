@@ -237,19 +237,6 @@ EMIStxt.Leave, aadhartxt.Leave, Admissiontxt.Leave, Nametxt.Leave, Tamilnametxt.
                 Exit Sub
             End If
         End Using
-        ' No fee move when the chosen class is named TC, compared case-insensitively. Only the
-        ' labels change.
-        If CName.ToUpper <> "TC" Then
-            ' A student with no ID yet has no fee rows to move.
-            If Val(LID.Text) <> 0 Then
-                If oldclass <> Classid Then
-                    ' Fees are moved here, before the section is picked. Cancelling the section
-                    ' dialog leaves them moved while LClass keeps its old text and Tag.
-                    ChangeClass(oldclass, Classid, Val(LID.Text))
-                    ClassChanged = True
-                End If
-            End If
-        End If
         Using Dr As New frmSEARCH
             ' Sections are limited to the class just picked.
             Dr.Query = "SELECT  ID,Name as Section,RoomNo,RoomName  FROM [Master_Section] Where Name Like '#values#%' and Class='" & Classid & "'  Order By ID"
@@ -259,6 +246,20 @@ EMIStxt.Leave, aadhartxt.Leave, Admissiontxt.Leave, Nametxt.Leave, Tamilnametxt.
                 Exit Sub
             End If
         End Using
+        ' No fee move when the chosen class is named TC, compared case-insensitively. Only the
+        ' labels change.
+        If CName.ToUpper <> "TC" Then
+            ' A student with no ID yet has no fee rows to move.
+            If Val(LID.Text) <> 0 Then
+                If oldclass <> Classid Then
+                    ' Fees are moved here, after the section is picked. Cancelling the section
+                    ' dialog leaves them unmoved along with LClass's old text and Tag.
+                    ChangeClass(oldclass, Classid, Val(LID.Text))
+                    ClassChanged = True
+                    oldclass = Classid
+                End If
+            End If
+        End If
 
     End Sub
     ''' <summary>
@@ -279,10 +280,9 @@ EMIStxt.Leave, aadhartxt.Leave, Admissiontxt.Leave, Nametxt.Leave, Tamilnametxt.
                     NewClassfeesID = SingleString("Select ID from Master_Classfees where Class =" & newClass & " And Financialyear='" & MAINFORM.FinancialYear & "'  And Description ='" & Dt_Fees.Rows(i).Item(1).ToString.Replace("'", "''") & "'")
                     ' Only rows where both the old and the new fee ID are positive are moved.
                     If NewClassfeesID > 0 And ClassfeesID > 0 Then
-                        ' The student's row keeps the old fee's GroupName, Description and Amount
-                        ' and only points at the new fee ID. If the old fee was 5000 and the same
-                        ' description costs 6000 in the new class, the row still says 5000.
-                        Cmd_Execute("UPDATE  Master_StudentClassfees SET Classfees  =" & NewClassfeesID & ",GroupName='" & Dt_Fees.Rows(i).Item("Groupname").ToString.Replace("'", "''") & "' ,Description='" & Dt_Fees.Rows(i).Item("Description").ToString.Replace("'", "''") & "',Amount='" & Val(Dt_Fees.Rows(i).Item("Amount")) & "' WHERE Student =" & StudID & " AND Classfees=" & ClassfeesID)
+                        ' The student's row points at the new fee ID and takes the new fee's
+                        ' GroupName and Amount; the Description is the same by the match above.
+                        Cmd_Execute("UPDATE  Master_StudentClassfees SET Classfees  =" & NewClassfeesID & ",GroupName=(Select GroupName From Master_Classfees Where ID=" & NewClassfeesID & ") ,Description='" & Dt_Fees.Rows(i).Item("Description").ToString.Replace("'", "''") & "',Amount=(Select Amount From Master_Classfees Where ID=" & NewClassfeesID & ") WHERE Student =" & StudID & " AND Classfees=" & ClassfeesID)
                         ' Receipts already paid against the old fee follow it to the new fee, so
                         ' payments stay linked to the student's current fee rows.
                         Cmd_Execute("UPDATE  Feesreceipt_Body SET Classfees =" & NewClassfeesID & " WHERE Student =" & StudID & " AND Classfees =" & ClassfeesID)
