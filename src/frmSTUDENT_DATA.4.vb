@@ -94,6 +94,7 @@ Partial Public Class frmSTUDENT_DATA
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
 
         End Try
@@ -145,9 +146,10 @@ Partial Public Class frmSTUDENT_DATA
     Private Sub SerialNO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SerialNO.Click
 
         Try
-            Dim Serialno_str As String = InputBox("Enter Serial No", Val(SerialNO.Text))
+            Dim Serialno_str As String = InputBox("Enter Serial No", , SerialNO.Text)
+            If Serialno_str = "" Then Exit Sub
             SerialNO.Text = Serialno_str
-            ' Val turns cancelled or non-numeric input into 0, and that 0 is what gets stored. The
+            ' Val turns non-numeric input into 0, and that 0 is what gets stored. The
             ' label keeps the raw text.
             Dim Cancel As Boolean = General_Class.Cmd_Execute("Update  Master_Student Set SerialNo='" & Val(SerialNO.Text) & "' Where ID='" & id & "'")
         Catch ex As Exception
@@ -186,7 +188,7 @@ Partial Public Class frmSTUDENT_DATA
         If buschk.CheckState = CheckState.Unchecked Then
 
             ' Bus transport can be removed only while no receipt lines exist for this route's fees
-            ' this year. Otherwise nothing happens and the box stays unchecked.
+            ' this year. Otherwise a message is shown and the box is ticked again.
             If General_Class.SingleInteger("Select Count(*) from Feesreceipt_Body Where Studentfees  in (Select Id From Master_StudentClassfees Where RouteID='" & Val(busroutetxt.Tag) & "' And Student='" & Val(LID.Text) & "' And AcademicYear='" & Replace(MAINFORM.FinancialYear, "'", "''") & "')", False) = 0 Then
                 If MsgBox("Confirm To Remove Bus Transport from This Student", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     General_Class.Cmd_Execute("Delete From Master_StudentClassfees Where RouteID='" & Val(busroutetxt.Tag) & "' And Student='" & Val(LID.Text) & "' And AcademicYear='" & Replace(MAINFORM.FinancialYear, "'", "''") & "'")
@@ -199,6 +201,9 @@ Partial Public Class frmSTUDENT_DATA
                     ' Re-checking the box fires this handler again, but it acts only on Unchecked.
                     buschk.CheckState = CheckState.Checked
                 End If
+            Else
+                MsgBox("Fees Already Paid For This Bus Route")
+                buschk.CheckState = CheckState.Checked
             End If
         End If
 
