@@ -7,7 +7,7 @@ Partial Public Class frmSTUDENT_DATA
         Try
             ' Amount shows opening balance plus amount, with a missing value counted as 0. Style
             ' 103 formats the dates as dd/mm/yyyy text.
-            DT = General_Class.Get_Datatable("SELECT ID,(Select Name from Master_Classfees where MS.Classfees=ID ) as Classfees,convert(Nvarchar(20),Startdate,103) as StartDate,convert(Nvarchar(20),LastDate,103) as LastDate,[Description],ISNULL(OPENINGBALANCE,0)+isnull(Amount,0) as Amount,IsNull(Discount,0) as Discount,isNull(ReasonofDiscount,0) as ReasonofDiscount,IsNull(Penaltyamount,0) as Penaltyamount,IsNull(Paid,0) as Paid,Balance  FROM Master_StudentClassfees MS WHERE Student='" & LID.Text.Replace("'", "''") & "' ")
+            DT = General_Class.Get_Datatable("SELECT ID,(Select Name from Master_Classfees where MS.Classfees=ID ) as Classfees,convert(Nvarchar(20),Startdate,103) as StartDate,convert(Nvarchar(20),LastDate,103) as LastDate,[Description],ISNULL(OPENINGBALANCE,0)+isnull(Amount,0) as Amount,IsNull(Discount,0) as Discount,isNull(ReasonofDiscount,0) as ReasonofDiscount,IsNull(Penaltyamount,0) as Penaltyamount,IsNull(Paid,0) as Paid,IsNull(Balance,0) as Balance  FROM Master_StudentClassfees MS WHERE Student='" & LID.Text.Replace("'", "''") & "' ")
             For I = 0 To DT.Rows.Count - 1
                 DGV.Rows.Add()
                 ' The row Tag holds the fee record ID, which DGV_CellEndEdit uses to pick the
@@ -30,6 +30,7 @@ Partial Public Class frmSTUDENT_DATA
                 DGV.Rows.Item(I).Cells("Balance").Tag = Val(DT.Rows(I)("Balance"))
             Next
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
 
     End Sub
