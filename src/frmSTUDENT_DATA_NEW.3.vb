@@ -255,9 +255,15 @@ Partial Public Class frmSTUDENT_DATA_NEW
                             LClass.Tag = NewClass
                             LSection.Text = SE.LName.Text
                             LSection.Tag = SE.LName.Tag
-                            ChangeClass(oldclass, NewClass, Val(LID.Text), Val(LSection.Tag))
+                            Try
+                                ChangeClass(oldclass, NewClass, Val(LID.Text), Val(LSection.Tag))
+                            Catch ex As Exception
+                                MsgBox(ex.Message)
+                                Exit Sub
+                            End Try
                             ' ClassChanged is set even when ChangeClass moved no fees.
                             ClassChanged = True
+                            oldclass = NewClass
                         Else
                             Exit Sub
                         End If
@@ -268,8 +274,8 @@ Partial Public Class frmSTUDENT_DATA_NEW
 
     End Sub
     ''' <summary>
-    ''' Each statement runs on its own, with no transaction around them. Any error ends the method
-    ''' without a message, and updates that already ran stay applied.
+    ''' Each statement runs on its own, with no transaction around them. An error outside the fee
+    ''' loop ends the method and is raised to the caller, and updates that already ran stay applied.
     ''' </summary>
     Public Sub ChangeClass(ByVal OldClass As Integer, ByVal newClass As Integer, ByVal StudID As Integer, ByVal Sec As Integer)
         Try
@@ -288,28 +294,26 @@ Partial Public Class frmSTUDENT_DATA_NEW
                     ' moved. That row is skipped, either by the ID check or by the inner Catch.
                     Dim NewID As Integer = General_Class.SingleString("Select ID from Master_Classfees where Class =" & (newClass) & " And Financialyear='" & MAINFORM.FinancialYear & "'  And Description ='" & DT.Rows(i)(1).ToString.Replace("'", "''") & "'")
                     If NewID > 0 And OldID > 0 Then
-                        ' GroupName, Description and Amount are copied from the old class's fee
-                        ' row. The student's row keeps those old values while pointing at the new
-                        ' fee ID. For example, old fee 12 "Tuition" with Amount 1500 maps to the
-                        ' new class's "Tuition" fee 40, and the student's row becomes Classfees 40
-                        ' with Amount 1500.
-                        General_Class.Cmd_Execute("UPDATE  Master_StudentClassfees SET Classfees  =" & NewID & ",GroupName='" & DT.Rows(i)("Groupname").ToString.Replace("'", "''") & "' ,Description='" & DT.Rows(i)("Description").ToString.Replace("'", "''") & "',Amount='" & Val(DT.Rows(i)("Amount")) & "' WHERE Student =" & StudID & " AND Classfees=" & OldID & " ")
+                        ' GroupName and Amount are taken from the new class's fee row, and
+                        ' Description is the matched name. For example, old fee 12 "Tuition" maps
+                        ' to the new class's "Tuition" fee 40, and the student's row becomes
+                        ' Classfees 40 with fee 40's Amount.
+                        General_Class.Cmd_Execute("UPDATE  Master_StudentClassfees SET Classfees  =" & NewID & ",GroupName=(Select GroupName From Master_Classfees Where ID=" & NewID & ") ,Description='" & DT.Rows(i)("Description").ToString.Replace("'", "''") & "',Amount=(Select Amount From Master_Classfees Where ID=" & NewID & ") WHERE Student =" & StudID & " AND Classfees=" & OldID & " ")
                         General_Class.Cmd_Execute("UPDATE  Feesreceipt_Body SET Classfees =" & NewID & " WHERE Student =" & StudID & " AND Classfees =" & OldID)
                         Donefeesupdate = True
                     End If
                 Catch ex As Exception
                 End Try
             Next
-            ' The student's class and section change only when at least one fee was remapped. If
-            ' the old class has no fees this year, or none match by Description, Master_Student
-            ' keeps the old class even though the labels already show the new one.
+            ' The student's class and section always change. The fee rows' class is updated and
+            ' fees inserted only when at least one fee was remapped.
+            General_Class.Cmd_Execute("UPDATE  Master_Student SET Class =" & newClass & ",Section='" & Sec & "' WHERE ID =" & StudID)
             If Donefeesupdate = True Then
-                General_Class.Cmd_Execute("UPDATE  Master_Student SET Class =" & newClass & ",Section='" & Sec & "' WHERE ID =" & StudID)
                 General_Class.Cmd_Execute("UPDATE  Master_StudentClassfees SET Class =" & newClass & " WHERE Student =" & StudID)
                 General_Class.CMD_CLASSFEES_INSERT(StudID)
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
