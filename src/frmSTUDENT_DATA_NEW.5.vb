@@ -33,10 +33,12 @@ Partial Public Class frmSTUDENT_DATA_NEW
                 DGV.Rows(I).Cells("Penaltyamount").Value = Val(dt.Rows(I)("Penaltyamount"))
                 DGV.Rows(I).Cells("Paid").Value = Val(dt.Rows(I)("Paid"))
                 DGV.Rows(I).Cells(Openingbalance.Name).Value = Val(dt.Rows(I)("Openingbalance"))
+                DGV.Rows(I).Cells(Openingbalance.Name).Tag = Val(dt.Rows(I)("Openingbalance"))
                 DGV.Rows(I).Cells("Balance").Value = Val(dt.Rows(I)("Balance"))
                 DGV.Rows(I).Cells("Balance").Tag = Val(dt.Rows(I)("Balance"))
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -47,10 +49,10 @@ Partial Public Class frmSTUDENT_DATA_NEW
             Dim I As Integer = e.RowIndex
             ' Gold header marks rows changed since the grid was loaded.
             DGV.CurrentRow.HeaderCell.Style.BackColor = Color.Gold
-            ' Balance is Amount plus OpeningBalance minus only the change in Discount since load,
-            ' e.g. 1000 + 200 - (150 - 100) = 1150. The Discount Tag is not reset here, so each
-            ' edit is measured against the loaded discount.
-            DGV.CurrentRow.Cells("Balance").Value = Val(DGV.CurrentRow.Cells(Amount.Name).Value) + Val(DGV.CurrentRow.Cells("OpeningBalance").Value) - (Val(DGV.CurrentRow.Cells("Discount").Value) - Val(DGV.CurrentRow.Cells("Discount").Tag))
+            ' Balance is the loaded balance plus the change in OpeningBalance minus the change in
+            ' Discount since load, e.g. 600 + (250 - 200) - (150 - 100) = 600. The Tags are not
+            ' reset here, so each edit is measured against the loaded values.
+            DGV.CurrentRow.Cells("Balance").Value = Val(DGV.CurrentRow.Cells("Balance").Tag) + (Val(DGV.CurrentRow.Cells("OpeningBalance").Value) - Val(DGV.CurrentRow.Cells("OpeningBalance").Tag)) - (Val(DGV.CurrentRow.Cells("Discount").Value) - Val(DGV.CurrentRow.Cells("Discount").Tag))
             Cmd_Execute("Update Master_StudentClassfees Set Discount='" & Val(DGV.Rows(I).Cells("Discount").Value) & "',OpeningBalance='" & Val(DGV.Rows(I).Cells("OpeningBalance").Value) & "',ReasonofDiscount='" & Replace(Convert.ToString(DGV.Rows(I).Cells("ReasonofDiscount").Value), "'", "''") & "' Where ID='" & Val(DGV.Rows(I).Tag) & "'")
             CMD_UPDATE(" and Student=" & Val(LID.Text))
         End If
@@ -71,7 +73,7 @@ Partial Public Class frmSTUDENT_DATA_NEW
         Try
             Dim FRM As New frmSEARCH
             ' Offers only the listed fee types, and only those for the student's own class.
-            FRM.Query = "Select ID,Name from Master_Classfees  where Feestype in ('Extracurricular Fees','Individual Feesa','Uniform Fees','Book Fees') and class=(select class from master_student where id='" & Replace(LID.Text, "'", "''") & "')"
+            FRM.Query = "Select ID,Name from Master_Classfees  where Feestype in ('Extracurricular Fees','INDIVIDUAL','Uniform Fees','Book Fees') and class=(select class from master_student where id='" & Replace(LID.Text, "'", "''") & "')"
             If FRM.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 If Cmd_Execute("INSERT INTO MASTER_STUDENTCLASSFEES(Student,Class ,Classfees,GroupName ,Startdate ,LastDate ,Description ,AcademicYear,Feestype,FeesTerm,Amount )SELECT '" & Val(LID.Text) & "' as Student,Class ,ID as Classfees,GroupName ,Startdate ,LastDate ,Description ,'" & Replace(Convert.ToString(MAINFORM.FinancialYear), "'", "''") & "' as AcademicYear,Feestype,FeesTerm,Amount  FROM MASTER_CLASSFEES WHERE ID=" & Val(FRM.QuotaID)) Then
                     ' Recalculation is limited to this student's records, and runs only after the
