@@ -575,7 +575,7 @@ Partial Class frmSTUDENT_DATA_NEW
         '
         Me.Studytxt.AutoCompleteCustomSource.AddRange(New String() {"ORDINARY", "BRILLIANT", "SLOW LEARNER", "SPORTS"})
         Me.Studytxt.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.Studytxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
+        Me.Studytxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
         Me.Studytxt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Studytxt.Font = New System.Drawing.Font("Arial Rounded MT Bold", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Studytxt.Location = New System.Drawing.Point(70, 557)
@@ -1189,7 +1189,7 @@ Partial Class frmSTUDENT_DATA_NEW
         '
         Me.Incometxt.AutoCompleteCustomSource.AddRange(New String() {"ORDINARY", "BRILLIANT", "SLOW LEARNER", "SPORTS"})
         Me.Incometxt.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.Incometxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
+        Me.Incometxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.None
         Me.Incometxt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Incometxt.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Incometxt.Location = New System.Drawing.Point(376, 21)
@@ -1556,7 +1556,7 @@ Partial Class frmSTUDENT_DATA_NEW
         '
         Me.aadhartxt.AutoCompleteCustomSource.AddRange(New String() {"ORDINARY", "BRILLIANT", "SLOW LEARNER", "SPORTS"})
         Me.aadhartxt.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.aadhartxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
+        Me.aadhartxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.None
         Me.aadhartxt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.aadhartxt.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.aadhartxt.Location = New System.Drawing.Point(57, 181)
