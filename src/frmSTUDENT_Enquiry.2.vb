@@ -161,6 +161,13 @@ Partial Public Class frmSTUDENT_Enquiry
             If Reqired <> "" Then MsgBox(" Required " & Reqired) : Exit Sub
         End If
 
+        If ClassChanged Then
+            Try
+                ChangeClass(oldclass, Val(LClass.Tag), Val(LID.Text))
+            Catch ex As Exception
+                MsgBox(ex.Message) : Exit Sub
+            End Try
+        End If
         ' This line is reached only when every check passes. The caller reads the fields after the
         ' dialog closes with OK.
         Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -186,20 +193,6 @@ Partial Public Class frmSTUDENT_Enquiry
         End Using
 
 
-        ' A class named TC, in any case, never moves an existing student. New records (LID of 0)
-        ' and unchanged classes are skipped too.
-        If ClassName.ToUpper <> "TC" Then
-            If Val(LID.Text) <> 0 Then
-                If oldclass <> ClassID Then
-                    ' These updates are written at once, before a section is chosen and before OK.
-                    ' Cancelling afterwards does not undo them.
-                    ChangeClass(oldclass, ClassID, Val(LID.Text))
-                    ClassChanged = True
-                End If
-            End If
-        End If
-
-
         Using sFRM = New frmSEARCH
             ' Sections are limited to the class just picked. LClass and LSection are set only when
             ' a section is chosen, so the labels always change as a pair.
@@ -209,6 +202,17 @@ Partial Public Class frmSTUDENT_Enquiry
                 LClass.Tag = ClassID
                 LSection.Text = sFRM.LName.Text
                 LSection.Tag = sFRM.LName.Tag
+                ' A class named TC, in any case, never moves an existing student. New records (LID of 0)
+                ' and unchanged classes are skipped too.
+                If ClassName.ToUpper <> "TC" Then
+                    If Val(LID.Text) <> 0 Then
+                        If oldclass <> ClassID Then
+                            ' The updates are written when OK is pressed, so cancelling the form
+                            ' leaves the stored class as it was.
+                            ClassChanged = True
+                        End If
+                    End If
+                End If
             Else
                 Exit Sub
             End If
@@ -216,7 +220,7 @@ Partial Public Class frmSTUDENT_Enquiry
     End Sub
     ''' <summary>
     ''' The student row and its class fee rows are updated one after the other. Any exception is
-    ''' swallowed, so the caller cannot tell whether neither, one or both updates ran.
+    ''' passed on to the caller.
     ''' </summary>
     Public Sub ChangeClass(OldClass As Integer, newClass As Integer, StudID As Integer)
         Try
@@ -224,6 +228,7 @@ Partial Public Class frmSTUDENT_Enquiry
             General_Class.Cmd_Execute("UPDATE  Master_Student SET Class =" & newClass & " WHERE ID =" & StudID)
             General_Class.Cmd_Execute("UPDATE  Master_StudentClassfees SET Class =" & newClass & " WHERE Student =" & StudID)
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub LSection_Click(sender As Object, e As EventArgs) Handles LSection.Click
