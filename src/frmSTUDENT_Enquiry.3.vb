@@ -78,14 +78,19 @@ Partial Public Class frmSTUDENT_Enquiry
             Dim k As Boolean
             Dim ReturnValue As String
             ' Val keeps only the leading number, so "12A" gives 12. Cancelling the box returns an
-            ' empty string, which Val turns into 0, and 0 is saved.
-            ReturnValue = InputBox("Enter Serial No", Val(SerialNO.Text))
-            ' The label shows the raw entry while the update below stores its Val form, so the two
+            ' empty string, and then nothing is saved.
+            ReturnValue = InputBox("Enter Serial No", , CStr(Val(SerialNO.Text)))
+            If ReturnValue = "" Then Exit Sub
+            k = General_Class.Cmd_Execute("Update  Master_Student Set SerialNo='" & Val(ReturnValue) & "' Where ID='" & id & "'")
+            ' The label shows the raw entry while the update above stores its Val form, so the two
             ' can differ until the form reloads.
-            SerialNO.Text = ReturnValue
-            k = General_Class.Cmd_Execute("Update  Master_Student Set SerialNo='" & Val(SerialNO.Text) & "' Where ID='" & id & "'")
+            If k = True Then
+                SerialNO.Text = ReturnValue
+            Else
+                MsgBox("Serial No was not saved.")
+            End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
