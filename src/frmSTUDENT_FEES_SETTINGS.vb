@@ -36,6 +36,7 @@ Public Class frmSTUDENT_FEES_SETTINGS
                     Dim Fees As Decimal = Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                     If Fees <= 0 Then
                         MsgBox("Invalid Fees")
+                        Exit Sub
                     End If
                     ' For example, editing term "Term 1" on row "LKG" to 1500 asks "Confirm to
                     ' Change Term 1 Fees To LKG-1500?".
@@ -61,6 +62,8 @@ Public Class frmSTUDENT_FEES_SETTINGS
                             CMD_CLASSFEES_INSERT(0)
                         End If
 
+                    Else
+                        DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = SingleInteger("Select Amount from Master_Classfees Where ID='" & Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Tag) & "'", False)
                     End If
                 End If
             ElseIf Category = "Bus Fees" Then
@@ -68,6 +71,7 @@ Public Class frmSTUDENT_FEES_SETTINGS
                     Dim Fees As Decimal = Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                     If Fees <= 0 Then
                         MsgBox("Invalid Fees")
+                        Exit Sub
                     End If
                     If MsgBox("Confirm to Change " + DGV.Columns(e.ColumnIndex).Name + " Fees To " & DGV.Rows(e.RowIndex).Cells(0).Value & "-" & Fees & "?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         If Val(DGV.Rows(e.RowIndex).Cells(e.ColumnIndex).Tag) <> 0 Then
@@ -96,7 +100,7 @@ Public Class frmSTUDENT_FEES_SETTINGS
 
 
         Catch ex As Exception
-
+            MsgBox("Fees not saved: " & ex.Message)
 
         End Try
     End Sub
@@ -182,7 +186,7 @@ Public Class frmSTUDENT_FEES_SETTINGS
             End If
 
         Catch ex As Exception
-
+            MsgBox("Fees could not be loaded: " & ex.Message)
 
         End Try
 
