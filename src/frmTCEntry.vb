@@ -68,7 +68,7 @@ Public Class frmTCEntry
                     DGV.Rows(SNo).DefaultCellStyle.BackColor = Color.DarkGreen
                     DGV.Rows(SNo).DefaultCellStyle.ForeColor = Color.White
                     DGV.Rows(SNo).Cells(SerialNo.Name).Value = TMiddle.Rows(J).Item(JName)
-                    DGV.Rows(SNo).Tag = TMiddle.Rows(J).Item("ID")
+                    DGV.Rows(SNo).Tag = Nothing
                     DGV.Rows(SNo).Cells(SerialNo.Name).Style.Alignment = DataGridViewContentAlignment.MiddleRight
                     DGV.Rows(SNo).DefaultCellStyle.Font = New Font(DGV.Font, FontStyle.Bold)
                     SNo += 1
@@ -119,9 +119,10 @@ Public Class frmTCEntry
                     RemoveStudent(Val(DGV.Rows(e.RowIndex).Tag))
                 End If
             End If
-            If DGV.Columns(e.ColumnIndex).Name = Change.Name Then
+            If DGV.Columns(e.ColumnIndex).Name = Change.Name AndAlso DGV.Rows(e.RowIndex).Cells(Change.Name).Value = "Edit" Then
                 Try
                     Dim Admis As Object = Studentsearch(False, "Class Student")
+                    If Admis = "" Then Exit Sub
                     Dim ID As Integer = SingleInteger("Select Id from Master_Student Where AdmissionNo='" & SqlText(Admis) & "'", False)
                     Dim CP As String = SingleString("Select TCPrefix from Master_Student Where ID='" & CInt(Val(DGV.Rows(e.RowIndex).Tag)) & "'")
                     If MsgBox("Confirm To Change ? From :" & DGV.Rows(e.RowIndex).Cells(Admno.Name).Value & "To:" & Admis, MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -242,12 +243,12 @@ Public Class frmTCEntry
         ' students can be numbered again.
         Dim Tmp As DataTable = Get_Datatable("Select ID From Master_Student Where TCRegister Between " & Sta & " And  " & Ends & " And IsNull(TCSerialNo,0)=0 Order By TCRegister")
         ' Unlike single adds, this maximum ignores prefixes and only excludes rows whose class is
-        ' named TC. Neither TCPrefix nor TCDate is set below.
+        ' named TC. TCDate is set to today and TCPrefix is left empty below.
         Dim P As Integer = SingleInteger("Select Max(Convert(Decimal(15,0),SerialNo))  from Master_Student M Where Len(SerialNo )<=4 And TCAdmittedYear='" & Now.Year & "' And (Select Name from Master_Class Where ID=M.Class)<>'TC'", False) + 1
         ' Serials run consecutively in TCRegister order. A maximum of 42 and three matching
         ' students give 43, 44 and 45.
         For I As Integer = 0 To Tmp.Rows.Count - 1
-            Cmd_Execute("Update Master_Student Set TCAdmitted=1,TCAdmittedYear='" & Now.Year & "',SerialNo='" & P & "',TCSerialNo='" & P & "' Where ID='" & Tmp.Rows(I).Item("ID") & "'")
+            Cmd_Execute("Update Master_Student Set TCAdmitted=1,TCDate=Convert(date,Getdate()),TCAdmittedYear='" & Now.Year & "',SerialNo='" & P & "',TCSerialNo='" & P & "',TCPrefix='' Where ID='" & Tmp.Rows(I).Item("ID") & "'")
             P += 1
         Next
         LoadSUBPRODUCT("")
@@ -255,6 +256,7 @@ Public Class frmTCEntry
 
     Private Sub DGV_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DGV.CellEndEdit
         Try
+            If DGV.Rows(e.RowIndex).Tag Is Nothing Then Exit Sub
             If DGV.Columns(e.ColumnIndex).Name = Present.Name Then
                 Try
                     ' Attendance is Present over Workday as a percentage to two places, so 180 of
