@@ -93,7 +93,7 @@ Public Class frm_Product_info
             NameTxt.Focus()
             Return False
         End If
-        If SingleInteger("SELECT COUNT(*) FROM Master_Book WHERE ID<>'" & IDTxt.Text & "' AND ShortName='" & SqlText(ShortName.Text) & "'", False) > 0 Then
+        If ShortName.Text <> "" AndAlso SingleInteger("SELECT COUNT(*) FROM Master_Book WHERE ID<>'" & IDTxt.Text & "' AND ShortName='" & SqlText(ShortName.Text) & "'", False) > 0 Then
             MsgBox("Already Exist,Change ShortName", MsgBoxStyle.Exclamation)
             ' Exit Function returns the Boolean default False, so this check, like the one above,
             ' blocks the save.
@@ -129,13 +129,13 @@ Public Class frm_Product_info
             Issave = Cmd_Execute("Update Master_Book Set Name=N'" & SqlText(NameTxt.Text) & "',PARENT='" & SqlText(GroupNameTxt.Text) & "',Barcode=N'" & SqlText(Barcode.Text) & "',Shortname=N'" & SqlText(ShortName.Text) & "',Description=N'" & SqlText(Description.Text) & _
                                  "',ISBN=N'" & SqlText(ISBN.Text) & "',Authorname=N'" & SqlText(Authorname.Text) & "',PublisherName=N'" & SqlText(PublisherName.Text) & "',PublishDate=N'" & SqlText(PublishDate.Text) & "',PurchaseDate=N'" & SqlText(PurchaseDate.Text) & _
                                  "',PresentedBy=N'" & SqlText(PresentedBy.Text) & "',Edition=N'" & SqlText(Edition.Text) & "',Location=" & LocationId & ",Cost=N'" & SqlText(Cost.Text) & _
-                                 "',Stock=N'" & SqlText(Stock.Text) & "',Pages=N'" & SqlText(Pages.Text) & "',MRP=N'" & SqlText(MRP.Text) & "' Where ID='" & IDTxt.Text & "'")
+                                 "',Stock=N'" & SqlText(Stock.Text) & "',Pages=N'" & SqlText(Pages.Text) & "',MRP=N'" & SqlText(MRP.Text) & "',Status=" & IIf(Stopsales.Checked, "1", "0") & " Where ID='" & IDTxt.Text & "'")
         Else
             Issave = Cmd_Execute("INSERT INTO Master_Book(Name,Barcode,Shortname,Description,ISBN,Authorname,PublisherName,PublishDate,PurchaseDate," & _
-                                 "PresentedBy,Edition,Location,Cost,Stock,Pages,MRP,Parent)" & _
+                                 "PresentedBy,Edition,Location,Cost,Stock,Pages,MRP,Parent,Status)" & _
                                  "VALUES(N'" & SqlText(NameTxt.Text) & "',N'" & SqlText(Barcode.Text) & "',N'" & SqlText(ShortName.Text) & "',N'" & SqlText(Description.Text) & "',N'" & SqlText(ISBN.Text) & "',N'" & SqlText(Authorname.Text) & "',N'" & _
                                  SqlText(PublisherName.Text) & "',N'" & SqlText(PublishDate.Text) & "',N'" & SqlText(PurchaseDate.Text) & "',N'" & SqlText(PresentedBy.Text) & "',N'" & SqlText(Edition.Text) & "'," & LocationId & ",'" & VAL(Cost.Text) & _
-                                 "',N'" & VAL(Stock.Text) & "',N'" & VAL(Pages.Text) & "',N'" & VAL(MRP.Text) & "','" & SqlText(GroupNameTxt.Text) & "')")
+                                 "',N'" & VAL(Stock.Text) & "',N'" & VAL(Pages.Text) & "',N'" & VAL(MRP.Text) & "','" & SqlText(GroupNameTxt.Text) & "'," & IIf(Stopsales.Checked, "1", "0") & ")")
             ' A new row's ID is read back as the highest ID with this name. This depends on the
             ' name check above keeping names unique.
             Id = SingleInteger("Select Max(ID) From Master_Book Where Name='" & SqlText(NameTxt.Text) & "'", False)
@@ -202,7 +202,7 @@ Public Class frm_Product_info
                 PresentedBy.Text = Dt.Rows(RowIndex).Item("PresentedBy")
 
                 Edition.Text = Dt.Rows(RowIndex).Item("Edition")
-                LocationTxt.Text = Dt.Rows(RowIndex).Item("LocationName")
+                LocationTxt.Text = Dt.Rows(RowIndex).Item("LocationName").ToString
                 Cost.Text = Dt.Rows(RowIndex).Item("Cost")
                 Stock.Text = Dt.Rows(RowIndex).Item("Stock")
                 Pages.Text = Dt.Rows(RowIndex).Item("Pages")
@@ -260,6 +260,7 @@ Public Class frm_Product_info
         MRP.Text = ""
 
         TImage.Image = Nothing
+        TImage.Tag = ""
     End Sub
     Sub DISABLE(Optional ByVal Group As Boolean = False)
 
@@ -517,16 +518,17 @@ Public Class frm_Product_info
     End Sub
 
     Private Sub GridAdjustToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridAdjustToolStripMenuItem.Click
-        Dim FormGridadjust As New Rep_Gridadjust
-        FormGridadjust.GridName.Text = "Master_Book_UNIT"
-        FormGridadjust.Rep_Type = "Rep_Grid."
-        FormGridadjust.Tag = "grid"
+        Using FormGridadjust As New Rep_Gridadjust
+            FormGridadjust.GridName.Text = "Master_Book_UNIT"
+            FormGridadjust.Rep_Type = "Rep_Grid."
+            FormGridadjust.Tag = "grid"
 
-        FormGridadjust.USER_RIGHTS_Load(sender, e)
-        FormGridadjust.BTN_SHOW_Click(sender, e)
-        If FormGridadjust.ShowDialog = System.Windows.Forms.DialogResult.OK Then
+            FormGridadjust.USER_RIGHTS_Load(sender, e)
+            FormGridadjust.BTN_SHOW_Click(sender, e)
+            If FormGridadjust.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
-        End If
+            End If
+        End Using
     End Sub
 
     Private Sub NameTxt_KeyDown_1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles NameTxt.KeyDown, Description.KeyDown, ShortName.KeyDown, Barcode.KeyDown, ISBN.KeyDown, Pages.KeyDown, Cost.KeyDown, MRP.KeyDown, PublishDate.KeyDown, PurchaseDate.KeyDown, Edition.KeyDown, PresentedBy.KeyDown, LocationTxt.KeyDown, Authorname.KeyDown, PublisherName.KeyDown, Stock.KeyDown
