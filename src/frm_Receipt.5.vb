@@ -183,9 +183,9 @@ Partial Public Class frm_receipt
             End If
             Particulars = General_Class.SingleString("Select Name From Master_Classfees Where ID='" & Dt.Rows(I)("Classfees") & "'")
             Description = General_Class.SingleString("Select Description From Master_StudentClassfees Where ID='" & Dt.Rows(I)("Studentfees") & "'")
-            SFAPaid = CDec(General_Class.SingleInteger("Select Paid From Master_StudentClassfees Where ID='" & Dt.Rows(I)("Studentfees") & "'", False))
-            SFABalance = CDec(General_Class.SingleInteger("Select Balance From Master_StudentClassfees Where ID='" & Dt.Rows(I)("Studentfees") & "'", False))
-            SFAAmount = CDec(General_Class.SingleInteger("Select Amount From Master_StudentClassfees Where ID='" & Dt.Rows(I)("Studentfees") & "'", False))
+            SFAPaid = CDec(Val(General_Class.SingleString("Select Paid From Master_StudentClassfees Where ID='" & Dt.Rows(I)("Studentfees") & "'")))
+            SFABalance = CDec(Val(General_Class.SingleString("Select Balance From Master_StudentClassfees Where ID='" & Dt.Rows(I)("Studentfees") & "'")))
+            SFAAmount = CDec(Val(General_Class.SingleString("Select Amount From Master_StudentClassfees Where ID='" & Dt.Rows(I)("Studentfees") & "'")))
             PGrid.Rows(I).Tag = Dt.Rows(I)("Studentfees")
             PGrid.Rows(I).Cells("Particular").Value = Particulars
             PGrid.Rows(I).Cells("Particular").Tag = Dt.Rows(I)("Classfees")
@@ -254,7 +254,7 @@ Partial Public Class frm_receipt
             CardTYpe = FR.TCardType.Text
             UPIService = FR.TUPIService.Text
             UPI = Val(FR.TUPI.Text)
-            ChequeNo = Val(FR.TChequeno.Text)
+            ChequeNo = FR.TChequeno.Text
             If FR.TChequedate.EditValue IsNot Nothing Then ChequeDate = Format(FR.TChequedate.EditValue, "yyyy-MM-dd")
             CashReceipt = Val(FR.TCash.Text)
             Card = Val(FR.TCard.Text)
@@ -262,6 +262,7 @@ Partial Public Class frm_receipt
             Voucher = Val(FR.TVoucher.Text)
             Summations()
         End If
+        FR.Dispose()
     End Sub
 
     Private Sub BTNReprint_Click(sender As Object, e As EventArgs) Handles BTNReprint.Click
@@ -289,7 +290,7 @@ Partial Public Class frm_receipt
     Private Sub TVNo_Click(sender As Object, e As System.EventArgs) Handles TVNo.Click
         If Mode = "NEW" Then
             Dim VNO As String = InputBox("Enter VNo?", "VNo", TVNo.Text)
-            If General_Class.SingleInteger("Select Count(*) from Feesreceipt_Header where vno='" & Replace(VNO, "'", "''") & "'", False) = 0 Then
+            If VNO <> "" AndAlso General_Class.SingleInteger("Select Count(*) from Feesreceipt_Header where vno='" & Replace(VNO, "'", "''") & "'", False) = 0 Then
                 TVNo.Text = VNO
                 TVNo.Tag = VNO
             End If
