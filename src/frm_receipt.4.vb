@@ -62,11 +62,11 @@ Partial Public Class frm_receipt
         Dim dt As DataTable
         dt = General_Class.Get_Datatable("Select Father,Mother,IsNull(Convert(nVarchar(20),DOB,103),'') as DOB,Phone,Convert(nVarchar(20),AdmissionDate,103) as AdmissionDate,RollNo,Name,AdmissionNo,Class,IsNull((Select Name From Master_Class Where ID=s.Class),'') as Name,Section,IsNull((Select Name From Master_Section Where ID=s.Section),'') as Name From Master_Student s Where ID='" & stuid & "' ")
         For I As Integer = 0 To dt.Rows.Count - 1
-            Fathertxt.Text = dt.Rows(I).Item(0)
-            Mothertxt.Text = dt.Rows(I).Item(1)
+            Fathertxt.Text = dt.Rows(I).Item(0).ToString()
+            Mothertxt.Text = dt.Rows(I).Item(1).ToString()
             DOBtxt.Text = dt.Rows(I).Item(2)
-            Phonetxt.Text = dt.Rows(I).Item(3)
-            AdmissionDatetxt.Text = dt.Rows(I).Item(4)
+            Phonetxt.Text = dt.Rows(I).Item(3).ToString()
+            AdmissionDatetxt.Text = dt.Rows(I).Item(4).ToString()
             RollNOtxt.Text = dt.Rows(I).Item(5)
             Nametxt.Text = dt.Rows(I).Item(6)
             Admissiontxt.Text = dt.Rows(I).Item(7)
@@ -289,7 +289,7 @@ Partial Public Class frm_receipt
                                         "Cashrefund='" & Val(LRefund.Text) & "'," & _
                                         "Payerdetails=''" & "," & _
                                         "Username='" & Val(CType(MAINFORM.Username, DevExpress.XtraBars.BarItem).Tag) & "'," & _
-                                        "Type=''," & _
+                                        "Type='" & Replace(mstr, "'", "''") & "'," & _
                                         "Mode='" & Replace(Term, "'", "''") & "' Where VNo='" & vno & "'")
             If Retstr = True Then
                 General_Class.Cmd_Execute("delete from Feesreceipt_body where vno='" & vno & "'")
