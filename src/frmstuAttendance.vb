@@ -184,5 +184,6 @@ Public Class frmstuAttendance
         For i As Integer = 0 To PGRID.RowCount - 2
             PGRID.Rows(i).Cells("Status").Value = 1
         Next
+        Summations()
     End Sub
 End Class
