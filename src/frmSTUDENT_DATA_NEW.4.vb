@@ -63,9 +63,9 @@ Partial Public Class frmSTUDENT_DATA_NEW
 
     Private Sub SerialNO_Click(sender As Object, e As EventArgs) Handles SerialNO.Click
         Try
-            ' Cancelling returns an empty string, which Val turns into 0 and saves as the serial
-            ' number.
-            Dim Name As String = InputBox("Enter Serial No", Val(SerialNO.Text), "", -1, -1)
+            ' Cancelling returns an empty string, and then nothing is saved.
+            Dim Name As String = InputBox("Enter Serial No", "", Val(SerialNO.Text), -1, -1)
+            If Name = "" Then Exit Sub
             SerialNO.Text = Name
             ' The label shows the text exactly as typed, but the database gets its Val, so "12a"
             ' is shown as typed and stored as 12.
