@@ -1296,7 +1296,7 @@ Partial Class frmSTUDENT_Enquiry
         '
         Me.aadhartxt.AutoCompleteCustomSource.AddRange(New String() {"ORDINARY", "BRILLIANT", "SLOW LEARNER", "SPORTS"})
         Me.aadhartxt.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.aadhartxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
+        Me.aadhartxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.None
         Me.aadhartxt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.aadhartxt.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.aadhartxt.Location = New System.Drawing.Point(62, 165)
@@ -1577,7 +1577,7 @@ Partial Class frmSTUDENT_Enquiry
         '
         Me.Incometxt.AutoCompleteCustomSource.AddRange(New String() {"ORDINARY", "BRILLIANT", "SLOW LEARNER", "SPORTS"})
         Me.Incometxt.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.Incometxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
+        Me.Incometxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.None
         Me.Incometxt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Incometxt.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Incometxt.Location = New System.Drawing.Point(376, 19)
@@ -1624,7 +1624,7 @@ Partial Class frmSTUDENT_Enquiry
         '
         Me.Studytxt.AutoCompleteCustomSource.AddRange(New String() {"ORDINARY", "BRILLIANT", "SLOW LEARNER", "SPORTS"})
         Me.Studytxt.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
-        Me.Studytxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.FileSystem
+        Me.Studytxt.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.CustomSource
         Me.Studytxt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Studytxt.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Studytxt.Location = New System.Drawing.Point(65, 70)
