@@ -59,6 +59,8 @@ Public Class frmMaster_Timetable
                 Next
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         Try
             Dim DT1 As New DataTable
@@ -100,12 +102,10 @@ Public Class frmMaster_Timetable
 
     Private Sub SDGV_CellMouseClick(sender As Object, e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles SDGV.CellMouseClick
         Try
-            If SDGV.Columns(e.ColumnIndex).Name = Teacher.Name Then
+            If SDGV.Columns(e.ColumnIndex).Name = Teacher.Name AndAlso Val(SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag) <> 0 Then
                 Dim SEARCH As New FRMSEARCHDIALOG
                 SEARCH.Tag = "STAFF"
                 If SEARCH.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Value = SEARCH.SEARCHTXT.Text
-                    SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Tag = SEARCH.SEARCHTXT.Tag
                     Dim O_ID As Integer = Val(SDGV.Rows(e.RowIndex).Tag)
                     Dim Exe As Boolean = False
                     If O_ID <> 0 Then
@@ -113,9 +113,15 @@ Public Class frmMaster_Timetable
                     Else
                         Exe = Cmd_Execute("Insert Into TimeTable_Classstaff(Class,Section,Subject,Teacher)Values('" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) & "' , '" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' , '" & SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag & "' , '" & Val(SEARCH.SEARCHTXT.Tag) & "')")
                     End If
-                    ' Re-reading the ID stores it on the row, so the next click on this row
-                    ' updates instead of inserting again.
-                    SDGV.Rows(e.RowIndex).Tag = SingleInteger("Select ID from TimeTable_Classstaff Where Class='" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) & "' And Section='" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' And Subject='" & SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag & "' And Teacher='" & Val(SEARCH.SEARCHTXT.Tag) & "'", False)
+                    If Exe Then
+                        SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Value = SEARCH.SEARCHTXT.Text
+                        SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Tag = SEARCH.SEARCHTXT.Tag
+                        ' Re-reading the ID stores it on the row, so the next click on this row
+                        ' updates instead of inserting again.
+                        SDGV.Rows(e.RowIndex).Tag = SingleInteger("Select ID from TimeTable_Classstaff Where Class='" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) & "' And Section='" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' And Subject='" & SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag & "' And Teacher='" & Val(SEARCH.SEARCHTXT.Tag) & "'", False)
+                    Else
+                        MsgBox("Teacher Assignment Failed")
+                    End If
                 End If
             End If
         Catch ex As Exception
@@ -139,21 +145,22 @@ Public Class frmMaster_Timetable
             ' This local OidV is the new subject and hides the field Me.OidV, which still holds
             ' the subject from before the edit. The local Period hides the column, hence
             ' Me.Period.Name below.
-            Dim OidV As Integer = SingleInteger("Select ID from Grouptable where type='Subject' And GroupName Like '" & Replace(DGV.CurrentCell.Value & "", "'", "''") & "%'", False)
+            Dim OidV As Integer = 0
+            If Trim(DGV.CurrentCell.Value & "") <> "" Then OidV = SingleInteger("Select ID from Grouptable where type='Subject' And GroupName Like '" & Replace(DGV.CurrentCell.Value & "", "'", "''") & "%'", False)
             Dim OSubj As String = SingleString("Select GroupName from Grouptable where type='Subject' And ID='" & OidV & "'")
             Dim TID As Integer = SingleInteger("Select Teacher from TimeTable_Classstaff where Subject= '" & OidV & "' And  Class='" & Val(DGV.Rows(Index).Cells(DClass.Name).Value) & "' And  Section='" & Val(DGV.Rows(Index).Cells(DSection.Name).Value) & "'", False)
             Dim Day As String = DGV.Columns(e.ColumnIndex).Name
             Dim Period As Integer = Val(DGV.Rows(Index).Cells(Me.Period.Name).Value)
             ' Counts bookings of the new teacher at this period and day in other sections only, so
-            ' rewriting this cell cannot clash with itself. When the subject has no teacher, TID
-            ' is 0, so other sections' slots stored with teacher 0 also count.
+            ' rewriting this cell cannot clash with itself. A cleared cell or a subject with no
+            ' teacher gives TID 0, which clashes with nothing.
             Dim Section As Integer = SingleInteger("Select Count(*) from TimeTable_ClassPeriod where Period='" & Period & "' And Teacher= '" & TID & "' And StudyDay='" & Day & "' And Section<>'" & Val(DGV.Rows(Index).Cells(DSection.Name).Value) & "'", False)
             Dim Exe As Boolean = False
 
             ' Section header rows hold the section name in the Period column, which Val turns into
             ' 0 unless the name starts with digits; those rows are also read-only.
             If Period <> 0 Then
-                If 0 <> Section Then
+                If 0 <> Section AndAlso TID <> 0 Then
                     Dim SSection As String = SingleString("Select (Select Name from Master_Section Where ID=M.Section) from TimeTable_ClassPeriod M where Teacher= '" & TID & "'And Period='" & Period & "' And StudyDay='" & Day & "' And Section<>'" & Val(DGV.Rows(Index).Cells(DSection.Name).Value) & "' ")
                     Dim Teacher As String = SingleString("Select Name from Master_Account M where ID= '" & TID & "' ")
                     ' On a clash the text captured in CellBeginEdit is put back and nothing is
