@@ -115,6 +115,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = s
         Catch ex As Exception
             ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Sub DefaultOption()
@@ -152,6 +153,7 @@ Public Class CrystalReport
             CrystalReportViewer1.ReportSource = s
         Catch ex As Exception
             ConClosed()
+            MsgBox(ex.Message)
         End Try
     End Sub
     Function Classsearch() As String
