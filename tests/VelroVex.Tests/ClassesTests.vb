@@ -210,6 +210,10 @@ Public Class ClassesTests
         form.BTN_Refresh.PerformClick()
         Assert.Equal("TAMIL", form.DGV.Rows(12).Cells("Wednesday").Value)
         Assert.Equal({"RANI", "1"}, {form.SDGV.Rows(subjectRow).Cells("Teacher").Value, CStr(form.SDGV.Rows(subjectRow).Cells("Periods").Value)})
+
+        ' A cleared cell clears the slot: no subject and no teacher.
+        TypeInto(form.DGV, "Wednesday", 12, "")
+        Assert.Equal({0, 0}, Db.Table(Con, "Select Subject,Teacher From TimeTable_ClassPeriod Where Section=@s", "@s", ids(2)).Rows(0).ItemArray.Select(Function(v) CInt(v)).ToArray())
     End Sub
 
     ' J18 check: a teacher already taking that period and day in another section is refused with the message, the

@@ -89,6 +89,9 @@ Public Class FeesTests
                                            g.feestype.SelectedItem = "School Fees"
                                            g.fees.Text = "Term J21"
                                            Click(g.BTN_addFees)
+                                           g.feestype.SelectedItem = "INDIVIDUAL"
+                                           g.fees.Text = "Coaching J21"
+                                           Click(g.BTN_addFees)
                                            Click(g.BTNOk)
                                            closed = g.DialogResult
                                            If closed = DialogResult.None Then g.DialogResult = DialogResult.Cancel
@@ -99,6 +102,8 @@ Public Class FeesTests
         Dim head = Db.Table(Con, "Select SNo, AccademicYear From Generalfees_Settings Where Feestype='School Fees' And Feesname='Term J21'")
         Assert.Equal(1, head.Rows.Count)
         Assert.Equal(Main.FinancialYear, head.Rows(0)("AccademicYear"))
+        Dim individual = Db.Table(Con, "Select Feestype, FeesTerm From Master_Classfees Where Name='Coaching J21'")
+        Assert.Equal({"INDIVIDUAL", "Coaching J21"}, individual.Rows(0).ItemArray)
     End Sub
 
     <Fact>
@@ -190,6 +195,13 @@ Public Class FeesTests
         Dim student = StudentWithFee("J25", "Term J25", 1000)
         Dim list = TakeReceipt(student, 400)
         Dim shown = list.GV.Rows.Count
+        ' Saved again, it keeps its account type.
+        OnDialog("frm_receipt", Sub(f)
+                                       Dim r = CType(f, frm_receipt)
+                                       Click(r.BTNSave)
+                                       If r.DialogResult = DialogResult.None Then r.DialogResult = DialogResult.Cancel
+                                   End Sub)
+        Raise(list.GV, "OnCellClick", New DataGridViewCellEventArgs(list.Editbutton.Index, list.GV.Rows.Cast(Of DataGridViewRow)().First(Function(g) CInt(g.Tag) = Id("Select ID From Feesreceipt_Header Where Student=@s", "@s", student)).Index))
         list.Close()
         Dim head = Db.Table(Con, "Select VNo, Amount, CashReceipt, Type From Feesreceipt_Header Where Student=@s", "@s", student)
         Assert.Equal(1, head.Rows.Count)

@@ -53,6 +53,7 @@ Public Class LibraryTests
                                                                     p.NameTxt.Text = entry(0)
                                                                     p.ShortName.Text = entry(1)
                                                                     p.Authorname.Text = "Valluvar"
+                                                                    p.Stopsales.Checked = entry(1) = "WF"
                                                                     Click(p.BTNSave)
                                                                     If p.DialogResult <> DialogResult.OK Then p.DialogResult = DialogResult.Cancel
                                                                 End Sub))
@@ -64,6 +65,7 @@ Public Class LibraryTests
         Assert.Equal({"Thirukkural", "Wings of Fire"}, books.Rows.Cast(Of DataRow).Select(Function(r) r("Name").ToString).ToArray)
         Assert.NotEqual(books.Rows(0)("Barcode").ToString, books.Rows(1)("Barcode").ToString)
         Assert.Equal(1, CInt(books.Rows(0)("Location")))
+        Assert.Equal({False, True}, Db.Table(Con, "Select IsNull(Status,0) From Master_Book Where Authorname='Valluvar' Order By ID").Rows.Cast(Of DataRow).Select(Function(r) CBool(r(0))).ToArray)
         list.TSearch.Text = "Valluvar"
         Assert.Equal(2, list.GV.Rows.Count)
     End Sub

@@ -123,12 +123,13 @@ Public Class StudentsTests
         Dim s = Student("A201")
         Assert.Equal({VII, SecVII, "98400", 1}, {s("Class"), s("Section"), s("Phone"), s("Fees")})
         Assert.Equal(FeeVII, Id("Select Classfees From Master_StudentClassfees Where Student=" & CInt(s("ID"))))
+        Assert.Equal(1500, Id("Select Amount From Master_StudentClassfees Where Student=" & CInt(s("ID"))))
         page.Close()
     End Sub
 
     <Fact>
     Public Sub FeeGridIndividualFeeAndDiscountAreSaved()
-        Db.Exec(Con, "Insert Into Master_Classfees(Name,Class,Description,Amount,Feestype) Values ('UNIFORM',@c,'UNIFORM',500,'Uniform Fees')", "@c", VI)
+        Db.Exec(Con, "Insert Into Master_Classfees(Name,Class,Description,Amount,Feestype) Values ('UNIFORM',@c,'UNIFORM',500,'Uniform Fees'),('COACHING',@c,'COACHING',300,'INDIVIDUAL')", "@c", VI)
         Dim page = Open(Of frmSTUDENT_MASTER_new)(Main.ST_STUDENT_MASTER)
         Admission("A301") : page.BTNNew.PerformClick()
         page.SEARCHTXT.Text = "A301"
@@ -136,6 +137,11 @@ Public Class StudentsTests
         Ui.OnDialog("frmSTUDENT_DATA_NEW", Sub(f)
                                                Dim d = CType(f, frmSTUDENT_DATA_NEW)
                                                Pick("frmSEARCH", "UNIFORM")
+                                               d.AddIndividualFeesToolStripMenuItem.PerformClick()
+                                               Ui.OnDialog("frmSEARCH", Sub(s)
+                                                                            CType(s, frmSEARCH).SEARCHTXT.Text = "COACHING" : CType(s, frmSEARCH).BTNOk.PerformClick()
+                                                                            If s.DialogResult = DialogResult.None Then s.DialogResult = DialogResult.Cancel
+                                                                        End Sub)
                                                d.AddIndividualFeesToolStripMenuItem.PerformClick()
                                                Dim i = d.DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("Description").Value) = "TUITION").Index
                                                d.DGV.CurrentCell = d.DGV.Rows(i).Cells("Discount")
@@ -146,7 +152,7 @@ Public Class StudentsTests
                                            End Sub)
         page.BTNEdit.PerformClick()
         Dim fees = Db.Table(Con, "Select Amount, IsNull(Discount,0), Balance From Master_StudentClassfees Where Student=(Select ID From Master_Student Where AdmissionNo='A301') Order By Description")
-        Assert.Equal({1000D, 250D, 750D, 500D, 0D, 500D}, fees.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray.Select(Function(v) CDec(v))).ToArray())
+        Assert.Equal({300D, 0D, 300D, 1000D, 250D, 750D, 500D, 0D, 500D}, fees.Rows.Cast(Of DataRow).SelectMany(Function(r) r.ItemArray.Select(Function(v) CDec(v))).ToArray())
         page.Close()
     End Sub
 
