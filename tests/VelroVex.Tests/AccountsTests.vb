@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports VelroVex
 
-''' <summary>The Account and Store pages (issue 13), through the forms MAINFORM's ribbon items open.
+''' <summary>The Account and Store pages, through the forms MAINFORM's ribbon items open.
 ''' All tests share one database, so each makes its own accounts and books.</summary>
 Public Class AccountsTests
     Private ReadOnly Con As String = Session.LogIn("ACC2627")

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports CrystalDecisions.CrystalReports.Engine
 Imports VelroVex
 
-''' <summary>Attendance, certificates, the TC register and the student analysis reports (issue 11), through the
+''' <summary>Attendance, certificates, the TC register and the student analysis reports, through the
 ''' forms as the ribbon opens them, read back from the database and from the report the viewer shows.</summary>
 Public Class CertificatesTests
     Private Const DbName As String = "CRT2627"

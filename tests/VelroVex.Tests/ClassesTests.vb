@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports VelroVex
 
-''' <summary>Classes, sections and the timetable (J17-J20), each through the form its School-page ribbon item opens.
+''' <summary>Classes, sections and the timetable, each through the form its School-page ribbon item opens.
 ''' All tests share one database, so each makes its own classes, sections and teachers.</summary>
 Public Class ClassesTests
     Private ReadOnly Con As String = Session.LogIn("CLS0008")
@@ -61,7 +61,7 @@ Public Class ClassesTests
         Return If(grids.Count = 0, Nothing, CType(grids(0).DataSource, DataTable))
     End Function
 
-    ' J17: "Add Class", "Add Section" (after the class search), the grid and its "Promote To".
+    ' "Add Class", "Add Section" (after the class search), the grid and its "Promote To".
     <Fact>
     Public Sub ClassAndSectionsAreAddedListedAndPromoted()
         Dim tc = Id("Select ID From Master_Class Where Name='TC'")
@@ -104,7 +104,7 @@ Public Class ClassesTests
         Assert.Equal("SEVEN-B", form.DGV.Rows(header + 1).Cells("Promote").Value)
     End Sub
 
-    ' J17 checks: a repeated class name or section name (even in another class) adds nothing; cancelling the class
+    ' Checks: a repeated class name or section name (even in another class) adds nothing; cancelling the class
     ' search stops the section add.
     <Fact>
     Public Sub DuplicateClassAndSectionNamesAndCancelledSearchAddNothing()
@@ -138,7 +138,7 @@ Public Class ClassesTests
         Assert.Equal(before, Id("Select Count(*) From Master_Section"))
     End Sub
 
-    ' J17 edits: the grid's "Edit" on a section row and the context item "Edit Class" update the rows; a section with
+    ' Edits: the grid's "Edit" on a section row and the context item "Edit Class" update the rows; a section with
     ' students in it is not deleted, an empty one is.
     <Fact>
     Public Sub SectionAndClassEditedAndSectionDeleteGuarded()
@@ -186,7 +186,7 @@ Public Class ClassesTests
         Assert.DoesNotContain(Rows(form.DGV), Function(r) r.StartsWith("TEN-A|"))
     End Sub
 
-    ' J18: pick the class, give a subject its teacher (staff picker), type the subject into a period.
+    ' Pick the class, give a subject its teacher (staff picker), type the subject into a period.
     <Fact>
     Public Sub TimetableGetsTeacherPerSubjectAndSubjectPerPeriod()
         Dim ids = NewSection("ELEVEN", "ELEVEN-1", "ELEVEN-2")
@@ -216,7 +216,7 @@ Public Class ClassesTests
         Assert.Equal({0, 0}, Db.Table(Con, "Select Subject,Teacher From TimeTable_ClassPeriod Where Section=@s", "@s", ids(2)).Rows(0).ItemArray.Select(Function(v) CInt(v)).ToArray())
     End Sub
 
-    ' J18 check: a teacher already taking that period and day in another section is refused with the message, the
+    ' Check: a teacher already taking that period and day in another section is refused with the message, the
     ' cell goes back and nothing is written.
     <Fact>
     Public Sub TimetableRefusesATeacherClash()
@@ -244,7 +244,7 @@ Public Class ClassesTests
         Next
     End Sub
 
-    ' J19: "Class Table" -> Search -> a section's periods pivoted Monday-Friday into the TimeTable report.
+    ' "Class Table" -> Search -> a section's periods pivoted Monday-Friday into the TimeTable report.
     <Fact>
     Public Sub ClassTablePrintsASectionsTimetable()
         Dim ids = NewSection("THREE", "THREE-A", "THREE-B")
@@ -260,7 +260,7 @@ Public Class ClassesTests
         Assert.Equal({"1|TAMIL||SCIENCE", "2||MATHEMATICS|"}, t.Rows.Cast(Of DataRow).OrderBy(Function(r) Val(r("Period"))).Select(Function(r) String.Join("|", r("Period"), r("Monday"), r("Tuesday"), r("Friday"))).ToArray())
     End Sub
 
-    ' J20: "Staff Table" -> Search -> a teacher's periods across sections (cancelling the teacher search shows nothing).
+    ' "Staff Table" -> Search -> a teacher's periods across sections (cancelling the teacher search shows nothing).
     <Fact>
     Public Sub StaffTablePrintsATeachersTimetable()
         Dim ids = NewSection("FOUR", "FOUR-A", "FOUR-B")

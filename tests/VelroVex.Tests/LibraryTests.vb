@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports VelroVex
 
-''' <summary>The Library page (issue 12): book catalogue, issue slips and returns, through the forms its ribbon items open.
+''' <summary>The Library page: book catalogue, issue slips and returns, through the forms its ribbon items open.
 ''' All tests share one database, so each makes its own students and books.</summary>
 Public Class LibraryTests
     Private ReadOnly Con As String = Session.LogIn("LIB2627")

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports VelroVex
 
-''' <summary>Students (J09-J14): each job from its item on the Student page, through the dialogs it opens.</summary>
+''' <summary>Students: each job from its item on the Student page, through the dialogs it opens.</summary>
 Public Class StudentsTests
     Private Shared Con As String
     Private Shared VI, VII, SecVI, SecVII, FeeVII, Route As Integer
