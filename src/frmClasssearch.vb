@@ -80,7 +80,7 @@ Public Class frmClasssearch
             End If
 
         Catch ex As Exception
-            System.Windows.Forms.MessageBox.Show(ex.Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

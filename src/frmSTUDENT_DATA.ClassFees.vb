@@ -30,7 +30,7 @@ Partial Public Class frmSTUDENT_DATA
                 DGV.Rows.Item(I).Cells("Balance").Tag = Val(DT.Rows(I)("Balance"))
             Next
         Catch ex As Exception
-            System.Windows.Forms.MessageBox.Show(ex.Message)
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -188,7 +188,7 @@ Partial Public Class frmStudentform
             CrystalReportViewer1.ReportSource = CR
         Catch ex As Exception
             ConClosed()
-            System.Windows.Forms.MessageBox.Show(ex.Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub BySection(Optional ByVal Str As String = "", Optional ByVal KStr As String = " Class Wise ")
@@ -209,7 +209,7 @@ Partial Public Class frmStudentform
             CR.SetDataSource(DS)
             CrystalReportViewer1.ReportSource = CR
         Catch ex As Exception
-            System.Windows.Forms.MessageBox.Show(ex.Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub BySectionAll(Optional ByVal Str As String = "", Optional ByVal KStr As String = " Class Wise ", Optional ByVal GStr As String = "")
@@ -231,7 +231,7 @@ Partial Public Class frmStudentform
             CR.SetDataSource(DS)
             CrystalReportViewer1.ReportSource = CR
         Catch ex As Exception
-            System.Windows.Forms.MessageBox.Show(ex.Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub ByDiscountSection()
@@ -252,7 +252,7 @@ Partial Public Class frmStudentform
             CR.SetDataSource(DS)
             CrystalReportViewer1.ReportSource = CR
         Catch ex As Exception
-            System.Windows.Forms.MessageBox.Show(ex.Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
