@@ -13,6 +13,8 @@ Public Module General_Class
 #Region "Connection"
     Private SharedCon As SqlConnection
     Private SharedConString As String = ""
+    ''' <summary>Set from BeginTransaction to EndTransaction: the query helpers run on its connection, inside it.</summary>
+    Private Tran As SqlTransaction
 
     ''' <summary>The shared connection, opened; made again when the connection string changed.</summary>
     Public Function Con_Open() As SqlConnection
@@ -51,11 +53,43 @@ Public Module General_Class
     Public Function SETConOpen() As SqlConnection
         Return New SqlConnection(My.Settings.ConnectionString)
     End Function
+
+    ''' <summary>Runs the query helpers' statements that follow in one transaction, until EndTransaction.</summary>
+    Public Sub BeginTransaction()
+        Try
+            Tran = Connect(My.Settings.ConnectionString).BeginTransaction()
+        Catch ex As Exception
+            Error_Update(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>Commits the transaction when Done, else rolls it back; returns whether it was committed.</summary>
+    Public Function EndTransaction(Done As Boolean) As Boolean
+        If Tran Is Nothing Then Return Done
+        Dim con As SqlConnection = Tran.Connection
+        Try
+            If Done Then Tran.Commit() Else Tran.Rollback()
+        Catch ex As Exception
+            Error_Update(ex.Message)
+            Done = False
+        End Try
+        Tran = Nothing
+        con.Dispose()
+        Return Done
+    End Function
+
+    ''' <summary>A new open connection; Nothing inside a transaction, whose connection NewCommand then uses.</summary>
+    Private Function Connect(conString As String) As SqlConnection
+        If Tran IsNot Nothing Then Return Nothing
+        Dim con As New SqlConnection(conString)
+        con.Open()
+        Return con
+    End Function
 #End Region
 
 #Region "Queries"
     Private Function NewCommand(sql As String, con As SqlConnection, values() As Object) As SqlCommand
-        Dim cmd As New SqlCommand(sql, con)
+        Dim cmd As New SqlCommand(sql, If(con, Tran?.Connection), Tran)
         cmd.CommandTimeout = 600
         If values IsNot Nothing Then
             For i As Integer = 0 To values.Length - 1
@@ -68,8 +102,7 @@ Public Module General_Class
     Private Function Table(sql As String, conString As String, values() As Object) As DataTable
         Dim dt As New DataTable
         Try
-            Using con As New SqlConnection(conString)
-                con.Open()
+            Using con As SqlConnection = Connect(conString)
                 Using da As New SqlDataAdapter(NewCommand(sql, con, values))
                     da.Fill(dt)
                 End Using
@@ -82,8 +115,7 @@ Public Module General_Class
 
     Private Function Execute(sql As String, conString As String, values() As Object) As Boolean
         Try
-            Using con As New SqlConnection(conString)
-                con.Open()
+            Using con As SqlConnection = Connect(conString)
                 Using cmd As SqlCommand = NewCommand(sql, con, values)
                     cmd.ExecuteNonQuery()
                 End Using

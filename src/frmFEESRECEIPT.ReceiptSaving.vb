@@ -175,7 +175,7 @@ Partial Public Class frmFEESRECEIPT
 
         VFType = General_Class.SingleString("SELECT root FROM MASTER_ACCOUNT WHERE ID='" & LMode.Tag & "'").ToUpper
 
-
+        General_Class.BeginTransaction()
         If General_Class.SingleInteger("Select Count(*) From Feesreceipt_Header Where VNo='" & TVNo.Text & "'", False) = 0 Then
 
 
@@ -192,6 +192,7 @@ Partial Public Class frmFEESRECEIPT
                                                          Val(LMode.Tag) & "')")
 
             If btrans = False Then
+                General_Class.EndTransaction(False)
                 MsgBox(TVNo.Text & " storing failed, please check the error")
                 Return False
             End If
@@ -238,7 +239,7 @@ Partial Public Class frmFEESRECEIPT
                                                            fee & _
                                                            "' )")
                 If btrans = False Then
-                    btrans = General_Class.Cmd_Execute("Delete from Feesreceipt_header where vno='" & TVNo.Text & "'")
+                    General_Class.EndTransaction(False)
 
 
                     MsgBox(TVNo.Text & " failed, please check the error")
@@ -248,13 +249,15 @@ Partial Public Class frmFEESRECEIPT
             Next
             If btrans = True Then
                 General_Class.CMD_UPDATE(" And Student=" & Val(Nametxt.Tag))
-                Return True
+                Return General_Class.EndTransaction(True)
 
             Else
+                General_Class.EndTransaction(False)
                 MsgBox(TVNo.Text & " failed, please check the error")
                 Return False
             End If
         Else
+            General_Class.EndTransaction(False)
             MsgBox(TVNo.Text & " failed, please check the error")
             Return False
         End If

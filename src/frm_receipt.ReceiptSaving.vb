@@ -244,6 +244,7 @@ Partial Public Class frm_receipt
         Dim mstr As String = ""
         Dim vno As String = Replace(TVNo.Text, "'", "''")
         mstr = General_Class.SingleString("SELECT root FROM MASTER_ACCOUNT WHERE ID='" & LMode.Tag & "'").ToUpper
+        General_Class.BeginTransaction()
         If General_Class.SingleInteger("Select Count(*) From Feesreceipt_Header Where VNo='" & vno & "'", False) = 0 Then
             Retstr = General_Class.Cmd_Execute("INSERT INTO Feesreceipt_Header(" & _
                                   "VNo , " & _
@@ -264,6 +265,7 @@ Partial Public Class frm_receipt
                                   "'" & Replace(Term, "'", "''") & "'," & _
                                    Bankname & ",'" & Replace(ChequeNo, "'", "''") & "'," & chequedate1 & ",'" & Val(Cheque) & "','" & Val(UPI) & "','" & Replace(UPIService, "'", "''") & "','" & Replace(CardTYpe, "'", "''") & "','" & Replace(Card, "'", "''") & "','" & Replace(Credit, "'", "''") & "','" & Replace(Cash, "'", "''") & "','" & Replace(CashReceipt, "'", "''") & "','" & Replace(Voucher, "'", "''") & "','" & Val(LRefund.Text) & "')")
             If Retstr = False Then
+                General_Class.EndTransaction(False)
                 MsgBox(TVNo.Text & " storing failed, please check the error")
                 Return False
             End If
@@ -317,7 +319,7 @@ Partial Public Class frm_receipt
                                        "" & Val(CType(MAINFORM.Username, DevExpress.XtraBars.BarItem).Tag) & ",''," & _
                                        "'" & Val(Nametxt.Tag) & "','" & PGrid.Rows(I).Cells("Particular").Tag & "','" & str & "' )")
                 If Retstr = False Then
-                    Retstr = General_Class.Cmd_Execute("Delete from Feesreceipt_header where vno='" & vno & "'")
+                    General_Class.EndTransaction(False)
                     MsgBox(TVNo.Text & " failed, please check the error")
                     LStatus.Text = "Please Check Line No " & I + 1
                     Return False
@@ -325,12 +327,14 @@ Partial Public Class frm_receipt
             Next
             If Retstr = True Then
                 General_Class.CMD_UPDATE(" And Student=" & Val(Nametxt.Tag))
-                Return True
+                Return General_Class.EndTransaction(True)
             Else
+                General_Class.EndTransaction(False)
                 MsgBox(TVNo.Text & " failed, please check the error")
                 Return False
             End If
         Else
+            General_Class.EndTransaction(False)
             MsgBox(TVNo.Text & " failed, please check the error")
             Return False
         End If
