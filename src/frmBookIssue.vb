@@ -141,12 +141,14 @@ Public Class frmBookIssue
 
                 Else
                     ' A failed insert removes every line under this VNo, including lines this loop
-                    ' already inserted, and the loop then goes on with the next row.
+                    ' already inserted, and stops, so the issue is saved whole or not at all.
                     General_Class.Cmd_Execute("delete from Lib_BookIssue where vno='" & LVNo.Text & "'")
+                    Exit For
                 End If
             Next
         End If
-        ' R1 holds only the last row's result, so the dialog closes only if the last write worked.
+        ' R1 holds the last write's result, and a failed insert stops the loop with R1 False, so
+        ' the dialog closes only if the last write worked.
         ' With an empty grid, R1 stays False and the form stays open.
         If R1 = True Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
