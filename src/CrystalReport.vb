@@ -290,6 +290,7 @@ Public Class CrystalReport
                     s.SetDataSource(ds)
                 Catch ex As Exception
                     Stu = 1
+                    Throw
                 End Try
                 If Stu = 1 Then
                     Stu = 0
