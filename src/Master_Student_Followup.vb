@@ -193,6 +193,9 @@ Public Class Master_Student_Followup
                         frm.aadhartxt.Text = DT.Rows(i)("AadharNo")
                         frm.Incometxt.Text = Val(DT.Rows(i)("AnnualIncome"))
                         frm.StudentTypetxt.Text = DT.Rows(i)("StudentType")
+                        frm.EMIStxt.Text = DT.Rows(i)("Emis")
+                        frm.Whatsapptxt.Text = DT.Rows(i)("Whatsapp")
+                        frm.Mediumtxt.Text = DT.Rows(i)("MediumofInstruction")
                     Catch ex As Exception
 
                     End Try
@@ -208,12 +211,9 @@ Public Class Master_Student_Followup
                 End If
 
                 If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    Dim jdate As String = "NULL"
-                    Dim tcdate As String = "NULL"
                     Dim Busrouteid As String = "NULL"
                     Dim hostelid As String = "NULL"
                     Dim releavedate As String = "NULL"
-                    Dim TCapplydate As String = "NULL"
                     Dim dobdate As String = "NULL"
 
                     If frm.busroutetxt.Tag Is Nothing Then frm.busroutetxt.Tag = ""
@@ -266,7 +266,7 @@ Public Class Master_Student_Followup
 
                     End If
 
-                    Dim success As Boolean = Cmd_Execute("Update Master_Student_Enquiry Set AdmissionNo='" & SqlText(frm.Admissiontxt.Text) & "',Name='" & SqlText(frm.Nametxt.Text) & "',Phone='" & SqlText(frm.Phonetxt.Text) & "',AdmissionDate='" & frm.ADatetxt.Tag & "',Gender='" & SqlText(frm.Gendertxt.Text) & "',Bus='" & frm.buschk.CheckState & "',Hostel='" & frm.hostelchk.CheckState & "',BusRoute=" & Busrouteid & ",HostelRoomNo=" & hostelid & ",BusJoinDate=" & jdate & ",HostelJoinDate=" & tcdate & ",Father='" & SqlText(frm.Fathertxt.Text) & "' ,Mother='" & SqlText(frm.Mothertxt.Text) & "' ,Fatherdetails='" & SqlText(frm.Fatherdetailstxt.Text) & "' ,Motherdetails='" & SqlText(frm.Motherdetailstxt.Text) & "' ,Course1='" & SqlText(frm.Course1txt.Text) & "'  ,Coursedetails1='" & SqlText(frm.Coursedetails1txt.Text) & "' ,Caste='" & SqlText(frm.Castetxt.Text) & "' ,Religion='" & SqlText(frm.Religiontxt.Text) & "' ,DOB=" & dobdate & " ,MailID='" & SqlText(frm.MailIDTxt.Text) & "' ,Blood='" & SqlText(frm.Bloodtxt.Text) & "' ,Emis='" & SqlText(frm.EMIStxt.Text) & "',IdentityMarks='" & SqlText(frm.Identity1Markstxt.Text) & "',IdentityMarks2='" & SqlText(frm.Identity2Markstxt.Text) & "',Presentaddress='" & SqlText(frm.Presentaddresstxt.Text) & "' ,Permanentaddress='" & SqlText(frm.Permanentaddresstxt.Text) & "' ,Physicalstatus='" & SqlText(frm.Physicalstatustxt.Text) & "' ,Study='" & SqlText(frm.Studytxt.Text) & "' ,SubCaste='" & SqlText(frm.Subcastetxt.Text) & "',DOBName='" & d & "',AdmissionDateName='" & ad & "',AcademicYear='" & folowupdate & "',Releavedate=" & releavedate & ",TCApplydate=" & TCapplydate & ",TCDate=" & tcdate & ",MediumofInstruction='" & SqlText(frm.Mediumtxt.Text) & "',Tamilname=N'" & SqlText(frm.Tamilnametxt.Text) & "',AdmissionClass='" & SqlText(frm.AdmissionClass.Text) & "',City='" & SqlText(frm.Citytxt.Text) & "',Othertransport='" & SqlText(frm.Othertransporttxt.Text) & "',Class='" & frm.LClass.Tag & "',Section='" & frm.LSection.Tag & "', AadharNo='" & SqlText(frm.aadhartxt.Text) & "', AnnualIncome='" & Val(frm.Incometxt.Text) & "',StudentType='" & SqlText(frm.StudentTypetxt.Text) & "',Whatsapp='" & SqlText(frm.Whatsapptxt.Text) & "' Where ID='" & id & "'")
+                    Dim success As Boolean = Cmd_Execute("Update Master_Student_Enquiry Set AdmissionNo='" & SqlText(frm.Admissiontxt.Text) & "',Name='" & SqlText(frm.Nametxt.Text) & "',Phone='" & SqlText(frm.Phonetxt.Text) & "',AdmissionDate='" & frm.ADatetxt.Tag & "',Gender='" & SqlText(frm.Gendertxt.Text) & "',Bus='" & frm.buschk.CheckState & "',Hostel='" & frm.hostelchk.CheckState & "',BusRoute=" & Busrouteid & ",HostelRoomNo=" & hostelid & ",Father='" & SqlText(frm.Fathertxt.Text) & "' ,Mother='" & SqlText(frm.Mothertxt.Text) & "' ,Fatherdetails='" & SqlText(frm.Fatherdetailstxt.Text) & "' ,Motherdetails='" & SqlText(frm.Motherdetailstxt.Text) & "' ,Course1='" & SqlText(frm.Course1txt.Text) & "'  ,Coursedetails1='" & SqlText(frm.Coursedetails1txt.Text) & "' ,Caste='" & SqlText(frm.Castetxt.Text) & "' ,Religion='" & SqlText(frm.Religiontxt.Text) & "' ,DOB=" & dobdate & " ,MailID='" & SqlText(frm.MailIDTxt.Text) & "' ,Blood='" & SqlText(frm.Bloodtxt.Text) & "' ,Emis='" & SqlText(frm.EMIStxt.Text) & "',IdentityMarks='" & SqlText(frm.Identity1Markstxt.Text) & "',IdentityMarks2='" & SqlText(frm.Identity2Markstxt.Text) & "',Presentaddress='" & SqlText(frm.Presentaddresstxt.Text) & "' ,Permanentaddress='" & SqlText(frm.Permanentaddresstxt.Text) & "' ,Physicalstatus='" & SqlText(frm.Physicalstatustxt.Text) & "' ,Study='" & SqlText(frm.Studytxt.Text) & "' ,SubCaste='" & SqlText(frm.Subcastetxt.Text) & "',DOBName='" & d & "',AdmissionDateName='" & ad & "',AcademicYear='" & folowupdate & "',Releavedate=" & releavedate & ",MediumofInstruction='" & SqlText(frm.Mediumtxt.Text) & "',Tamilname=N'" & SqlText(frm.Tamilnametxt.Text) & "',AdmissionClass='" & SqlText(frm.AdmissionClass.Text) & "',City='" & SqlText(frm.Citytxt.Text) & "',Othertransport='" & SqlText(frm.Othertransporttxt.Text) & "',Class='" & frm.LClass.Tag & "',Section='" & frm.LSection.Tag & "', AadharNo='" & SqlText(frm.aadhartxt.Text) & "', AnnualIncome='" & Val(frm.Incometxt.Text) & "',StudentType='" & SqlText(frm.StudentTypetxt.Text) & "',Whatsapp='" & SqlText(frm.Whatsapptxt.Text) & "' Where ID='" & id & "'")
                     If success Then
                         If frm.TImage.Tag <> "" Then WriteImage(frm.TImage.Tag, "Images", "ID=" & id, "Master_Student_Enquiry", False, 512000L)
                         DialogResult = Windows.Forms.DialogResult.OK

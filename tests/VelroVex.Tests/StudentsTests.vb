@@ -107,12 +107,16 @@ Public Class StudentsTests
     Public Sub StudentMasterClassChangeMovesTheFees()
         Dim page = Open(Of frmSTUDENT_MASTER_new)(Main.ST_STUDENT_MASTER)
         Admission("A201", Sub(d) d.Phonetxt.Text = "98400") : page.BTNNew.PerformClick()
+        ' Empty father and EMIS do not stop the later fields loading.
+        Db.Exec(Con, "Update Master_Student Set Father=Null, Emis=Null, Whatsapp='94430' Where AdmissionNo='A201'")
         page.SEARCHTXT.Text = "A201"
         Assert.Equal(1, page.DGV.Rows.Count)
         page.DGV.CurrentCell = page.DGV.Rows(0).Cells("Name")
+        Dim whatsapp As String = ""
         Ui.OnDialog("frmSTUDENT_DATA_NEW", Sub(f)
                                                Dim d = CType(f, frmSTUDENT_DATA_NEW)
                                                Assert.Equal("STUDENT A201", d.Nametxt.Text)
+                                               whatsapp = d.Whatsapptxt.Text
                                                Pick("frmSEARCH", "VII") : Pick("frmSEARCH", "A")
                                                d.BeginInvoke(Sub()
                                                                  Click(d.LClass)
@@ -120,6 +124,7 @@ Public Class StudentsTests
                                                              End Sub)
                                            End Sub)
         page.BTNEdit.PerformClick()
+        Assert.Equal("94430", whatsapp)
         Dim s = Student("A201")
         Assert.Equal({VII, SecVII, "98400", 1}, {s("Class"), s("Section"), s("Phone"), s("Fees")})
         Assert.Equal(FeeVII, Id("Select Classfees From Master_StudentClassfees Where Student=" & CInt(s("ID"))))
@@ -167,6 +172,7 @@ Public Class StudentsTests
                                           End Sub)
         page.BTNNewEnquiry.PerformClick()
         Assert.Equal("ENQUIRY CHILD", Db.Table(Con, "Select Name From Master_Student_Enquiry Where AdmissionNo='E1'").Rows(0)(0))
+        Db.Exec(Con, "Update Master_Student_Enquiry Set Emis='E-77', Whatsapp='94431', MediumofInstruction='TAMIL', BusJoinDate=@d, TCDate=@d Where AdmissionNo='E1'", "@d", Session.YearStart())
         Dim row = page.DGV.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("AdmissionNo").Value) = "E1").Index
         Ui.OnDialog("frmSTUDENT_Enquiry", Sub(f)
                                               CType(f, frmSTUDENT_Enquiry).Phonetxt.Text = "98401"
@@ -174,6 +180,8 @@ Public Class StudentsTests
                                           End Sub)
         CellClick(page.DGV, "Edit", row)
         Assert.Equal({VI, SecVI, "98401"}, Db.Table(Con, "Select Class, Section, Phone From Master_Student_Enquiry Where AdmissionNo='E1'").Rows(0).ItemArray)
+        ' The edit keeps what the dialog does not change.
+        Assert.Equal(New Object() {"E-77", "94431", "TAMIL", Session.YearStart(), Session.YearStart()}, Db.Table(Con, "Select Emis, Whatsapp, MediumofInstruction, BusJoinDate, TCDate From Master_Student_Enquiry Where AdmissionNo='E1'").Rows(0).ItemArray)
         Dim prefilled As String = ""
         Admission("A401", Sub(d) prefilled = d.Nametxt.Text & "/" & d.Fathertxt.Text)
         CellClick(page.DGV, "Admission", row)
