@@ -49,10 +49,9 @@ Partial Public Class frmStudentform
                 Firstadress = SingleString("Select Value2  from General_Settings Where Description='CUSTOM_SCHOOL'")
                 MySecondSchool = SingleString("Select Value3  from General_Settings Where Description='CUSTOM_SCHOOL'")
                 Try
-                    str = str.ToLower().Replace("certificatedate", "'" + Format(Now.Date, "dd/MM/yyyy") + "' as CertificateDate")
-                    str = str.ToLower().Replace(",[schoolname]", ",'" & Replace(MyFirstSchool, "'", "''") & "' as Schoolname")
-                    str = str.ToLower().Replace(",[address1]", ",'" & Replace(Firstadress, "'", "''") & "' as Address1")
-                    str = str.ToUpper()
+                    str = str.Replace("certificatedate", "'" + Format(Now.Date, "dd/MM/yyyy") + "' as CertificateDate")
+                    str = str.Replace("(Select Name from master_company where id=1) as [Schoolname]", "'" & Replace(MyFirstSchool, "'", "''") & "' as Schoolname")
+                    str = str.Replace("(Select Address1 from master_company where id=1) as [Address1]", "'" & Replace(Firstadress, "'", "''") & "' as Address1")
                 Catch ex As Exception
                 End Try
             End If
@@ -106,10 +105,9 @@ Partial Public Class frmStudentform
                 MySecondSchool = SingleString("Select Value3  from General_Settings Where Description='CUSTOM_SCHOOL'")
                 Try
 
-                    str = str.ToLower().Replace("certificatedate", "'" + Format(Now.Date, "dd/MM/yyyy") + "' as CertificateDate")
-                    str = str.ToLower().Replace(",[schoolname]", ",'" & Replace(MyFirstSchool, "'", "''") & "' as Schoolname")
-                    str = str.ToLower().Replace(",[address1]", ",'" & Replace(Firstadress, "'", "''") & "' as Address1")
-                    str = str.ToUpper()
+                    str = str.Replace("certificatedate", "'" + Format(Now.Date, "dd/MM/yyyy") + "' as CertificateDate")
+                    str = str.Replace("(Select Name from master_company where id=1) as [Schoolname]", "'" & Replace(MyFirstSchool, "'", "''") & "' as Schoolname")
+                    str = str.Replace("(Select Address1 from master_company where id=1) as [Address1]", "'" & Replace(Firstadress, "'", "''") & "' as Address1")
                 Catch ex As Exception
                 End Try
             End If
@@ -161,6 +159,8 @@ Partial Public Class frmStudentform
                 MyFirstSchool = SingleString("Select Value1  from General_Settings Where Description='CUSTOM_SCHOOL'")
                 Firstadress = SingleString("Select Value2  from General_Settings Where Description='CUSTOM_SCHOOL'")
                 MySecondSchool = SingleString("Select Value3  from General_Settings Where Description='CUSTOM_SCHOOL'")
+                str = str.Replace("(Select Name+',' +City + '-'+PIN from master_company where id=1) as [Schoolname]", "'" & Replace(MyFirstSchool, "'", "''") & "' as Schoolname")
+                str = str.Replace("(Select Address1 from master_company where id=1) as [Address1]", "'" & Replace(Firstadress, "'", "''") & "' as Address1")
             End If
 
             Da = New SqlClient.SqlDataAdapter(str, Con_Open)

@@ -307,10 +307,10 @@ Partial Public Class frmStudentform
                 Address1 = SingleString("Select Value2  from General_Settings Where Description='CUSTOM_SCHOOL'")
                 Address2 = SingleString("Select Value3  from General_Settings Where Description='CUSTOM_SCHOOL'")
                 Try
-                    QRY = QRY.ToLower.Replace("certificatedate", "'" & Format(Now.Date, "dd/MM/yyyy") & "' as CertificateDate")
-                    QRY = QRY.ToLower.Replace(",[schoolname]", ",'" & Replace(School, "'", "''") & "' as Schoolname")
-                    QRY = QRY.ToLower.Replace(",[address1]", ",'" & Replace(Address1, "'", "''") & "' as Address1")
-                    QRY = QRY.ToUpper
+                    QRY = QRY.Replace("certificatedate", "'" & Format(Now.Date, "dd/MM/yyyy") & "' as CertificateDate")
+                    QRY = QRY.Replace("(Select Name from master_company where id=1) as [Schoolname]", "'" & Replace(School, "'", "''") & "' as Schoolname")
+                    QRY = QRY.Replace("(Select Address1 from master_company where id=1) as [Address1]", "'" & Replace(Address1, "'", "''") & "' as Address1")
+                    QRY = QRY.Replace("(Select Address2  from master_company where id=1) as [Address2]", "'" & Replace(Address2, "'", "''") & "' as Address2")
                 Catch ex As Exception
 
                 End Try

@@ -170,11 +170,13 @@ Partial Public Class frmStudentform
             District = General_Class.SingleString("Select Value3  from General_Settings Where Description='CUSTOM_SCHOOL'")
 
             Dim NewSchoolname, NewAddress, NewDistrict As String
-            ' The second InputBox argument is the dialog title, so the stored value appears only
-            ' as the title. Cancel returns an empty string, which is saved as-is.
-            NewSchoolname = InputBox("Enter School", Schoolname)
-            NewAddress = InputBox("Enter Address", Address)
-            NewDistrict = InputBox("Enter District", District)
+            ' Each prompt starts with the stored value; Cancel or a blank answer keeps it.
+            NewSchoolname = InputBox("Enter School", "School", Schoolname)
+            If NewSchoolname = "" Then NewSchoolname = Schoolname
+            NewAddress = InputBox("Enter Address", "Address", Address)
+            If NewAddress = "" Then NewAddress = Address
+            NewDistrict = InputBox("Enter District", "District", District)
+            If NewDistrict = "" Then NewDistrict = District
 
             ' A CUSTOM_SCHOOL row is inserted the first time and updated after that. Value4 is
             ' always written blank.
@@ -344,8 +346,7 @@ Partial Public Class frmStudentform
               " b Where (AdmissionNo='" & Replace(CStr(Stud_Search), "'", "''") & "')"
 
             ' "C" takes the school name and address from the CUSTOM_SCHOOL row instead of
-            ' master_company. The lower-then-upper round trip uppercases every literal in the
-            ' query.
+            ' master_company.
             If MNC = "C" Then
 
                 Dim Schoolname, Address, District As String
@@ -354,10 +355,9 @@ Partial Public Class frmStudentform
                 District = General_Class.SingleString("Select Value3  from General_Settings Where Description='CUSTOM_SCHOOL'")
 
                 Try
-                    sQuery = sQuery.ToLower.Replace("certificatedate", "'" & Format(Now.Date, "dd/MM/yyyy") & "' as CertificateDate")
-                    sQuery = sQuery.ToLower.Replace(",[schoolname]", ",'" & Replace(Schoolname, "'", "''") & "' as Schoolname")
-                    sQuery = sQuery.ToLower.Replace(",[address1]", ",'" & Replace(Address, "'", "''") & "' as Address1")
-                    sQuery = sQuery.ToUpper
+                    sQuery = sQuery.Replace("certificatedate", "'" & Format(Now.Date, "dd/MM/yyyy") & "' as CertificateDate")
+                    sQuery = sQuery.Replace("(Select Name from master_company where id=1) as [Schoolname]", "'" & Replace(Schoolname, "'", "''") & "' as Schoolname")
+                    sQuery = sQuery.Replace("(Select Address1 from master_company where id=1) as [Address1]", "'" & Replace(Address, "'", "''") & "' as Address1")
                 Catch ex As Exception
                 End Try
 
@@ -393,7 +393,7 @@ Partial Public Class frmStudentform
                 Str = "C"
             End If
 
-            Call Attendace_Certificate("")
+            Call Attendace_Certificate(Str)
 
         Catch ex As Exception
 

@@ -297,6 +297,25 @@ Public Class CertificatesTests
         f.ByStudentToolStripMenuItem1.PerformClick()
         Dim tc = Rows(f.CrystalReportViewer1).Single()
         Assert.Equal({"VIDYA SCHOOL", "VIDYA SCHOOL-MADURAI"}, {tc("School"), tc("Studiedschool")})
+        ' The custom bonafide and attendance certificates print the custom school as it was typed.
+        Answer("s:AN1")
+        f.C_BF.PerformClick()
+        Dim bonafide = Rows(f.CrystalReportViewer1).Single()
+        Assert.Equal({"VIDYA SCHOOL", "2 Lake Road", "MADURAI", "Selvan"}, {bonafide("Schoolname"), bonafide("Address1"), bonafide("Address2"), bonafide("Permanentaddress")})
+        Answer("n|s:AN1")
+        f.C_AC.PerformClick()
+        Assert.Equal({"VIDYA SCHOOL", "2 Lake Road"}, {Rows(f.CrystalReportViewer1).Single()("Schoolname"), Rows(f.CrystalReportViewer1).Single()("Address1")})
+        ' The settings prompts start with the stored values: OK keeps the school, Cancel the address.
+        Dim first As String = ""
+        Ui.OnDialog("Form", Sub(d)
+                                first = d.Controls.OfType(Of TextBox)().First().Text
+                                d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                            End Sub)
+        Ui.OnDialog("Form", Sub(d) d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
+        Answer("i:TRICHY")
+        f.BySettingsToolStripMenuItem.PerformClick()
+        Assert.Equal("VIDYA SCHOOL", first)
+        Assert.Equal("VIDYA SCHOOL|2 Lake Road|TRICHY", String.Join("|", Db.Table(Con, "Select Value1, Value2, Value3 From General_Settings Where Description='CUSTOM_SCHOOL'").Rows(0).ItemArray))
         f.Close()
     End Sub
 
