@@ -18,7 +18,8 @@ Public Class frmfeesbalancereport
         Try
             LoadCondi()
             If ComboBox1.Text = "All TC Class Student" Then
-                Return "'X00001'"
+                ' Every section; the TC condition of LoadCondi then keeps the TC students.
+                Return "Select Name From Master_Section"
             End If
             Dim Empmasterstring As String = ""
             Gender = ""
@@ -87,7 +88,7 @@ Public Class frmfeesbalancereport
             ElseIf ComboBox1.Text = "TC Student" Then
                 ComboCondi = " And Student In (Select Id from Master_Student Where  (IsNull(TcAdmitted,0)=1 Or Class In (Select ID from Master_Class Where Name like '%TC%' Or Name Like '%Left%')) And Balance <>0 ) "
             ElseIf ComboBox1.Text = "All TC Class Student" Then
-                ComboCondi = " Or Student In (Select Id from Master_Student Where  (IsNull(TcAdmitted,0)=1 Or Class In (Select ID from Master_Class Where Name like '%TC%' Or Name Like '%Left%')) And Balance <>0 ) "
+                ComboCondi = " And Student In (Select Id from Master_Student Where  (IsNull(TcAdmitted,0)=1 Or Class In (Select ID from Master_Class Where Name like '%TC%' Or Name Like '%Left%')) And Balance <>0 ) "
             End If
         Catch ex As Exception
 
@@ -338,7 +339,7 @@ Classtotal:
             Dim Report As String
             Report = " Select IDNo as ID, (Select Name from Master_Company where ID=1) as School,IsNull((Select  (Select Name from Master_Bus Where K.Busno=id)  from Master_busroute k  Where ID=M.BusRoute),'') as Groupby, (Select City from Master_Company where ID=1) as Address,'Report for Bus fees' as ReportTitle, (Select ' '+Name +'('+AdmissionNo+')' from Master_Student Where M.Student=ID) AS Name, (Select AdmissionNo from Master_Student Where M.Student=ID) AS AdmissionNo, (Select Name from Master_Class Where (Select Class  from Master_Student Where M.Student =ID) =ID) AS Class, (Select ControllerName from Master_Class Where (Select Class  from Master_Student Where M.Student =ID) =ID) as CID,(Select Case When  IsNull((Select Tcadmitted  from Master_Student Where M.Student =ID),0)=1 Then 'TC' Else Name End from Master_Section Where ID=(Select Section from Master_Student Where M.Student =ID)) AS Section,(Select CurrentacYear from Master_Student Where M.Student =ID) as AcademicYear,Convert(nvarchar(20),Startdate,3)+Case When Enddate is not null then '-'+IsNull(Convert(nvarchar(20),Enddate,3),'') else '' end as Period,(Select Name from Master_BusRoute Where ID=M.BusRoute) as Stage,(Select Sum(Balance)  from Master_studentclassfees Where Student=M.Student and Feestype='Bus Fees') as Balance,(Select Count(*)  from Master_studentclassfees Where Student=M.Student And FeesType='Bus Fees') as Due from Master_Busstudent M where Student<>0  " & Condi
             Report += " Union All "
-            Report += " Select Null as ID, (Select Name from Master_Company where ID=1) as School,'Bus Balance' as Groupby, (Select City from Master_Company where ID=1) as Address,'Report for Busfees' as ReportTitle, ' '+Name +'('+AdmissionNo+')'  AS Name,  AdmissionNo, (Select Name from Master_Section Where M.Section =ID) AS Class, (Select ControllerName from Master_Class Where M.Class =ID) as CID,(Select Case When  IsNull(Tcadmitted,0)=1 Then 'TC' Else Name End from Master_Section Where ID=M.Section) AS Section,CurrentacYear  as AcademicYear,Null as Period,(Select Name from Master_BusRoute Where ID=M.BusRoute) as Stage,(Select Sum(Balance)  from Master_studentclassfees Where Student=M.ID and Feestype='Bus Fees') as Balance,(Select Count(*)  from Master_studentclassfees Where Student=M.ID And FeesType='Bus Fees') as Due from Master_student M Where ID Not In (Select Student from Master_BusStudent) And (Select Sum(Balance)  from Master_studentclassfees Where Student=M.ID and Feestype='Bus Fees')<>0"
+            Report += " Select Null as ID, (Select Name from Master_Company where ID=1) as School,'Bus Balance' as Groupby, (Select City from Master_Company where ID=1) as Address,'Report for Busfees' as ReportTitle, ' '+Name +'('+AdmissionNo+')'  AS Name,  AdmissionNo, (Select Name from Master_Class Where M.Class =ID) AS Class, (Select ControllerName from Master_Class Where M.Class =ID) as CID,(Select Case When  IsNull(Tcadmitted,0)=1 Then 'TC' Else Name End from Master_Section Where ID=M.Section) AS Section,CurrentacYear  as AcademicYear,Null as Period,(Select Name from Master_BusRoute Where ID=M.BusRoute) as Stage,(Select Sum(Balance)  from Master_studentclassfees Where Student=M.ID and Feestype='Bus Fees') as Balance,(Select Count(*)  from Master_studentclassfees Where Student=M.ID And FeesType='Bus Fees') as Due from Master_student M Where ID Not In (Select Student from Master_BusStudent) And (Select Sum(Balance)  from Master_studentclassfees Where Student=M.ID and Feestype='Bus Fees')<>0"
             Da = New SqlDataAdapter(Report, General_Class.Con_Open)
             DT = New DataTable
             Da.Fill(DT)

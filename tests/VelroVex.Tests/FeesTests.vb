@@ -316,9 +316,24 @@ Public Class FeesTests
                                       End Sub)
         balance.BTN_Feesbalance.PerformClick()
         Dim report = Shown(balance.CrystalReportViewer1)
-        balance.Close()
         Dim line = report.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("AdmissionNo")) = "J28-1")
         Assert.Equal(600D, CDec(line("Balance")))
+        ' The TC students' balance of one fee type lists the TC student's fee of that type alone.
+        Db.Exec(Con, "Insert Into Master_Student (AdmissionNo, Name, Class, Section, TCAdmitted) Select 'J28-2', 'J28-2', Class, Section, 1 From Master_Student Where ID=@s", "@s", student)
+        Dim tcStudent = Id("Select ID From Master_Student Where AdmissionNo='J28-2'")
+        General_Class.CMD_CLASSFEES_INSERT(tcStudent)
+        Db.Exec(Con, "Insert Into Master_StudentClassfees (Student, Feestype, Amount, Balance) Values (@s, 'Bus Fees', 300, 300)", "@s", tcStudent)
+        balance.ComboBox1.SelectedItem = "All TC Class Student"
+        balance.ToolStripMenuItem4.PerformClick()
+        Dim tc = Shown(balance.CrystalReportViewer1).Rows.Cast(Of DataRow)().ToList()
+        Assert.Equal({"J28-2:School Fees"}, tc.Where(Function(r) CStr(r("AdmissionNo")).StartsWith("J28")).Select(Function(r) r("AdmissionNo") & ":" & r("Feestype")))
+        Assert.All(tc, Sub(r) Assert.Equal("School Fees", r("Feestype")))
+        ' The bus statement names the class of a student with a bus balance and no bus.
+        OnDialog("frmClasssearch", Sub(f) f.DialogResult = DialogResult.Cancel)
+        balance.BusStatementToolStripMenuItem.PerformClick()
+        Dim bus = Shown(balance.CrystalReportViewer1).Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("AdmissionNo")) = "J28-2")
+        balance.Close()
+        Assert.Equal("J28", bus("Class"))
 
         Dim collection = Open(Of frmfeescollection)(Main.FE_FEES_COLLECTION)
         collection.CMBGroup.SelectedItem = "Fee Head"
