@@ -153,6 +153,7 @@ Public Class frmClassTimetable
                                         & "' , '" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' , '" & SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag & "' , '" & Val(F.SEARCHTXT.Tag) & "')")
                     End If
                     If X Then
+                        Cmd_Execute("Update TimeTable_ClassPeriod Set Teacher='" & Val(F.SEARCHTXT.Tag) & "' Where Class='" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) & "' And Section='" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' And Subject='" & Val(SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag) & "'")
                         SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Value = F.SEARCHTXT.Text
                         SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Tag = F.SEARCHTXT.Tag
                         ' Re-reads the record ID so that a later pick on the same row updates the

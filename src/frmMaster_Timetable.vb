@@ -114,6 +114,7 @@ Public Class frmMaster_Timetable
                         Exe = Cmd_Execute("Insert Into TimeTable_Classstaff(Class,Section,Subject,Teacher)Values('" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) & "' , '" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' , '" & SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag & "' , '" & Val(SEARCH.SEARCHTXT.Tag) & "')")
                     End If
                     If Exe Then
+                        Cmd_Execute("Update TimeTable_ClassPeriod Set Teacher='" & Val(SEARCH.SEARCHTXT.Tag) & "' Where Class='" & Val(SDGV.Rows(e.RowIndex).Cells(SClass.Name).Value) & "' And Section='" & Val(SDGV.Rows(e.RowIndex).Cells(SSection.Name).Value) & "' And Subject='" & Val(SDGV.Rows(e.RowIndex).Cells(Subject.Name).Tag) & "'")
                         SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Value = SEARCH.SEARCHTXT.Text
                         SDGV.Rows(e.RowIndex).Cells(Teacher.Name).Tag = SEARCH.SEARCHTXT.Tag
                         ' Re-reading the ID stores it on the row, so the next click on this row

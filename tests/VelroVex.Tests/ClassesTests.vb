@@ -211,6 +211,12 @@ Public Class ClassesTests
         Assert.Equal("TAMIL", form.DGV.Rows(12).Cells("Wednesday").Value)
         Assert.Equal({"RANI", "1"}, {form.SDGV.Rows(subjectRow).Cells("Teacher").Value, CStr(form.SDGV.Rows(subjectRow).Cells("Periods").Value)})
 
+        ' The subject's new teacher takes over its booked periods.
+        Dim meena = NewTeacher("MEENA")
+        Pick("FRMSEARCHDIALOG", "MEENA")
+        CellClick(form.SDGV, "Teacher", subjectRow)
+        Assert.Equal(meena, Id("Select Teacher From TimeTable_ClassPeriod Where Section=@s", "@s", ids(2)))
+
         ' A cleared cell clears the slot: no subject and no teacher.
         TypeInto(form.DGV, "Wednesday", 12, "")
         Assert.Equal({0, 0}, Db.Table(Con, "Select Subject,Teacher From TimeTable_ClassPeriod Where Section=@s", "@s", ids(2)).Rows(0).ItemArray.Select(Function(v) CInt(v)).ToArray())
