@@ -205,6 +205,7 @@ Public Class frmCOMPANY
                 MsgBox("Please need name")
                 Exit Sub
             End If
+            Dim OldConnection As String = My.Settings.ConnectionString
             Servername = GET_Servername()
             If Not Servername = "" Then
                 Dim shortDialog As New FolderBrowserDialog
@@ -225,6 +226,8 @@ Public Class frmCOMPANY
                     End If
                 End If
             End If
+            ' A cancelled dialog or a failed restore puts the connection back as it was.
+            If createDB = False Then My.Settings.ConnectionString = OldConnection
         Catch ex As Exception
         End Try
     End Sub

@@ -165,6 +165,17 @@ Public Class SessionTests
         Session.LogIn(DbName)
         ' The program restores the template from its own folder (here the test host's).
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "agsdefaultbunk"), Path.Combine(Application.StartupPath, "agsdefaultbunk"), True)
+        ' A cancelled server dialog keeps the connection.
+        Dim current = VelroVex.My.MySettings.Default.ConnectionString
+        Ui.OnDialog("frmCOMPANY", Sub(f)
+                                      Dim c = CType(f, frmCOMPANY)
+                                      c.NameTxt.Text = "Hill View School" : c.ShortNameTxt.Text = "HVS"
+                                      c.BTN_COMPANY.PerformClick()
+                                      c.Close()
+                                  End Sub)
+        Ui.OnDialog("Logon_Search", Sub(f) f.DialogResult = DialogResult.Cancel)
+        Main.Menu_NewCompany.PerformClick()
+        Assert.Equal(current, VelroVex.My.MySettings.Default.ConnectionString)
         Ui.OnDialog("frmCOMPANY", Sub(f)
                                       Dim c = CType(f, frmCOMPANY)
                                       c.NameTxt.Text = "Hill View School" : c.ShortNameTxt.Text = "HVS" : c.CityTxt.Text = "Ooty"
