@@ -304,7 +304,8 @@ Public Class CertificatesTests
         Assert.Equal({"VIDYA SCHOOL", "2 Lake Road", "MADURAI", "Selvan"}, {bonafide("Schoolname"), bonafide("Address1"), bonafide("Address2"), bonafide("Permanentaddress")})
         Answer("n|s:AN1")
         f.C_AC.PerformClick()
-        Assert.Equal({"VIDYA SCHOOL", "2 Lake Road"}, {Rows(f.CrystalReportViewer1).Single()("Schoolname"), Rows(f.CrystalReportViewer1).Single()("Address1")})
+        Dim attendance = Rows(f.CrystalReportViewer1).Single()
+        Assert.Equal({"VIDYA SCHOOL", "2 Lake Road"}, {attendance("Schoolname"), attendance("Address1")})
         ' The settings prompts start with the stored values: OK keeps the school, Cancel the address.
         Dim first As String = ""
         Ui.OnDialog("Form", Sub(d)
